@@ -11,6 +11,78 @@ Partial Public Class ds
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePERIODO = CType(Me.Table,PERIODODataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Anio_desde() As String
+            Get
+                Return CType(Me(Me.tablePERIODO.Anio_desdeColumn),String)
+            End Get
+            Set
+                Me(Me.tablePERIODO.Anio_desdeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Se_desde() As String
+            Get
+                Return CType(Me(Me.tablePERIODO.Se_desdeColumn),String)
+            End Get
+            Set
+                Me(Me.tablePERIODO.Se_desdeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Anio_hasta() As String
+            Get
+                Return CType(Me(Me.tablePERIODO.Anio_hastaColumn),String)
+            End Get
+            Set
+                Me(Me.tablePERIODO.Anio_hastaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Se_hasta() As String
+            Get
+                Return CType(Me(Me.tablePERIODO.Se_hastaColumn),String)
+            End Get
+            Set
+                Me(Me.tablePERIODO.Se_hastaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property nzz() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablePERIODO.nzzColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'nzz' in table 'PERIODO' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePERIODO.nzzColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsnzzNull() As Boolean
+            Return Me.IsNull(Me.tablePERIODO.nzzColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetnzzNull()
             Me(Me.tablePERIODO.nzzColumn) = Global.System.Convert.DBNull
         End Sub

@@ -11,6 +11,117 @@ Partial Public Class ds
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableIdBhR21 = CType(Me.Table,IdBhR21DataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Caso() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableIdBhR21.CasoColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Caso' in table 'IdBhR21' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableIdBhR21.CasoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Anio() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableIdBhR21.AnioColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Anio' in table 'IdBhR21' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableIdBhR21.AnioColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property izz() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableIdBhR21.izzColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'izz' in table 'IdBhR21' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableIdBhR21.izzColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Tipo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableIdBhR21.TipoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo' in table 'IdBhR21' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableIdBhR21.TipoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Id1() As String
+            Get
+                Return CType(Me(Me.tableIdBhR21.Id1Column),String)
+            End Get
+            Set
+                Me(Me.tableIdBhR21.Id1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Id2() As String
+            Get
+                Return CType(Me(Me.tableIdBhR21.Id2Column),String)
+            End Get
+            Set
+                Me(Me.tableIdBhR21.Id2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Id3() As String
+            Get
+                Return CType(Me(Me.tableIdBhR21.Id3Column),String)
+            End Get
+            Set
+                Me(Me.tableIdBhR21.Id3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property VAR() As String
+            Get
+                Return CType(Me(Me.tableIdBhR21.VARColumn),String)
+            End Get
+            Set
+                Me(Me.tableIdBhR21.VARColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property UNI() As String
             Get
                 Try 

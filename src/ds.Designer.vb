@@ -628,4 +628,43 @@ Partial Public Class ds
         End If
     End Sub
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub IdBHRowChangeEventHandler(ByVal sender As Object, ByVal e As IdBHRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub RTOTRowChangeEventHandler(ByVal sender As Object, ByVal e As RTOTRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub PARAMRowChangeEventHandler(ByVal sender As Object, ByVal e As PARAMRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub VSLRowChangeEventHandler(ByVal sender As Object, ByVal e As VSLRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub DATOSRowChangeEventHandler(ByVal sender As Object, ByVal e As DATOSRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub nodosTreeListAnalisisRowChangeEventHandler(ByVal sender As Object, ByVal e As nodosTreeListAnalisisRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub IdBHidRowChangeEventHandler(ByVal sender As Object, ByVal e As IdBHidRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub SINIRowChangeEventHandler(ByVal sender As Object, ByVal e As SINIRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub PERIODORowChangeEventHandler(ByVal sender As Object, ByVal e As PERIODORowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub RTOT_REPRowChangeEventHandler(ByVal sender As Object, ByVal e As RTOT_REPRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub IdBhR21RowChangeEventHandler(ByVal sender As Object, ByVal e As IdBhR21RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub RTOTR21RowChangeEventHandler(ByVal sender As Object, ByVal e As RTOTR21RowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub RTOTAXRowChangeEventHandler(ByVal sender As Object, ByVal e As RTOTAXRowChangeEvent)
+    
 End Class

@@ -59,11 +59,8 @@ Public Class AdministradorArchivos
                     'Convertirmos los archivos de txt en DataSets
                     Dim archi As String = newFile
                     Dim xReader As New IO.StreamReader(newFile, System.Text.Encoding.UTF8)
-                    ' Strip everything up to the last backslash so only the bare file name is
-                    ' stored and compared.
-                    While InStr(archi, "\") > 0
-                        archi = Mid(archi, InStr(archi, "\") + 1)
-                    End While
+                    ' Strip the folder so only the bare file name is stored and compared.
+                    archi = IO.Path.GetFileName(archi)
 
                     ' Lowercase the name so it matches the filter keys, which are also lowercased.
                     archi = LCase(archi)
@@ -93,7 +90,7 @@ Public Class AdministradorArchivos
             archi = drcaso.nombre
             texto = drcaso.archivo
             ' File.Create overwrites any existing file with the same name.
-            Dim fs As IO.FileStream = IO.File.Create(exdir & "\" & archi)
+            Dim fs As IO.FileStream = IO.File.Create(exdir & "/" & archi)
             AddText(fs, texto)
             fs.Close()
         Next

@@ -161,7 +161,7 @@ Partial Public Class FormCyveNia
         SplitContainerAnalisis.PanelVisibility = SplitPanelVisibility.Both
 
         ' LeeArchivos.path is saved so it can be put back after the run. In database mode it is
-        ' pointed at c:\temp\CyveNia in the meantime.
+        ' pointed at config.corridaDir in the meantime.
         Dim pathOriginal As String = LeeArchivos.path
 
         If (Not BarCheckRunMargoFiles.Checked) Then
@@ -170,17 +170,17 @@ Partial Public Class FormCyveNia
                 MsgBox("Abra base de datos VMdb", vbCritical)
                 Exit Sub
             Else
-                If (Not FileIO.FileSystem.DirectoryExists("c:\temp")) Then
-                    System.IO.Directory.CreateDirectory("c:\temp")
+                If (Not FileIO.FileSystem.DirectoryExists(IO.Path.GetTempPath())) Then
+                    System.IO.Directory.CreateDirectory(IO.Path.GetTempPath())
                 End If
-                If (Not FileIO.FileSystem.DirectoryExists("c:\temp\CyveNia")) Then
-                    System.IO.Directory.CreateDirectory("c:\temp\CyveNia")
+                If (Not FileIO.FileSystem.DirectoryExists(config.corridaDir)) Then
+                    System.IO.Directory.CreateDirectory(config.corridaDir)
                 End If
 
                 ' Besides being the model's working folder, this current directory is where
-                ' CargarLog looks for logs\log.log after the run.
-                My.Computer.FileSystem.CurrentDirectory = ("c:\temp\CyveNia")
-                LeeArchivos.path = "c:\temp\CyveNia"
+                ' CargarLog looks for logs/log.log after the run.
+                My.Computer.FileSystem.CurrentDirectory = (config.corridaDir)
+                LeeArchivos.path = config.corridaDir
             End If
         End If
         casobase = 1
@@ -194,9 +194,9 @@ Partial Public Class FormCyveNia
         Try
             ' And, not AndAlso, is used here, so all three folders are emptied even if one fails.
             ' The model runs only when every call returns 0.
-            If AdministradorArchivos.VaciarDirectorio("c:\temp\cyvenia\report") = 0 And
-             AdministradorArchivos.VaciarDirectorio("c:\temp\cyvenia\internos") = 0 And
-             AdministradorArchivos.VaciarDirectorio("c:\temp\cyvenia\logs") = 0 Then
+            If AdministradorArchivos.VaciarDirectorio(config.corridaDir + "/report") = 0 And
+             AdministradorArchivos.VaciarDirectorio(config.corridaDir + "/internos") = 0 And
+             AdministradorArchivos.VaciarDirectorio(config.corridaDir + "/logs") = 0 Then
 
                 ' resultado is a one-element array that receives the run status. A status of 0
                 ' (see below) is the only one that triggers a reload.
@@ -263,7 +263,7 @@ Partial Public Class FormCyveNia
         Dim PVkey, resultado As String
         Dim rtotx As rtotxs
 
-        t1 = Timer
+        t1 = DateAndTime.Timer
         izz = Me.BarEditItemIZZ.EditValue
         PVkey = "TOT" & izz
 
@@ -281,7 +281,7 @@ Partial Public Class FormCyveNia
 
         ' Timer counts seconds since midnight. Round to one decimal, then CInt, gives whole
         ' seconds with banker's rounding, e.g. 2.46 -> 2.5 -> 2.
-        resultado = vbCrLf & "Carga " & PVkey & ": " & CInt(Math.Round(Timer - t1, 1)) & " seg"
+        resultado = vbCrLf & "Carga " & PVkey & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg"
         RichTextBox1.AppendText(resultado.ToString)
     End Sub
 
@@ -322,7 +322,7 @@ Partial Public Class FormCyveNia
 
     Private Sub BarButtonRTOT_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonRTOT.ItemClick
         Dim actual_t As Single
-        actual_t = Timer
+        actual_t = DateAndTime.Timer
 
         ' Reloads results from the files already on disk without running the model again.
         LimpiarDsTOT()
@@ -330,12 +330,12 @@ Partial Public Class FormCyveNia
         Reportes = New Reportes(DsTOT.RTOT_REP)
         CargaRTOT(DsTOT)
 
-        Consola.EscribirLinea("Carga RTOT: " & CInt(Math.Round(Timer - actual_t, 1)) & " seg")
+        Consola.EscribirLinea("Carga RTOT: " & CInt(Math.Round(DateAndTime.Timer - actual_t, 1)) & " seg")
         Reportes.Bal.LlenaBalances(DsTOT)
         Reportes.Bal.LlenaTabla()
         Me.gc1BindingSource.DataSource = Reportes.Bal.Tabla
 
-        Consola.EscribirLinea("Carga Reportes.bal: " & CInt(Math.Round(Timer - actual_t, 1)) & " seg")
+        Consola.EscribirLinea("Carga Reportes.bal: " & CInt(Math.Round(DateAndTime.Timer - actual_t, 1)) & " seg")
         ' The analysis group appears only after a successful load.
         RibbonPageGroupAnalisis.Enabled = True
         RibbonPageGroupAnalisis.Visible = True
@@ -387,13 +387,13 @@ Partial Public Class FormCyveNia
             ' The editor text is written to corridaDir under the tab name, read back as UTF-8 and
             ' stored in the matching DATOS row. If no row has that name, only the file on disk
             ' changes.
-            RichEditControl1.Document.SaveDocument(config.corridaDir + "\" + Trim(TabEditTXT.Text), DocumentFormat.PlainText)
+            RichEditControl1.Document.SaveDocument(config.corridaDir + "/" + Trim(TabEditTXT.Text), DocumentFormat.PlainText)
 
             s2 = Trim(TabEditTXT.Text)
             rtotREP = DsTOT.DATOS.FindBynombre(s2)
 
             If Not IsNothing(rtotREP) Then
-                Dim sr As StreamReader = New StreamReader(config.corridaDir + "\" + Trim(TabEditTXT.Text), System.Text.Encoding.UTF8)
+                Dim sr As StreamReader = New StreamReader(config.corridaDir + "/" + Trim(TabEditTXT.Text), System.Text.Encoding.UTF8)
                 s1 = sr.ReadToEnd()
                 sr.Close()
                 rtotREP.nombre = s2
@@ -446,7 +446,7 @@ Partial Public Class FormCyveNia
             selectedPath = fbd.SelectedPath
 
             ' The current directory changes here, which moves where relative paths such as
-            ' logs\log.log resolve.
+            ' logs/log.log resolve.
             My.Computer.FileSystem.CurrentDirectory = selectedPath
             Me.siInfo.Caption = selectedPath
 
@@ -500,9 +500,9 @@ Partial Public Class FormCyveNia
             '***************************************************
 
             RichTextBox1.AppendText("Fin corre GEnDM ")
-            ' Reading the results is enabled only if the run left report\gendm.csv under
+            ' Reading the results is enabled only if the run left report/gendm.csv under
             ' config.curDir.
-            If (System.IO.File.Exists(config.curDir + "\report\gendm.csv")) Then
+            If (System.IO.File.Exists(config.curDir + "/report/gendm.csv")) Then
                 BarButtonLeeGenDM.Enabled = True
             Else
                 BarButtonLeeGenDM.Enabled = False
@@ -518,7 +518,7 @@ Partial Public Class FormCyveNia
         Dim resultado As String
         Dim t1 As Single
 
-        t1 = Timer
+        t1 = DateAndTime.Timer
 
         ' The previous dataset is cleared and disposed before it is replaced, so only one copy
         ' stays in memory.
@@ -529,7 +529,7 @@ Partial Public Class FormCyveNia
         DsDM = New ds
         CargaGENDM(DsDM)
 
-        resultado = vbCrLf & "Carga tot: " & CInt(Math.Round(Timer - t1, 1)) & " seg"
+        resultado = vbCrLf & "Carga tot: " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg"
         RichTextBox1.AppendText(resultado.ToString)
 
     End Sub
@@ -641,7 +641,7 @@ Partial Public Class FormCyveNia
         ' The path is relative, so it resolves against the process current directory. That
         ' directory is set at the start of a database run or from the folder dialogs. If the file
         ' is missing, ReadAllText throws to the caller.
-        RichTextBoxLog.Text = System.IO.File.ReadAllText("logs\log.log")
+        RichTextBoxLog.Text = System.IO.File.ReadAllText("logs/log.log")
 
     End Sub
 
@@ -649,7 +649,7 @@ Partial Public Class FormCyveNia
         Dim resultado, keyPV As String
         Dim t1 As Single
         Dim rtotx As rtotxs
-        t1 = Timer
+        t1 = DateAndTime.Timer
 
         ' The cache key joins both PE values with "|", e.g. "HID1|12".
         keyPV = "HID" & Me.BarPE1.EditValue.ToString & "|" & Me.BarPE2.EditValue.ToString()
@@ -667,7 +667,7 @@ Partial Public Class FormCyveNia
         Me.pv.RefreshData()
         Me.XtraTabControl1.SelectedTabPage = XtraTabPagePV
 
-        resultado = vbCrLf & "Carga " & keyPV & ": " & CInt(Math.Round(Timer - t1, 1)) & " seg"
+        resultado = vbCrLf & "Carga " & keyPV & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg"
         RichTextBox1.AppendText(resultado.ToString)
         label.Text = "Vista : " & keyPV
     End Sub
@@ -687,7 +687,7 @@ Partial Public Class FormCyveNia
         ' The balance view shows only the second panel of the analysis split.
         Me.SplitContainerAnalisis.PanelVisibility = SplitPanelVisibility.Panel2
 
-        t1 = Timer
+        t1 = DateAndTime.Timer
 
         keyPV = "Balance GWh"
         If Not PVDTXs.ContainsKey(keyPV) Then
@@ -705,7 +705,7 @@ Partial Public Class FormCyveNia
         Me.pvBindingSource.DataSource = PVDTXs(keyPV).tb
         Me.XtraTabControl1.SelectedTabPage = XtraTabPagePV
 
-        resultado = vbCrLf & "Carga " & keyPV & ": " & CInt(Math.Round(Timer - t1, 1)) & " seg"
+        resultado = vbCrLf & "Carga " & keyPV & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg"
 
         RichTextBox1.AppendText(resultado.ToString)
         label.Text = "Vista : " & keyPV
@@ -720,7 +720,7 @@ Partial Public Class FormCyveNia
         Dim valor As String
         Dim rtotx As rtotxs
 
-        t1 = Timer
+        t1 = DateAndTime.Timer
         ' This key does not include ModoPE, so a table built in one mode is reused in the other.
         ' The tree handler below adds " [modo PE]" to its keys instead.
         PVkey = "TER|DSUDCC"
@@ -734,7 +734,7 @@ Partial Public Class FormCyveNia
         Me.pv.Prefilter.Clear()
         Me.pvBindingSource.DataSource = PVDTXs(PVkey).tb
         Me.pv.RefreshData()
-        resultado = vbCrLf & "Carga " & PVkey & ": " & CInt(Math.Round(Timer - t1, 1)) & " seg"
+        resultado = vbCrLf & "Carga " & PVkey & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg"
         RichTextBox1.AppendText(resultado.ToString)
         label.Text = "Vista : " & PVkey
     End Sub
@@ -762,7 +762,7 @@ Partial Public Class FormCyveNia
                 ' The parent id is passed as the entity and the node name as the element.
                 keyPV = UCase(Trim(nodo.Item("idNodo"))) & IIf(ModoPE, " [modo PE]", "")
 
-                t1 = Timer
+                t1 = DateAndTime.Timer
 
                 If Not PVDTXs.ContainsKey(keyPV) Then
 
@@ -777,7 +777,7 @@ Partial Public Class FormCyveNia
 
                 Me.XtraTabControl1.SelectedTabPage = XtraTabPagePV
 
-                resultado = vbCrLf & "Carga " & keyPV & ": " & CInt(Math.Round(Timer - t1, 1)) & " seg"
+                resultado = vbCrLf & "Carga " & keyPV & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg"
                 RichTextBox1.AppendText(resultado.ToString)
                 label.Text = "Vista : " & keyPV
             End If

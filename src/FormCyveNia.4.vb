@@ -317,11 +317,8 @@ Partial Public Class FormCyveNia
 
                     Dim sr As New StreamReader(nombreArchivo)
 
-                    ' Keeps only the text after the last backslash, the file name without its
-                    ' folder.
-                    Do While InStr(nombreArchivo, "\") > 0
-                        nombreArchivo = Mid(nombreArchivo, InStr(nombreArchivo, "\") + 1)
-                    Loop
+                    ' Keeps only the file name without its folder.
+                    nombreArchivo = IO.Path.GetFileName(nombreArchivo)
 
                     Dim a As String = sr.ReadToEnd()
                     Dim dr As ds.DATOSRow = Dstot.DATOS.NewRow()

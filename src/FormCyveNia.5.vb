@@ -38,7 +38,7 @@ Partial Public Class FormCyveNia
 
     Private Sub BarButtonVerAnalisis_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonVerAnalisis.ItemClick
         ' xPlanDir is joined by plain concatenation, so it must end with a path separator. Below,
-        ' corridaDir gets an explicit "\".
+        ' corridaDir gets an explicit "/".
         pv.RestoreLayoutFromXml(config.xPlanDir + "Analisis.xpln")
         SplitContainerAnalisis.PanelVisibility = DevExpress.XtraEditors.SplitPanelVisibility.Both
         gc1.RefreshDataSource()
@@ -466,7 +466,7 @@ Partial Public Class FormCyveNia
                         RichEditControl1.ReadOnly = False
                         ' ReadOnly is cleared before loading, and the final value is set after the
                         ' checks below.
-                        RichEditControl1.Document.LoadDocument(dirc + "\" + nodeSelected, DevExpress.XtraRichEdit.DocumentFormat.PlainText)
+                        RichEditControl1.Document.LoadDocument(dirc + "/" + nodeSelected, DevExpress.XtraRichEdit.DocumentFormat.PlainText)
                         TabEditCSV.PageVisible = False
                         If nodeS.RootNode.Item(0) = "Datos editables Res. 21" Then
                             RichEditControl1.ReadOnly = False
@@ -490,7 +490,7 @@ Partial Public Class FormCyveNia
                         ribbonControl.SelectedPage = RibbonPageCSV
                         TabEdit.SelectedTabPage = TabEditCSV
                         TabEditCSV.Text = nodeSelected
-                        SpreadsheetControl1.Document.LoadDocument(dirc + "\" + nodeSelected, DevExpress.Spreadsheet.DocumentFormat.Csv)
+                        SpreadsheetControl1.Document.LoadDocument(dirc + "/" + nodeSelected, DevExpress.Spreadsheet.DocumentFormat.Csv)
                         TabEditTXT.PageVisible = False
                         If nodeS.RootNode.Item(0) = "Datos editables Res. 21" Then
                             SpreadsheetControl1.ReadOnly = False
@@ -515,7 +515,7 @@ Partial Public Class FormCyveNia
         Try
             ' The file name is the tab caption, so the caption must still name the open CSV when
             ' this runs.
-            SpreadsheetControl1.Document.SaveDocument(config.corridaDir + "\" + Trim(TabEditCSV.Text), DevExpress.Spreadsheet.DocumentFormat.Csv)
+            SpreadsheetControl1.Document.SaveDocument(config.corridaDir + "/" + Trim(TabEditCSV.Text), DevExpress.Spreadsheet.DocumentFormat.Csv)
         Catch ex As Exception
             MsgBox("GUARDAR CSV " + Err.Description)
         End Try
@@ -527,7 +527,7 @@ Partial Public Class FormCyveNia
             Dim altDat As ds.DATOSRow = DsTOT.DATOS.FindBynombre(nomDato)
             If Not IsNothing(altDat) Then
                 Dim x As String
-                Using lector As StreamReader = New StreamReader(config.corridaDir + "\" + Trim(TabEditCSV.Text), System.Text.Encoding.UTF8)
+                Using lector As StreamReader = New StreamReader(config.corridaDir + "/" + Trim(TabEditCSV.Text), System.Text.Encoding.UTF8)
                     x = lector.ReadToEnd()
                 End Using
                 altDat.nombre = nomDato

@@ -15,7 +15,7 @@ Partial Public Class FormCyveNia
     Private Sub BarButtonDatosTermicosPE_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonDatosTermicosPE.ItemClick
 
 
-        Dim segmentStart As Single = Timer
+        Dim segmentStart As Single = DateAndTime.Timer
         Dim desde As Integer = 15, hasta As Integer = 85
         Try
             ' The default of 15 survives only if the conversion throws. An EditValue of Nothing
@@ -59,20 +59,20 @@ Partial Public Class FormCyveNia
         ' The value is rounded to one decimal and then CInt rounds again to a whole number with
         ' banker's rounding. For example, 2.46 becomes 2.5, which becomes 2.
         Dim params As String = "" & vbCrLf & _
-                          "Carga Termicos por PE: " & CInt(Math.Round((Timer - segmentStart), 1)) & " seg"
+                          "Carga Termicos por PE: " & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg"
         RichTextBox1.AppendText(params.ToString())
         FreeMemory.FlushMemory()
     End Sub
 
 
     Private Sub BarButtonGuardaR21_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonGuardaR21.ItemClick
-        Dim segmentStart As Single = Timer
+        Dim segmentStart As Single = DateAndTime.Timer
         ' The RTOTAX copies are cleared and the change is committed before Guardar runs.
         DsTOT.RTOTAX.Clear()
         DsTOT.AcceptChanges()
         FreeMemory.FlushMemory()
         baseR21Actual.Guardar()
-        Consola.EscribirLinea("Guardar " & baseR21Actual.filename & ": " & CInt(Math.Round((Timer - segmentStart), 1)) & " seg")
+        Consola.EscribirLinea("Guardar " & baseR21Actual.filename & ": " & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg")
         BarStaticVMdb.Caption = baseR21Actual.filename
 
     End Sub
@@ -105,7 +105,7 @@ Partial Public Class FormCyveNia
         Dim filename As String = dialogo.FileName
         If res.Equals(DialogResult.OK) Then
 
-            Dim segmentStart As Single = Timer
+            Dim segmentStart As Single = DateAndTime.Timer
             LimpiarDsTOT()
             filename = PreguntarSiGuardarBaseConOtroNombre(filename)
 
@@ -114,14 +114,14 @@ Partial Public Class FormCyveNia
                 SplashScreenManager.ShowDefaultWaitForm()
                 BarStaticVMdb.Caption = filename
                 CargarDsTOTDeArchivo(filename)
-                Consola.EscribirLinea(filename & ": <FIN lectura VMdb>" & CInt(Math.Round((Timer - segmentStart), 1)) & " seg")
+                Consola.EscribirLinea(filename & ": <FIN lectura VMdb>" & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg")
                 ' corridaDir is emptied and refilled from DsTOT. terpal, read just below, must
                 ' therefore come from this export.
                 AdministradorArchivos.VaciarDirectorio(config.corridaDir)
                 AdministradorArchivos.ExportaDatos(DsTOT, config.corridaDir)
                 baseR21Actual = New BaseR21(filename, DsTOT)
                 ObtenerTermicasParaLookupEditDesdeTerpal()
-                Consola.EscribirLinea(filename & ": <FIN obtener termicas combo-box de terpal>" & CInt(Math.Round((Timer - segmentStart), 1)) & " seg")
+                Consola.EscribirLinea(filename & ": <FIN obtener termicas combo-box de terpal>" & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg")
 
                 DsTOT.HacerBase()
 
@@ -146,26 +146,26 @@ Partial Public Class FormCyveNia
                 If DsTOT.TieneResultados Then
 
                     LeeArchivos.LeeSINIdesdeVMdb(periodoActual, DsTOT)
-                    Consola.EscribirLinea(filename & ": <FIN exportar datos y leer SINI VMdb>" & CInt(Math.Round((Timer - segmentStart), 1)) & " seg")
+                    Consola.EscribirLinea(filename & ": <FIN exportar datos y leer SINI VMdb>" & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg")
 
                     DsTOT.ResultadosR21 = True
 
                     ArmarTreeListAnalisis(DsTOT)
 
-                    Consola.EscribirLinea(filename & ": <FIN armar treelist Analisis>" & CInt(Math.Round((Timer - segmentStart), 1)) & " seg")
+                    Consola.EscribirLinea(filename & ": <FIN armar treelist Analisis>" & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg")
 
                     gc1BindingSource.DataSource = DsTOT.RTOT
                     gc1.RefreshDataSource()
-                    Consola.EscribirLinea(filename & ": <carga gc>" & CInt(Math.Round((Timer - segmentStart), 1)) & " seg")
+                    Consola.EscribirLinea(filename & ": <carga gc>" & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg")
 
                     gcR21BindingSource.DataSource = DsTOT.RTOTR21
                     gcR21.RefreshDataSource()
-                    Consola.EscribirLinea(filename & ": <carga gc21>" & CInt(Math.Round((Timer - segmentStart), 1)) & " seg")
+                    Consola.EscribirLinea(filename & ": <carga gc21>" & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg")
 
                     ArmaVistasReportes()
 
                 End If
-                Consola.EscribirLinea(filename & ":  " & CInt(Math.Round((Timer - segmentStart), 1)) & " seg")
+                Consola.EscribirLinea(filename & ":  " & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg")
                 AdministradorDeRibbon.HabilitarCorrer()
                 If DsTOT.TieneResultados() Then
                     AdministradorDeRibbon.HabilitarResultados()
@@ -216,7 +216,7 @@ Partial Public Class FormCyveNia
     End Function
 
     Private Sub ObtenerTermicasParaLookupEditDesdeTerpal()
-        Dim terpal = System.IO.File.ReadAllLines(config.corridaDir & "\terpal")
+        Dim terpal = System.IO.File.ReadAllLines(config.corridaDir & "/terpal")
         Dim terId As String
         Dim listTermicas As New List(Of String)
         For Each linea As String In terpal
@@ -250,8 +250,8 @@ Partial Public Class FormCyveNia
 
         ' The process current directory is changed here and not restored. Only LeeArchivos.path is
         ' put back afterward.
-        My.Computer.FileSystem.CurrentDirectory = "c:\temp\CyveNia"
-        LeeArchivos.path = "c:\temp\CyveNia"
+        My.Computer.FileSystem.CurrentDirectory = config.corridaDir
+        LeeArchivos.path = config.corridaDir
         Dim caso As Integer = 1
         Try
             ' If the case editor holds an empty string, converting it to Integer throws, so caso
@@ -268,9 +268,9 @@ Partial Public Class FormCyveNia
 
             ' These are non-short-circuit Ands, so all three directories are emptied even when an
             ' earlier call returns non-zero. MARGO runs only when all three return 0.
-            If AdministradorArchivos.VaciarDirectorio("c:\temp\cyvenia\report") = 0 And
-               AdministradorArchivos.VaciarDirectorio("c:\temp\cyvenia\internos") = 0 And
-               AdministradorArchivos.VaciarDirectorio("c:\temp\cyvenia\logs") = 0 Then
+            If AdministradorArchivos.VaciarDirectorio(config.corridaDir & "/report") = 0 And
+               AdministradorArchivos.VaciarDirectorio(config.corridaDir & "/internos") = 0 And
+               AdministradorArchivos.VaciarDirectorio(config.corridaDir & "/logs") = 0 Then
                 CallMargo.LlamarMARGO(caso, 0, saltos)
                 Consola.EscribirLinea("Fin corre Margo status: " & saltos(0))
 
@@ -320,7 +320,7 @@ Partial Public Class FormCyveNia
                 End If
 
                 ' LeeArchivos.path is restored only on this branch. If the directories cannot be
-                ' emptied, or an exception is raised, it stays at c:\temp\CyveNia.
+                ' emptied, or an exception is raised, it stays at config.corridaDir.
                 LeeArchivos.path = oldpath
                 CosasDeFinDeUnaCorrida()
             Else
@@ -409,7 +409,7 @@ Partial Public Class FormCyveNia
 
     Private Sub BarButtonItem8_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem8.ItemClick
         SplitContainerAnalisis.PanelVisibility = DevExpress.XtraEditors.SplitPanelVisibility.Panel2
-        Dim segmentStart As Single = Timer
+        Dim segmentStart As Single = DateAndTime.Timer
 
         Dim params As String
         Dim IdPVDT As String = "Analisis General"
@@ -432,7 +432,7 @@ Partial Public Class FormCyveNia
         XtraTabControl1.SelectedTabPage = XtraTabPagePV
 
         params = "" & vbCrLf & _
-                          "Carga " & IdPVDT & ": " & CInt(Math.Round((Timer - segmentStart), 1)) & " seg"
+                          "Carga " & IdPVDT & ": " & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg"
         RichTextBox1.AppendText(params.ToString())
         label.Text = "Vista : " & IdPVDT
 
@@ -461,7 +461,7 @@ Partial Public Class FormCyveNia
             If DsTOT.ResultadosR21 Then
                 Dim rtotTemp = From reg In DsTOT.RTOT _
                Select reg _
-               Where reg.Idplaya.Equals("BAL", StringComparison.CurrentCultureIgnoreCase) AndAlso reg.Unidad.Equals("GWh")
+               Where reg.Id3.Equals("BAL", StringComparison.CurrentCultureIgnoreCase) AndAlso reg.UNI.Equals("GWh")
                 For Each row As ds.RTOTRow In rtotTemp
                     rtotx.Normalizar(row, periodoActual, "-")
                 Next
@@ -476,7 +476,7 @@ Partial Public Class FormCyveNia
             If DsTOT.ResultadosR21 Then
                 Dim rtotTemp = From reg In DsTOT.RTOT _
                Select reg _
-               Where reg.Idplaya.Equals("BAL", StringComparison.CurrentCultureIgnoreCase) AndAlso reg.Unidad.Equals("MW x bh")
+               Where reg.Id3.Equals("BAL", StringComparison.CurrentCultureIgnoreCase) AndAlso reg.UNI.Equals("MW x bh")
                 For Each row As ds.RTOTRow In rtotTemp
                     rtotx.Normalizar(row, periodoActual, "-")
                 Next
@@ -492,7 +492,7 @@ Partial Public Class FormCyveNia
             If DsTOT.ResultadosR21 Then
                 Dim rtotTemp = From reg In DsTOT.RTOT _
                Select reg _
-               Where reg.Idplaya.Equals("BAL", StringComparison.CurrentCultureIgnoreCase) AndAlso reg.Unidad.Equals("MW medios")
+               Where reg.Id3.Equals("BAL", StringComparison.CurrentCultureIgnoreCase) AndAlso reg.UNI.Equals("MW medios")
                 For Each row As ds.RTOTRow In rtotTemp
                     rtotx.Normalizar(row, periodoActual, "-")
                 Next

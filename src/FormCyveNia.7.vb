@@ -20,7 +20,7 @@ Partial Public Class FormCyveNia
 
     Private Sub BarButtonItemAbrirCasoBase_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemAbrirCasoBase.ItemClick
         Dim VMdbFile As String = config.xPlanDir & "C1.VMdb21"
-        Dim TimeStart As Single = Timer
+        Dim TimeStart As Single = DateAndTime.Timer
 
         ' Clearing DsTOT first lets this command run any number of times without adding tables on
         ' top of the previous case.
@@ -29,7 +29,7 @@ Partial Public Class FormCyveNia
             SplashScreenManager.ShowDefaultWaitForm()
             BarStaticVMdb.Caption = "Caso Base"
             CargarDsTOTDeArchivo(VMdbFile)
-            Consola.EscribirLinea(VMdbFile & ": <FIN lectura VMdb>" & CInt(Math.Round(Timer - TimeStart, 1)) & " seg")
+            Consola.EscribirLinea(VMdbFile & ": <FIN lectura VMdb>" & CInt(Math.Round(DateAndTime.Timer - TimeStart, 1)) & " seg")
             ' The run directory is emptied before exporting, so it holds only the files of the
             ' case just loaded.
             AdministradorArchivos.VaciarDirectorio(config.corridaDir)
@@ -38,7 +38,7 @@ Partial Public Class FormCyveNia
             ObtenerTermicasParaLookupEditDesdeTerpal()
 
 
-            Consola.EscribirLinea(VMdbFile & ": <FIN obtener termicas combo-box de terpal>" & CInt(Math.Round(Timer - TimeStart, 1)) & " seg")
+            Consola.EscribirLinea(VMdbFile & ": <FIN obtener termicas combo-box de terpal>" & CInt(Math.Round(DateAndTime.Timer - TimeStart, 1)) & " seg")
             DsTOT.HacerBase()
             ' In anonymous mode the case is fixed to 1 and the selectors are locked. The same
             ' controls are disabled again after the Try, so they stay locked even when loading
@@ -61,23 +61,23 @@ Partial Public Class FormCyveNia
                 '*** Leemos SINI para obtener los bloques y bandas 
                 LeeArchivos.LeeSINIdesdeVMdb(periodoActual, DsTOT)
 
-                Consola.EscribirLinea(VMdbFile & ": <FIN exportar datos y leer SINI VMdb>" & CInt(Math.Round(Timer - TimeStart, 1)) & " seg")
+                Consola.EscribirLinea(VMdbFile & ": <FIN exportar datos y leer SINI VMdb>" & CInt(Math.Round(DateAndTime.Timer - TimeStart, 1)) & " seg")
                 ArmarTreeListAnalisis(DsTOT)
-                Consola.EscribirLinea(VMdbFile & ": <FIN armar treelist Analisis>" & CInt(Math.Round(Timer - TimeStart, 1)) & " seg")
+                Consola.EscribirLinea(VMdbFile & ": <FIN armar treelist Analisis>" & CInt(Math.Round(DateAndTime.Timer - TimeStart, 1)) & " seg")
 
                 DsTOT.ResultadosR21 = True
 
                 'Cargamos grillas con los resultados
                 gc1BindingSource.DataSource = DsTOT.RTOT
                 gc1.RefreshDataSource()
-                Consola.EscribirLinea(VMdbFile & ": <carga gc>" & CInt(Math.Round(Timer - TimeStart, 1)) & " seg")
+                Consola.EscribirLinea(VMdbFile & ": <carga gc>" & CInt(Math.Round(DateAndTime.Timer - TimeStart, 1)) & " seg")
                 gcR21BindingSource.DataSource = DsTOT.RTOTR21
                 gcR21.RefreshDataSource()
-                Consola.EscribirLinea(VMdbFile & ": <carga gc21>" & CInt(Math.Round(Timer - TimeStart, 1)) & " seg")
+                Consola.EscribirLinea(VMdbFile & ": <carga gc21>" & CInt(Math.Round(DateAndTime.Timer - TimeStart, 1)) & " seg")
 
                 ArmaVistasReportes()
             End If
-            Consola.EscribirLinea(VMdbFile & ":  " & CInt(Math.Round(Timer - TimeStart, 1)) & " seg")
+            Consola.EscribirLinea(VMdbFile & ":  " & CInt(Math.Round(DateAndTime.Timer - TimeStart, 1)) & " seg")
             AdministradorDeRibbon.HabilitarCorrer()
             If DsTOT.TieneResultados Then  'si hay resultados cargados
                 AdministradorDeRibbon.HabilitarResultados()
@@ -334,15 +334,15 @@ Public Class FuncionesGenerales
         Return z
     End Function
     Public Shared Sub CrearBorrarDirectorioCorrida()
-        ' C:\temp is created before its CyveNia subfolder. The folder is then emptied, so every run
-        ' starts with no leftover files.
-        If Not FileIO.FileSystem.DirectoryExists("c:\temp") Then
-            System.IO.Directory.CreateDirectory("c:\temp")
+        ' The temp folder is created before its run subfolder config.corridaDir. The folder is then
+        ' emptied, so every run starts with no leftover files.
+        If Not FileIO.FileSystem.DirectoryExists(IO.Path.GetTempPath()) Then
+            System.IO.Directory.CreateDirectory(IO.Path.GetTempPath())
         End If
-        If Not FileIO.FileSystem.DirectoryExists("c:\temp\CyveNia") Then
-            System.IO.Directory.CreateDirectory("c:\temp\CyveNia")
+        If Not FileIO.FileSystem.DirectoryExists(config.corridaDir) Then
+            System.IO.Directory.CreateDirectory(config.corridaDir)
         End If
-        AdministradorArchivos.VaciarDirectorio("c:\temp\cyvenia")
+        AdministradorArchivos.VaciarDirectorio(config.corridaDir)
     End Sub
 
 End Class

@@ -41,7 +41,7 @@ Public Class LeeArchivos
             Exit Sub
         End If
         Dim archivo As String
-        archivo = path & "\report\sini.csv"
+        archivo = path & "/report/sini.csv"
         ' Returns at once when mibh already holds values. Call actualiza to make a new read
         ' possible.
         If nbh <> -1 Then Exit Sub
@@ -128,7 +128,7 @@ ingresavariables:
     Public Sub LeeSINIdm()
         Dim sln As String
         Dim archivo As String
-        archivo = path & "\report\siniDM.csv"
+        archivo = path & "/report/siniDM.csv"
         If nbh <> -1 Then Exit Sub
         If Not System.IO.File.Exists(archivo) Then Exit Sub
 
@@ -184,7 +184,7 @@ terminar:
     End Sub
     Public Sub LeeSINI(ByRef periodo As Periodo, ByRef ds1 As ds)
         ' Only files named C, three characters, then _sini.csv are read.
-        For Each sArchivo As String In System.IO.Directory.EnumerateFiles(path & "\report", "C???_sini.csv")
+        For Each sArchivo As String In System.IO.Directory.EnumerateFiles(path & "/report", "C???_sini.csv")
             Dim caso As Integer = 0
             ' Once a file has added a numeric line to mibh, nbh is no longer -1, so the loop stops
             ' before the next file. The reset after the loop lets a later call read again, but
@@ -310,7 +310,7 @@ terminar:   sr.Dispose()
                 ' The file name pads the case to three digits, so ncaso 7 and year 12 read
                 ' C007_12rtot.csv. Right keeps only the last three digits, so case 1234 reads as
                 ' 234.
-                srt = New System.IO.StreamReader(path & "\report\C" & Right("000" & ncaso, 3) & "_" & ano & "rtot.csv")
+                srt = New System.IO.StreamReader(path & "/report/C" & Right("000" & ncaso, 3) & "_" & ano & "rtot.csv")
                 registro = srt.ReadLine()
 
                 Do Until srt.EndOfStream
@@ -385,7 +385,7 @@ terminar:   sr.Dispose()
 
         For ano As Integer = jandeb To janfin
             Try
-                srt = New System.IO.StreamReader(path & "\report\C" & Right("000" & ncaso, 3) & "_" & ano & "rtot.csv")
+                srt = New System.IO.StreamReader(path & "/report/C" & Right("000" & ncaso, 3) & "_" & ano & "rtot.csv")
                 registro = srt.ReadLine()
                 rtot.BeginLoadData()
 
@@ -440,7 +440,7 @@ terminar:   sr.Dispose()
         Dim archivo As String
         Dim rtotr As ds.RTOTRow
         Dim ncol As Integer
-        archivo = path & "\report\GENDM.csv"
+        archivo = path & "/report/gendm.csv"
 
         ' This row is made only to learn the column count.
         rtotr = tb.NewRTOTRow()
@@ -484,7 +484,7 @@ terminar:   sr.Dispose()
         Dim archivo As String
         Dim rtotr As ds.RTOTRow
         Dim ncol As Integer
-        archivo = path & "\report\GENTH.csv"
+        archivo = path & "/report/GENTH.csv"
 
         rtotr = tb.NewRTOTRow()
         ncol = rtotr.ItemArray.Count

@@ -37,6 +37,7 @@ Public Class Reportes
         Me.TablaReporte = TablaReporte
         Ter = New termicos(TablaReporte)
         Bal = New balances(TablaReporte)
+        Hid = New hidros(TablaReporte)
         R21 = New rep21s(TablaReporte)
     End Sub
 

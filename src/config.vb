@@ -8,22 +8,25 @@ Public Class config
     Public Property appDir As String
     Public Property planDir As String
     Public Property xPlanDir As String
-    Public Property corridaDir As String
+    ''' <summary>
+    ''' The run folder. Shared, because FuncionesGenerales.CrearBorrarDirectorioCorrida uses it
+    ''' from the form's New, before any config exists.
+    ''' </summary>
+    Public Shared Property corridaDir As String = IO.Path.Combine(IO.Path.GetTempPath(), "cyvenia")
 
     Public Sub New(ByRef tb As ds.PARAMDataTable)
         TBparam = tb
         appDir = Application.StartupPath
-        corridaDir = "c:\temp\cyvenia"
-        If FileIO.FileSystem.DirectoryExists("c:\temp") = False Then
-            Directory.CreateDirectory("c:\temp")
+        If FileIO.FileSystem.DirectoryExists(IO.Path.GetTempPath()) = False Then
+            Directory.CreateDirectory(IO.Path.GetTempPath())
         End If
-        If FileIO.FileSystem.DirectoryExists("c:\temp\CyveNia") = False Then
-            Directory.CreateDirectory("c:\temp\CyveNia")
+        If FileIO.FileSystem.DirectoryExists(corridaDir) = False Then
+            Directory.CreateDirectory(corridaDir)
         End If
     End Sub
 
     Public Sub LeeConfigXML()
-        Dim sArch As String = Application.StartupPath + "\configvmargo.xml"
+        Dim sArch As String = Application.StartupPath + "/configvmargo.xml"
         If File.Exists(sArch) Then
             ' When the file is missing the table stays as is, and CargaPARAM adds default rows.
             TBparam.ReadXml(sArch)
@@ -32,7 +35,7 @@ Public Class config
     End Sub
 
     Public Sub GuardaConfigXML()
-        Dim sArch As String = Application.StartupPath + "\configvmargo.xml"
+        Dim sArch As String = Application.StartupPath + "/configvmargo.xml"
         Try
             TBparam.WriteXml(sArch)
         Catch ex As Exception
@@ -45,9 +48,9 @@ Public Class config
 
         curDir = FileSystem.CurDir()
         appDir = Application.StartupPath
-        ' Always derived from appDir with a trailing backslash, e.g. "C:\App" gives
-        ' "C:\App\xPlantillas\".
-        xPlanDir = appDir + "\xPlantillas\"
+        ' Always derived from appDir with a trailing slash, e.g. "/opt/app" gives
+        ' "/opt/app/xPlantillas/".
+        xPlanDir = appDir + "/xPlantillas/"
         planDir = appDir
 
         ' A stored CURDIR is used only if that folder still exists. Otherwise curDir stays at the
@@ -116,7 +119,7 @@ Public Class config
             dtr.val_txt = planDir
             TBparam.AddPARAMRow(dtr)
 
-            xPlanDir = appDir + "\xPlantillas\"
+            xPlanDir = appDir + "/xPlantillas/"
             dtr = TBparam.NewPARAMRow
             dtr.param = "XPLANDIR"
             dtr.val_txt = xPlanDir
@@ -125,8 +128,8 @@ Public Class config
         End If
         GuardaConfigXML()
         My.Computer.FileSystem.CurrentDirectory = curDir
-        ' Checks the new folder, e.g. curDir "D:\work" looks for "D:\work\report\gendm.csv".
-        If File.Exists(curDir + "\report\gendm.csv") Then
+        ' Checks the new folder, e.g. curDir "/work/c1" looks for "/work/c1/report/gendm.csv".
+        If File.Exists(curDir + "/report/gendm.csv") Then
             FormCyveNia.BarButtonLeeGenDM.Enabled = True
         Else
             FormCyveNia.BarButtonLeeGenDM.Enabled = False

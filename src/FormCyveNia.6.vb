@@ -476,7 +476,7 @@ Partial Public Class FormCyveNia
             If DsTOT.ResultadosR21 Then
                 Dim rtotTemp = From reg In DsTOT.RTOT _
                Select reg _
-               Where reg.Id3.Equals("BAL", StringComparison.CurrentCultureIgnoreCase) AndAlso reg.UNI.Equals("MW x bh")
+               Where reg.Id3.Equals("BAL", StringComparison.CurrentCultureIgnoreCase) AndAlso reg.UNI.Equals("MW") AndAlso reg.Banda > 0
                 For Each row As ds.RTOTRow In rtotTemp
                     rtotx.Normalizar(row, periodoActual, "-")
                 Next
@@ -492,7 +492,7 @@ Partial Public Class FormCyveNia
             If DsTOT.ResultadosR21 Then
                 Dim rtotTemp = From reg In DsTOT.RTOT _
                Select reg _
-               Where reg.Id3.Equals("BAL", StringComparison.CurrentCultureIgnoreCase) AndAlso reg.UNI.Equals("MW medios")
+               Where reg.Id3.Equals("BAL", StringComparison.CurrentCultureIgnoreCase) AndAlso reg.UNI.Equals("MW") AndAlso reg.Banda = 0
                 For Each row As ds.RTOTRow In rtotTemp
                     rtotx.Normalizar(row, periodoActual, "-")
                 Next

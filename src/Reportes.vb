@@ -1246,7 +1246,7 @@ Public Class Reportes
                                 Campo = "SE" & Right("0" & i.ToString, 2)
                                 r(Campo) = valsPE(j, i)
                             Next i
-                            CountTerPE += 1
+                            CountHidPE += 1
                             TablaReportes.AddRTOT_REPRow(r)
                         Next j
                         For i = 0 To 4
@@ -1283,7 +1283,7 @@ Public Class Reportes
                     Campo = "SE" & Right("0" & i.ToString, 2)
                     r(Campo) = valsPE(j, i)
                 Next i
-                CountTerPE += 1
+                CountHidPE += 1
                 TablaReportes.AddRTOT_REPRow(r)
             Next j
         End Sub

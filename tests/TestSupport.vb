@@ -1,0 +1,139 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+
+' The tests share the program's process-wide state (current folder, config.corridaDir, the shared
+' report counters, the form's default instance), so none runs beside another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Paths, small tables and the set-up the tests share.
+''' </summary>
+Friend Module Prueba
+    Friend ReadOnly Raiz As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+    Friend ReadOnly Muestras As String = IO.Path.Combine(Raiz, "samples")
+    ' The program's templates folder (config.xPlanDir ends with a separator).
+    Friend ReadOnly XPlantillas As String = IO.Path.Combine(Raiz, "src", "xPlantillas") & "/"
+
+    Friend Function CarpetaTemp() As String
+        Dim d = IO.Path.Combine(IO.Path.GetTempPath(), "cyvenia-tests-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(d)
+        Return d
+    End Function
+
+    ''' <summary>
+    ''' Runs cuerpo on a new STA thread, so the form's default instance (thread-bound) is a new one,
+    ''' with config.corridaDir in a new temp folder and no configvmargo.xml beside the runner (the
+    ''' test process's Application.StartupPath). Puts back the current folder, corridaDir and that
+    ''' file afterwards. A modal message box would block the thread: that shows as a time-out.
+    ''' </summary>
+    Friend Sub Aislado(ByVal cuerpo As Action(Of String))
+        Dim corrida = CarpetaTemp()
+        Dim cwd = Environment.CurrentDirectory
+        Dim corridaAntes = config.corridaDir
+        Dim xml = IO.Path.Combine(Windows.Forms.Application.StartupPath, "configvmargo.xml")
+        Dim xmlAntes As Byte() = If(IO.File.Exists(xml), IO.File.ReadAllBytes(xml), Nothing)
+        Dim falla As Exception = Nothing
+        IO.File.Delete(xml)
+        ' Only a Pelvavan domain asks at start-up (a message box).
+        Environment.SetEnvironmentVariable("USERDNSDOMAIN", Nothing)
+        config.corridaDir = corrida
+        Dim hilo As New Threading.Thread(Sub()
+                                             Try
+                                                 cuerpo(corrida)
+                                             Catch ex As Exception
+                                                 falla = ex
+                                             End Try
+                                         End Sub)
+        hilo.SetApartmentState(Threading.ApartmentState.STA)
+        hilo.IsBackground = True
+        hilo.Start()
+        Dim termino = hilo.Join(TimeSpan.FromMinutes(2))
+        Environment.CurrentDirectory = cwd
+        config.corridaDir = corridaAntes
+        If xmlAntes Is Nothing Then IO.File.Delete(xml) Else IO.File.WriteAllBytes(xml, xmlAntes)
+        If termino Then IO.Directory.Delete(corrida, True)
+        If Not termino Then Throw New TimeoutException("The code under test blocked (a message box?)")
+        If falla IsNot Nothing Then ExceptionDispatchInfo.Capture(falla).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' The main form as the program starts it: the My.Application main form is the default
+    ''' instance, which the code also reaches as FormCyveNia.X. Show runs Load.
+    ''' </summary>
+    Friend Function FormIniciado() As FormCyveNia
+        Dim f = FormPorDefecto()
+        f.Show()
+        Return f
+    End Function
+
+    Friend Function FormPorDefecto() As FormCyveNia
+        Return Global.CyveNia.My.MyProject.Forms.FormCyveNia
+    End Function
+
+    ''' <summary>
+    ''' The form's own loader of .VMdb files (CargarDsTOTDeArchivo(ds, file), Private). It uses
+    ''' nothing of the form, so it runs on a form object that was never constructed.
+    ''' </summary>
+    Friend Sub CargarBase(ByVal d As ds, ByVal archivo As String)
+        Dim m = GetType(FormCyveNia).GetMethod("CargarDsTOTDeArchivo", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing,
+                                               {GetType(ds).MakeByRefType(), GetType(String)}, Nothing)
+        Dim f = Runtime.Serialization.FormatterServices.GetUninitializedObject(GetType(FormCyveNia))
+        GC.SuppressFinalize(f)
+        Try
+            m.Invoke(f, New Object() {d, archivo})
+        Catch ex As TargetInvocationException
+            ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Adds an RTOT row as leearchivo makes it (BTipo from BTIPO, Id3 and RCAL "-", PE -1), with
+    ''' the same value in every week.
+    ''' </summary>
+    Friend Function Fila(ByVal t As ds.RTOTDataTable, ByVal izz As Integer, ByVal tipo As String, ByVal id1 As String, ByVal id2 As String,
+                         ByVal var As String, ByVal uni As String, ByVal valor As Single, Optional ByVal anio As Integer = 2017) As ds.RTOTRow
+        Dim r = t.NewRTOTRow()
+        r.BTipo = FuncionesGenerales.BTIPO(tipo, var & "#" & uni)
+        r.Caso = 1
+        r.Anio = anio
+        r.Izz = izz
+        r.Tipo = tipo
+        r.Id1 = id1
+        r.Id2 = id2
+        r.Id3 = "-"
+        r.VAR = var
+        r.UNI = uni
+        r.RCAL = "-"
+        r.Banda = 0
+        r.PE = -1
+        For s = 1 To 52
+            r(FuncionesGenerales.NombreSE(s)) = valor
+        Next
+        t.AddRTOTRow(r)
+        Return r
+    End Function
+
+    ''' <summary>
+    ''' A small result of case 1 for 2017, scenarios 1 to 5, band 0: two hydro plants, a gas unit
+    ''' (energy, price, fuel volume), demand, the market price; and a row of scenario 0, which no
+    ''' report takes.
+    ''' </summary>
+    Friend Function CasoChico() As ds
+        Dim d As New ds
+        For z = 1 To 5
+            Fila(d.RTOT, z, "HID", "HIDA01", "A01", "ENERGIA", "GWh", 10 * z)
+            Fila(d.RTOT, z, "HID", "HIDB02", "B02", "ENERGIA", "GWh", 5 * z)
+            Fila(d.RTOT, z, "TER", "DSUDCC", "G CC", "ENERGIA", "GWh", 20 * z)
+            Fila(d.RTOT, z, "TER", "DSUDCC", "G CC", "CVP", "$/MWh", 50 + z)
+            Fila(d.RTOT, z, "TER", "DSUDCC", "G CC", "VolCoCup", "dam3", 3 * z)
+            Fila(d.RTOT, z, "DEM", "TOT", "-", "ENERGIA", "GWh", 35 * z)
+            Fila(d.RTOT, z, "MER", "MER", "-", "PN", "$/MWh", 60 + z)
+        Next
+        Fila(d.RTOT, 0, "TER", "DSUDCC", "G CC", "ENERGIA", "GWh", 999)
+        Return d
+    End Function
+
+    Friend Function Semana(ByVal r As DataRow, ByVal s As Integer) As Single
+        Return CSng(r(FuncionesGenerales.NombreSE(s)))
+    End Function
+End Module

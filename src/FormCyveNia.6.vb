@@ -461,7 +461,7 @@ Partial Public Class FormCyveNia
             If DsTOT.ResultadosR21 Then
                 Dim rtotTemp = From reg In DsTOT.RTOT _
                Select reg _
-               Where reg.Id3.Equals("BAL", StringComparison.CurrentCultureIgnoreCase) AndAlso reg.UNI.Equals("GWh")
+               Where reg.Id3.Equals("BAL", StringComparison.CurrentCultureIgnoreCase) AndAlso reg.UNI.Equals("GWh") AndAlso reg.Banda = 0
                 For Each row As ds.RTOTRow In rtotTemp
                     rtotx.Normalizar(row, periodoActual, "-")
                 Next

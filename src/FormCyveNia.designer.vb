@@ -1306,7 +1306,7 @@ Partial Class FormCyveNia
         '
         'RibbonPageMargoR21
         '
-        Me.RibbonPageMargoR21.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.RibbonPageGroupMargoR21, Me.Termicas, Me.RibbonPageGroupResultadosR21})
+        Me.RibbonPageMargoR21.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.RibbonPageGroupMargoR21, Me.Termicas})
         Me.RibbonPageMargoR21.Name = "RibbonPageMargoR21"
         Me.RibbonPageMargoR21.Text = "Res. 21"
         '
@@ -1388,7 +1388,7 @@ Partial Class FormCyveNia
         '
         'RibbonPageResultados
         '
-        Me.RibbonPageResultados.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.RibbonPageGroupResultados, Me.RibbonPageGroup4, Me.RibbonPageGroupUtilsResultados})
+        Me.RibbonPageResultados.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.RibbonPageGroupResultados, Me.RibbonPageGroup4, Me.RibbonPageGroupUtilsResultados, Me.RibbonPageGroupResultadosR21})
         Me.RibbonPageResultados.Name = "RibbonPageResultados"
         Me.RibbonPageResultados.Text = "Resultados"
         '

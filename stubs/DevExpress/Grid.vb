@@ -32,6 +32,53 @@ Namespace DevExpress.XtraGrid
             Grid.AutoGenerateColumns = False
             Controls.Add(Grid)
             AddHandler Grid.CellFormatting, AddressOf Grid_CellFormatting
+            AddHandler Grid.ColumnHeaderMouseClick, AddressOf Grid_ColumnHeaderMouseClick
+        End Sub
+
+        ' The column chooser (right click on a column header): moves or hides the clicked column, and shows a hidden
+        ' column of the view again.
+        Private Sub Grid_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs)
+            Dim view = TryCast(_mainView, GridView)
+            If e.Button <> MouseButtons.Right OrElse view Is Nothing OrElse view.Columns.Count = 0 OrElse e.ColumnIndex < 0 Then Return
+            Dim clicked = TryCast(Grid.Columns(e.ColumnIndex).Tag, GridColumn)
+            Dim shown = view.Columns.Where(Function(c) c.Visible).OrderBy(Function(c) If(c.VisibleIndex < 0, Integer.MaxValue, c.VisibleIndex)).ToList()
+            Dim menu As New ContextMenuStrip
+            For Each direction In {-1, 1}
+                Dim steps = direction
+                Dim entry As New ToolStripMenuItem(If(steps < 0, "Move left", "Move right")) With {.Enabled = clicked IsNot Nothing}
+                AddHandler entry.Click,
+                    Sub()
+                        Dim i = shown.IndexOf(clicked)
+                        If i + steps < 0 OrElse i + steps >= shown.Count Then Return
+                        shown.RemoveAt(i)
+                        shown.Insert(i + steps, clicked)
+                        view.ArrangeColumns(shown)
+                    End Sub
+                menu.Items.Add(entry)
+            Next
+            Dim hide As New ToolStripMenuItem("Hide column") With {.Enabled = clicked IsNot Nothing}
+            AddHandler hide.Click,
+                Sub()
+                    shown.Remove(clicked)
+                    view.ArrangeColumns(shown)
+                End Sub
+            menu.Items.Add(hide)
+            Dim showAgain As New ToolStripMenuItem("Show column")
+            For Each column In view.Columns.Where(Function(c) Not c.Visible)
+                Dim c = column
+                Dim entry As New ToolStripMenuItem(If(c.Caption = "", c.FieldName, c.Caption))
+                AddHandler entry.Click,
+                    Sub()
+                        shown.Add(c)
+                        view.ArrangeColumns(shown)
+                    End Sub
+                showAgain.DropDownItems.Add(entry)
+            Next
+            showAgain.Enabled = showAgain.DropDownItems.Count > 0
+            menu.Items.Add(showAgain)
+            If Grid.ContextMenuStrip IsNot Nothing Then Grid.ContextMenuStrip.Dispose()
+            Grid.ContextMenuStrip = menu
+            menu.Show(Grid, e.Location + New Size(Grid.GetColumnDisplayRectangle(e.ColumnIndex, False).Location))
         End Sub
 
         Public Property DataSource As Object
@@ -277,6 +324,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 text.Append(vbCrLf).Append(String.Join(vbTab, columns.Select(Function(c) If(cells.ContainsKey(c.Index), Convert.ToString(cells(c.Index).FormattedValue), ""))))
             Next
             Clipboard.SetText(text.ToString())
+        End Sub
+
+        ' Shows the given columns in that order and hides the others.
+        Friend Sub ArrangeColumns(shown As List(Of GridColumn))
+            initializing = True
+            For Each column In _columns
+                Dim i = shown.IndexOf(column)
+                column.Visible = i >= 0
+                column.VisibleIndex = i
+            Next
+            initializing = False
+            ColumnsChanged()
         End Sub
 
         ' <GridLayout><Column Name FieldName Caption Visible VisibleIndex FormatType FormatString/>...</GridLayout>

@@ -392,6 +392,43 @@ Namespace DevExpress.XtraPivotGrid
             Controls.Add(grid)
             AddHandler grid.CellFormatting, AddressOf Grid_CellFormatting
             AddHandler grid.CellDoubleClick, AddressOf Grid_CellDoubleClick
+            grid.ContextMenuStrip = New ContextMenuStrip
+            AddHandler grid.ContextMenuStrip.Opening, AddressOf FieldList_Opening
+        End Sub
+
+        ' The field list (right click on the pivot): each field can be put at the end of an area, or hidden.
+        Private Sub FieldList_Opening(sender As Object, e As CancelEventArgs)
+            Dim menu = DirectCast(sender, ContextMenuStrip)
+            menu.Items.Clear()
+            For Each field In _fields
+                Dim f = field
+                Dim entry As New ToolStripMenuItem(If(f.Name = "", f.DisplayCaption, f.DisplayCaption & " (" & f.Name & ")"))
+                For Each area As PivotArea In [Enum].GetValues(GetType(PivotArea))
+                    Dim a = area
+                    Dim choice As New ToolStripMenuItem(a.ToString()) With {.Checked = f.Visible AndAlso f.Area = a}
+                    AddHandler choice.Click, Sub() MoveField(f, a, True)
+                    entry.DropDownItems.Add(choice)
+                Next
+                Dim hide As New ToolStripMenuItem("Hidden") With {.Checked = Not f.Visible}
+                AddHandler hide.Click, Sub() MoveField(f, f.Area, False)
+                entry.DropDownItems.Add(hide)
+                menu.Items.Add(entry)
+            Next
+            e.Cancel = menu.Items.Count = 0
+        End Sub
+
+        Private Sub MoveField(field As PivotGridField, area As PivotArea, visible As Boolean)
+            Dim wasInitializing = initializing
+            initializing = True
+            Dim others = _fields.Where(Function(f) f IsNot field AndAlso f.Visible AndAlso f.Area = field.Area).OrderBy(Function(f) f.AreaIndex).ToList()
+            For i = 0 To others.Count - 1
+                others(i).AreaIndex = i
+            Next
+            field.Visible = visible
+            field.Area = area
+            field.AreaIndex = If(visible, _fields.Where(Function(f) f IsNot field AndAlso f.Visible AndAlso f.Area = area).Count(), -1)
+            initializing = wasInitializing
+            Changed()
         End Sub
 
         Public ReadOnly Property Fields As PivotGridFieldCollection

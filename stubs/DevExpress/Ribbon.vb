@@ -63,7 +63,9 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
-        ' Puts the tabs of the visible pages in page order, keeping the selected one if it stays.
+        ' Puts the tabs of the visible pages in page order, keeping the selected one if it stays. Tabs that stay
+        ' are never taken out (a focused editor on them would move the focus while the tab control is half
+        ' filled, and Mono's tab control then reads a tab that is gone).
         Friend Sub ShowPages()
             Dim wanted As New List(Of TabPage)
             For Each page In Pages
@@ -73,8 +75,18 @@ Namespace DevExpress.XtraBars.Ribbon
             If wanted.SequenceEqual(tabs.TabPages.Cast(Of TabPage)()) Then Return
             Dim selected As TabPage = tabs.SelectedTab
             tabs.SuspendLayout()
-            tabs.TabPages.Clear()
-            tabs.TabPages.AddRange(wanted.ToArray())
+            If selected IsNot Nothing AndAlso Not wanted.Contains(selected) Then
+                Dim staying As TabPage = tabs.TabPages.Cast(Of TabPage)().FirstOrDefault(Function(t) wanted.Contains(t))
+                If staying IsNot Nothing Then tabs.SelectedTab = staying
+            End If
+            For Each shownTab In tabs.TabPages.Cast(Of TabPage)().ToList()
+                If Not wanted.Contains(shownTab) Then tabs.TabPages.Remove(shownTab)
+            Next
+            For i As Integer = 0 To wanted.Count - 1
+                If i < tabs.TabPages.Count AndAlso tabs.TabPages(i) Is wanted(i) Then Continue For
+                If tabs.TabPages.Contains(wanted(i)) Then tabs.TabPages.Remove(wanted(i))
+                tabs.TabPages.Insert(i, wanted(i))
+            Next
             If selected IsNot Nothing AndAlso wanted.Contains(selected) Then tabs.SelectedTab = selected
             tabs.ResumeLayout()
         End Sub

@@ -53,38 +53,6 @@ Namespace DevExpress.XtraCharts
         Public ReadOnly Property Points As New SeriesPointCollection
     End Class
 
-    Public Class SeriesCollection
-        Inherits Collection(Of Series)
-
-        Private ReadOnly owner As ChartControl
-
-        Friend Sub New(owner As ChartControl)
-            Me.owner = owner
-        End Sub
-
-        Public Sub AddRange(series As Series())
-            For Each s In series
-                Add(s)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As Series)
-            item.Owner = owner
-            MyBase.InsertItem(index, item)
-            owner.Invalidate()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            owner.Invalidate()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            owner.Invalidate()
-        End Sub
-    End Class
-
     Public Class ChartTitle
         Private _text As String = ""
         Friend Owner As ChartControl
@@ -100,58 +68,31 @@ Namespace DevExpress.XtraCharts
         End Property
     End Class
 
-    Public Class ChartTitleCollection
-        Inherits Collection(Of ChartTitle)
-
-        Private ReadOnly owner As ChartControl
-
-        Friend Sub New(owner As ChartControl)
-            Me.owner = owner
-        End Sub
-
-        Public Sub AddRange(titles As ChartTitle())
-            For Each t In titles
-                Add(t)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As ChartTitle)
-            item.Owner = owner
-            MyBase.InsertItem(index, item)
-            owner.Invalidate()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            owner.Invalidate()
-        End Sub
-    End Class
-
     Public Class ChartControl
         Inherits Control
         Implements ISupportInitialize
 
-        Private ReadOnly _series As SeriesCollection
-        Private ReadOnly _titles As ChartTitleCollection
+        Private ReadOnly _series As DevExpress.Utils.ItemCollection(Of Series)
+        Private ReadOnly _titles As DevExpress.Utils.ItemCollection(Of ChartTitle)
         Private ReadOnly _seriesTemplate As New SeriesBase
         Private _dataSource As Object
         Private _seriesDataMember As String = ""
 
         Public Sub New()
-            _series = New SeriesCollection(Me)
-            _titles = New ChartTitleCollection(Me)
+            _series = New DevExpress.Utils.ItemCollection(Of Series)(AddressOf Invalidate, Sub(item) item.Owner = Me)
+            _titles = New DevExpress.Utils.ItemCollection(Of ChartTitle)(AddressOf Invalidate, Sub(item) item.Owner = Me)
             _seriesTemplate.Owner = Me
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint, True)
             BackColor = Color.White
         End Sub
 
-        Public ReadOnly Property Series As SeriesCollection
+        Public ReadOnly Property Series As DevExpress.Utils.ItemCollection(Of Series)
             Get
                 Return _series
             End Get
         End Property
 
-        Public ReadOnly Property Titles As ChartTitleCollection
+        Public ReadOnly Property Titles As DevExpress.Utils.ItemCollection(Of ChartTitle)
             Get
                 Return _titles
             End Get

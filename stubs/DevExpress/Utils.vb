@@ -63,24 +63,30 @@ Namespace DevExpress.Utils
         Inherits Collection(Of T)
 
         Private ReadOnly changed As Action
+        ' Called for each item that comes in, e.g. to give it its owner.
+        Private ReadOnly attach As Action(Of T)
 
-        Friend Sub New(Optional ByVal changed As Action = Nothing)
+        Friend Sub New(Optional ByVal changed As Action = Nothing, Optional ByVal attach As Action(Of T) = Nothing)
             Me.changed = changed
+            Me.attach = attach
         End Sub
 
         Public Sub AddRange(ByVal ParamArray values As T())
             For Each value In values
+                If attach IsNot Nothing Then attach(value)
                 Items.Add(value)
             Next
             OnChanged()
         End Sub
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As T)
+            If attach IsNot Nothing Then attach(item)
             MyBase.InsertItem(index, item)
             OnChanged()
         End Sub
 
         Protected Overrides Sub SetItem(ByVal index As Integer, ByVal item As T)
+            If attach IsNot Nothing Then attach(item)
             MyBase.SetItem(index, item)
             OnChanged()
         End Sub

@@ -1521,7 +1521,6 @@ Partial Class FormCyveNia
         Me.RibbonPageDebug.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.RibbonPageGroupDebug})
         Me.RibbonPageDebug.Name = "RibbonPageDebug"
         Me.RibbonPageDebug.Text = "Pruebas"
-        Me.RibbonPageDebug.Visible = False
         '
         'RibbonPageGroupDebug
         '

@@ -2926,6 +2926,7 @@ Partial Class FormCyveNia
         Me.pvR21.Fields.AddRange(New DevExpress.XtraPivotGrid.PivotGridField() {Me.fieldCaso3, Me.fieldAnio3, Me.fieldizz3, Me.fieldTipo3, Me.fieldId13, Me.fieldId23, Me.fieldId33, Me.fieldVAR2, Me.fieldUNI2, Me.fieldBH2, Me.fieldMES1, Me.fieldX2, Me.fieldsPE2})
         Me.pvR21.Location = New System.Drawing.Point(0, 0)
         Me.pvR21.Name = "pvR21"
+        Me.pvR21.Prefilter.CriteriaString = "[fieldBH2] = 0"
         Me.pvR21.Size = New System.Drawing.Size(1029, 200)
         Me.pvR21.TabIndex = 0
         '
@@ -3088,7 +3089,7 @@ Partial Class FormCyveNia
         Me.pvBeneficio.Fields.AddRange(New DevExpress.XtraPivotGrid.PivotGridField() {Me.fieldCaso4, Me.fieldAnio4, Me.fieldizz4, Me.fieldTipo4, Me.fieldId14, Me.fieldId24, Me.fieldId34, Me.fieldVAR3, Me.fieldUNI3, Me.fieldBH3, Me.fieldMES2, Me.fieldX3, Me.fieldsPE3})
         Me.pvBeneficio.Location = New System.Drawing.Point(0, 0)
         Me.pvBeneficio.Name = "pvBeneficio"
-        Me.pvBeneficio.Prefilter.CriteriaString = "[fieldTipo4] = 'Beneficio'"
+        Me.pvBeneficio.Prefilter.CriteriaString = "[fieldTipo4] = 'Beneficio' And [fieldBH3] = 0"
         Me.pvBeneficio.Size = New System.Drawing.Size(1029, 200)
         Me.pvBeneficio.TabIndex = 0
         '
@@ -3253,7 +3254,7 @@ Partial Class FormCyveNia
         Me.pvENS.Fields.AddRange(New DevExpress.XtraPivotGrid.PivotGridField() {Me.PivotGridField1, Me.PivotGridField2, Me.PivotGridField3, Me.PivotGridField4, Me.PivotGridField5, Me.PivotGridField6, Me.PivotGridField7, Me.PivotGridField8, Me.PivotGridField9, Me.PivotGridField10, Me.PivotGridField11, Me.PivotGridField12, Me.PivotGridField13})
         Me.pvENS.Location = New System.Drawing.Point(0, 0)
         Me.pvENS.Name = "pvENS"
-        Me.pvENS.Prefilter.CriteriaString = "[PivotGridField4] = 'ENS'"
+        Me.pvENS.Prefilter.CriteriaString = "[PivotGridField4] = 'ENS' And [PivotGridField10] = 0"
         Me.pvENS.Size = New System.Drawing.Size(1029, 200)
         Me.pvENS.TabIndex = 0
         '

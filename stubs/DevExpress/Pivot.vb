@@ -6,6 +6,7 @@
 Imports System.ComponentModel
 Imports System.Collections.ObjectModel
 Imports System.Text.RegularExpressions
+Imports System.Globalization
 Imports System.Xml.Linq
 Imports DevExpress.Data.PivotGrid
 Imports DevExpress.Utils
@@ -318,13 +319,13 @@ Namespace DevExpress.XtraPivotGrid
         End Sub
     End Class
 
-    ' Keeps the source rows whose field equals a value: "[field] = 'value'" (field: a field's Name,
-    ' FieldName or caption, or a source column; '' in the value stands for '). Empty: no filter.
+    ' Keeps the source rows whose fields equal the values: "[field] = 'value'" or "[field] = number",
+    ' several joined by And (field: a field's Name, FieldName or caption, or a source column; '' in
+    ' a text value stands for '). Empty: no filter.
     Public Class Prefilter
         Private ReadOnly owner As PivotGridControl
         Private _criteriaString As String = ""
-        Friend FilterField As String
-        Friend FilterValue As String
+        Friend Terms As New List(Of KeyValuePair(Of String, Object))
 
         Friend Sub New(owner As PivotGridControl)
             Me.owner = owner
@@ -336,19 +337,34 @@ Namespace DevExpress.XtraPivotGrid
             End Get
             Set(value As String)
                 value = If(value, "").Trim()
-                If value = "" Then
-                    FilterField = Nothing
-                    FilterValue = Nothing
-                Else
-                    Dim m = Regex.Match(value, "^\[([^\]]+)\]\s*=\s*'((?:[^']|'')*)'$")
-                    If Not m.Success Then Throw New FormatException("Unsupported criteria: " & value)
-                    FilterField = m.Groups(1).Value
-                    FilterValue = m.Groups(2).Value.Replace("''", "'")
-                End If
+                Dim parsed As New List(Of KeyValuePair(Of String, Object))
+                Dim last = 0
+                For Each m As Match In Regex.Matches(value, "\G(?:^|\s+And\s+)\[([^\]]+)\]\s*=\s*(?:'((?:[^']|'')*)'|(-?\d+(?:\.\d+)?))", RegexOptions.IgnoreCase)
+                    Dim v As Object = If(m.Groups(3).Success, CObj(Double.Parse(m.Groups(3).Value, CultureInfo.InvariantCulture)), m.Groups(2).Value.Replace("''", "'"))
+                    parsed.Add(New KeyValuePair(Of String, Object)(m.Groups(1).Value, v))
+                    last = m.Index + m.Length
+                Next
+                If last <> value.Length Then Throw New FormatException("Unsupported criteria: " & value)
+                Terms = parsed
                 _criteriaString = value
                 owner.Changed()
             End Set
         End Property
+
+        ' Whether an item passes every term; a field that the source lacks does not filter.
+        Friend Function Passes(item As Object, properties As PropertyDescriptorCollection) As Boolean
+            For Each term In Terms
+                Dim prop = owner.FindProperty(properties, term.Key)
+                If prop Is Nothing Then Continue For
+                Dim itemValue = prop.GetValue(item)
+                If TypeOf term.Value Is Double Then
+                    If IsDBNull(itemValue) OrElse itemValue Is Nothing OrElse Convert.ToDouble(itemValue) <> CDbl(term.Value) Then Return False
+                ElseIf Convert.ToString(itemValue) <> CStr(term.Value) Then
+                    Return False
+                End If
+            Next
+            Return True
+        End Function
 
         Public Sub Clear()
             CriteriaString = ""
@@ -586,7 +602,6 @@ Namespace DevExpress.XtraPivotGrid
             Dim dataFields = AreaFields(PivotArea.DataArea, properties)
             Dim rowProps = rowFields.Select(Function(f) properties.Find(f.FieldName, True)).ToList()
             Dim columnProps = columnFields.Select(Function(f) properties.Find(f.FieldName, True)).ToList()
-            Dim filterProp = If(_prefilter.FilterField Is Nothing, Nothing, FindProperty(properties, _prefilter.FilterField))
 
             ' Group the rows: the items of each (row key, column key) cell, with totals under TotalKey.
             Dim rowKeys As New Dictionary(Of String, Object())
@@ -594,7 +609,7 @@ Namespace DevExpress.XtraPivotGrid
             Dim cells As New Dictionary(Of String, List(Of Object))
             If list IsNot Nothing Then
                 For Each item As Object In list
-                    If filterProp IsNot Nothing AndAlso Convert.ToString(filterProp.GetValue(item)) <> _prefilter.FilterValue Then Continue For
+                    If Not _prefilter.Passes(item, properties) Then Continue For
                     Dim rowValues = rowProps.Select(Function(p) p.GetValue(item)).ToArray()
                     Dim columnValues = columnProps.Select(Function(p) p.GetValue(item)).ToArray()
                     Dim rowKey = KeyOf(rowValues)

@@ -21,13 +21,17 @@ Public Class AdministradorDeRibbon
     End Sub
 
     ''' <summary>
-    ''' The buttons that run the model on the exported run folder. The pre-processor buttons work on
-    ''' the current folder and are left alone.
+    ''' The buttons that run the model on the exported run folder, and the Res. 21 items that work on
+    ''' the open base (save, export, thermal unit). The pre-processor buttons work on the current
+    ''' folder and are left alone.
     ''' </summary>
     Private Shared Sub SetearCorrer(ByVal habilitado As Boolean)
         formularioPrincipal.BarButtonRunMARGOALL.Enabled = habilitado
         formularioPrincipal.BarButtonRunMARGOallIZZ.Enabled = habilitado
         formularioPrincipal.BarButtonCorreMargoR21.Enabled = habilitado
+        formularioPrincipal.BarButtonGuardaR21.Enabled = habilitado
+        formularioPrincipal.BarButtonExportarDatosCorrida.Enabled = habilitado
+        formularioPrincipal.BarEditItemTermica1.Enabled = habilitado
     End Sub
 
     ''' <summary>

@@ -236,6 +236,7 @@ Partial Public Class FormCyveNia
                     Me.gc1BindingSource.DataSource = Reportes.Bal.Tabla
 
                     ArmarTreeListAnalisis(DsTOT)
+                    AdministradorDeRibbon.HabilitarResultados()
                 End If
 
                 LeeArchivos.path = pathOriginal
@@ -343,6 +344,7 @@ Partial Public Class FormCyveNia
         'LLenarTreeListAnalisis''''''''''''''''''''''''
 
         ArmarTreeListAnalisis(DsTOT)
+        AdministradorDeRibbon.HabilitarResultados()
 
     End Sub
 
@@ -572,7 +574,7 @@ Partial Public Class FormCyveNia
             rtotx = New rtotxs
             Dim r = From rtotRow As ds.RTOTRow In ds1.RTOT _
                 Select rtotRow _
-                Where CInt(key.Substring(2, 3)) >= rtotRow.IZZ
+                Where rtotRow.UNI = key.Substring(0, key.Length - 2)
 
             For Each rtotRowxx In r
                 rtotx.Normalizar(rtotRowxx)
@@ -596,7 +598,7 @@ Partial Public Class FormCyveNia
             rtotx = New rtotxs
             Dim r = From rtotRow As ds.RTOTRow In ds1.RTOT _
                 Select rtotRow _
-                Where CInt(key.Substring(2, 3)) >= rtotRow.IZZ
+                Where rtotRow.UNI = key.Substring(0, key.Length - 2)
 
             For Each rtotRowxx In r
                 rtotx.Normalizar(rtotRowxx)

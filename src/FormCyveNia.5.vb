@@ -26,7 +26,7 @@ Partial Public Class FormCyveNia
     Private Sub BarButtonCerrarVMdb_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonCerrarVMdb.ItemClick
         DsTOT.Clear()
         DsTOT.Dispose()
-        Reportes.Bal = Nothing
+        If Not IsNothing(Reportes) Then Reportes.Bal = Nothing
         ' Both binding sources are detached so the grid and pivot stop showing the tables of the
         ' closed base.
         gc1BindingSource.DataSource = Nothing

@@ -134,8 +134,8 @@ Partial Public Class FormCyveNia
                         BarEditCaso.EditValue = 1
                         BarEditCaso.Enabled = False
                     Else
-                        BarEditCaso.EditValue = 2
                         BarCheckItemCasoBase.Checked = False
+                        BarEditCaso.EditValue = 2
                         BarEditCaso.Enabled = True
                     End If
                     BarCheckItemCasoBase.Enabled = False

@@ -133,7 +133,7 @@ Public Class rtotxs
         For se As Integer = 1 To 52
             Dim x As Single = rtot(FuncionesGenerales.NombreSE(se))
             ' orden de parametros:  btipo, tipo,id1,id2,id3,var,uni,rcal,caso,anio,se,bh,izz,valor,pe
-            Dim rt As New rtotx(btipo, tipo, id1, id2, id3, var, uni, rcal, caso, anio, se, bh, izz, x, "-")
+            Dim rt As New rtotx(btipo, tipo, id1, id2, id3, var, uni, rcal, caso, anio, se, bh, izz, x, -1)
             rt.id = RTOTXs.Count
             RTOTXs.Add(rt.id, rt)
         Next

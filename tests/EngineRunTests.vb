@@ -66,4 +66,51 @@ Public Class EngineRunTests
                     Assert.Contains("bandas", IO.File.ReadAllText("logs/log.log"))
                 End Sub)
     End Sub
+
+    ''' <summary>
+    ''' J16 then J17: "Correr GenDM" in the case folder, then "Leer GENDM": the grid shows every row
+    ''' of report/gendm.csv, and "GWh DM" and "MW DM" show the rows of their own unit.
+    ''' </summary>
+    <Fact>
+    Public Sub DemandViewsHoldTheRowsOfTheirUnit()
+        Aislado(Sub(corrida)
+                    Dim caso = IO.Path.Combine(corrida, "caso")
+                    IO.Directory.CreateDirectory(caso)
+                    For Each archivo In IO.Directory.GetFiles(Muestras)
+                        IO.File.Copy(archivo, IO.Path.Combine(caso, IO.Path.GetFileName(archivo)))
+                    Next
+                    ' With no configvmargo.xml the program starts in the current folder as its case folder.
+                    Environment.CurrentDirectory = caso
+                    Dim f = FormIniciado()
+                    f.BarButtonRunGenDM.PerformClick()
+                    f.BarButtonLeeGenDM.PerformClick()
+                    Assert.Equal(IO.File.ReadAllLines(IO.Path.Combine(caso, "report", "gendm.csv")).Length, DirectCast(f.gc1BindingSource.DataSource, ds.RTOTDataTable).Count)
+                    Assert.Contains("Carga tot", f.RichTextBox1.Text)
+                    For Each vista In {(f.BarButtonGWhDM, "GWh"), (f.BarButtonMWDM, "MW")}
+                        vista.Item1.PerformClick()
+                        Dim tb = DirectCast(f.pvBindingSource.DataSource, ds.IdBHDataTable)
+                        Assert.NotEmpty(tb)
+                        Assert.All(tb, Sub(r) Assert.Equal(vista.Item2, r.UNI))
+                    Next
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' J12: "Correr MARGO" on an opened base without results loads the results and turns on the
+    ''' result groups, whose items show them.
+    ''' </summary>
+    <Fact>
+    Public Sub RunButtonEnablesTheResultGroups()
+        Aislado(Sub(corrida)
+                    Dim f = FormIniciado()
+                    f.config.xPlanDir = XPlantillas
+                    AbrirBaseSinResultados(f)
+                    Assert.False(f.RibbonPageGroupResultados.Enabled)
+                    f.BarButtonRunMARGOALL.PerformClick()
+                    Assert.True(f.RibbonPageGroupResultados.Enabled)
+                    Assert.True(f.RibbonPageGroupResultadosR21.Enabled)
+                    f.BarButtonVerResultados.PerformClick()
+                    Assert.NotEmpty(DirectCast(f.gc1BindingSource.DataSource, ds.RTOTDataTable))
+                End Sub)
+    End Sub
 End Class

@@ -49,7 +49,7 @@ Public Class MainFormTests
     Public Sub RunAndResultItemsFollowAdministradorDeRibbon()
         Aislado(Sub(corrida)
                     Dim f = FormIniciado()
-                    Dim correr = {f.BarButtonRunMARGOALL, f.BarButtonRunMARGOallIZZ, f.BarButtonCorreMargoR21}
+                    Dim correr As DevExpress.XtraBars.BarItem() = {f.BarButtonRunMARGOALL, f.BarButtonRunMARGOallIZZ, f.BarButtonCorreMargoR21, f.BarButtonGuardaR21, f.BarButtonExportarDatosCorrida, f.BarEditItemTermica1}
                     Assert.All(correr, Sub(b) Assert.False(b.Enabled))
                     Assert.False(f.RibbonPageGroupResultados.Enabled)
                     Assert.False(f.RibbonPageGroupAnalisis.Visible)
@@ -62,6 +62,35 @@ Public Class MainFormTests
 
                     AdministradorDeRibbon.DeshabilitarCorrer()
                     Assert.All(correr, Sub(b) Assert.False(b.Enabled))
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' "Cerrar VMdb" with no base open (so no reports) unbinds the grid, with no error.
+    ''' </summary>
+    <Fact>
+    Public Sub CloseWithNoBaseOpenUnbindsTheGrid()
+        Aislado(Sub(corrida)
+                    Dim f = FormIniciado()
+                    f.BarButtonVerResultados.PerformClick()
+                    f.BarButtonCerrarVMdb.PerformClick()
+                    Assert.Null(f.gc1BindingSource.DataSource)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' J20 then J21 (anonymous): after the base case, a base that is not case 1 opens as case 2, the
+    ''' case the Res. 21 run then takes.
+    ''' </summary>
+    <Fact>
+    Public Sub BaseOpenedAfterTheBaseCaseKeepsCaseTwo()
+        Aislado(Sub(corrida)
+                    Dim f = FormIniciado()
+                    f.config.xPlanDir = XPlantillas
+                    f.BarButtonItemAbrirCasoBase.PerformClick()
+                    Assert.True(f.BarCheckItemCasoBase.Checked)
+                    AbrirBaseSinResultados(f)
+                    Assert.Equal(2, CInt(f.BarEditCaso.EditValue))
                 End Sub)
     End Sub
 End Class

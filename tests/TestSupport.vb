@@ -136,4 +136,44 @@ Friend Module Prueba
     Friend Function Semana(ByVal r As DataRow, ByVal s As Integer) As Single
         Return CSng(r(FuncionesGenerales.NombreSE(s)))
     End Function
+
+    ''' <summary>
+    ''' Answers the modal windows that a job opens, in turn, from a timer on the job's thread (Mono's
+    ''' own dialogs): a file dialog gets the answer typed as its file name, then its Open or Save
+    ''' button; a message box gets the button of that text ("Yes", "No", "OK").
+    ''' </summary>
+    Friend Function Responder(ParamArray respuestas As String()) As Windows.Forms.Timer
+        Dim pendientes As New Queue(Of String)(respuestas)
+        Dim reloj As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler reloj.Tick, Sub()
+                                   Dim dialogo = Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).LastOrDefault(Function(fo) fo.Modal AndAlso fo.Visible)
+                                   If dialogo Is Nothing OrElse pendientes.Count = 0 Then Return
+                                   Dim respuesta = pendientes.Dequeue()
+                                   Dim botones = dialogo.Controls.OfType(Of Windows.Forms.Button)()
+                                   Dim boton = botones.FirstOrDefault(Function(b) b.Text = respuesta)
+                                   If boton Is Nothing Then
+                                       dialogo.Controls.OfType(Of Windows.Forms.ComboBox).First(Function(c) c.DropDownStyle = Windows.Forms.ComboBoxStyle.DropDown).Text = respuesta
+                                       boton = botones.First(Function(b) b.Text = "Open" OrElse b.Text = "Save")
+                                   End If
+                                   boton.PerformClick()
+                               End Sub
+        reloj.Start()
+        Return reloj
+    End Function
+
+    ''' <summary>
+    ''' The sample case's inputs saved as a base without results (as "Guardar solo datos" leaves
+    ''' one), so not case 1, and opened with "Abrir VMdb21", No to saving it under another name.
+    ''' </summary>
+    Friend Sub AbrirBaseSinResultados(ByVal f As FormCyveNia)
+        Dim carpeta = CarpetaTemp()
+        Dim d As New ds
+        Call New AdministradorArchivos(f).LeeDatosDesdeCarpeta(d, Muestras)
+        Dim archivo = IO.Path.Combine(carpeta, "C2.VMdb21")
+        Call New BaseR21(archivo, d).Guardar()
+        Using Responder(archivo, "No")
+            f.BarAbrirVMdb21.PerformClick()
+        End Using
+        IO.Directory.Delete(carpeta, True)
+    End Sub
 End Module

@@ -22,6 +22,7 @@ Namespace DevExpress.XtraGrid
         Private _mainView As BaseView
         Private initializing As Boolean
         Private formatSignature As String = ""
+        Private boundProperties As String = ""
 
         Public Sub New()
             Grid.Dock = DockStyle.Fill
@@ -186,13 +187,21 @@ Namespace DevExpress.XtraGrid
             Grid.DataSource = Nothing
             Grid.Columns.Clear()
             Grid.Columns.AddRange(WantedColumns().ToArray())
+            boundProperties = SourcePropertyNames()
             Grid.DataSource = _dataSource
         End Sub
 
+        Private Function SourcePropertyNames() As String
+            If _dataSource Is Nothing Then Return ""
+            Return String.Join("|", ListBindingHelper.GetListItemProperties(_dataSource).Cast(Of PropertyDescriptor).Select(Function(p) p.Name))
+        End Function
+
+        ' A source whose rows now have other properties (a binding source given another table) is bound again,
+        ' since the grid's columns keep the properties they were bound to.
         Private Sub Source_ListChanged(sender As Object, e As ListChangedEventArgs)
             If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse
                e.ListChangedType = ListChangedType.PropertyDescriptorDeleted OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
-                BuildColumns()
+                If Not initializing AndAlso SourcePropertyNames() <> boundProperties Then Rebind() Else BuildColumns()
             End If
         End Sub
 

@@ -351,19 +351,19 @@ Namespace DevExpress.XtraPivotGrid
             End Set
         End Property
 
-        ' Whether an item passes every term; a field that the source lacks does not filter.
-        Friend Function Passes(item As Object, properties As PropertyDescriptorCollection) As Boolean
-            For Each term In Terms
-                Dim prop = owner.FindProperty(properties, term.Key)
-                If prop Is Nothing Then Continue For
-                Dim itemValue = prop.GetValue(item)
-                If TypeOf term.Value Is Double Then
-                    If IsDBNull(itemValue) OrElse itemValue Is Nothing OrElse Convert.ToDouble(itemValue) <> CDbl(term.Value) Then Return False
-                ElseIf Convert.ToString(itemValue) <> CStr(term.Value) Then
-                    Return False
-                End If
-            Next
-            Return True
+        ' The test of an item against every term, with the terms' fields found once in the source's
+        ' properties; a field that the source lacks does not filter.
+        Friend Function Matcher(properties As PropertyDescriptorCollection) As Func(Of Object, Boolean)
+            Dim resolved = Terms.Select(Function(t) New KeyValuePair(Of PropertyDescriptor, Object)(owner.FindProperty(properties, t.Key), t.Value)).
+                                 Where(Function(t) t.Key IsNot Nothing).ToList()
+            Return Function(item) resolved.All(Function(t) Matches(t.Key.GetValue(item), t.Value))
+        End Function
+
+        Private Shared Function Matches(itemValue As Object, value As Object) As Boolean
+            If TypeOf value Is Double Then
+                Return Not (IsDBNull(itemValue) OrElse itemValue Is Nothing) AndAlso Convert.ToDouble(itemValue) = CDbl(value)
+            End If
+            Return Convert.ToString(itemValue) = CStr(value)
         End Function
 
         Public Sub Clear()
@@ -607,9 +607,10 @@ Namespace DevExpress.XtraPivotGrid
             Dim rowKeys As New Dictionary(Of String, Object())
             Dim columnKeys As New Dictionary(Of String, Object())
             Dim cells As New Dictionary(Of String, List(Of Object))
+            Dim passes = _prefilter.Matcher(properties)
             If list IsNot Nothing Then
                 For Each item As Object In list
-                    If Not _prefilter.Passes(item, properties) Then Continue For
+                    If Not passes(item) Then Continue For
                     Dim rowValues = rowProps.Select(Function(p) p.GetValue(item)).ToArray()
                     Dim columnValues = columnProps.Select(Function(p) p.GetValue(item)).ToArray()
                     Dim rowKey = KeyOf(rowValues)

@@ -50,6 +50,7 @@ Public Class AdministradorArchivos
                             filtro.Add(LCase(items(0)), LCase(items(0)))
                         End If
                     End While
+                    xstreamer.Close()
                 End If
 
 
@@ -72,12 +73,14 @@ Public Class AdministradorArchivos
                         drCaso.archivo = txt
                         dstot.DATOS.AddDATOSRow(drCaso)
                     End If
+                    xReader.Close()
                 Next newFile
                 dstot.DATOS.EndLoadData()
             End If
         Catch ex As Exception
             ' Errors are only shown to the user, so rows added before the failure stay in the
-            ' table.
+            ' table, which is taken out of load mode.
+            If Not IsNothing(dstot) Then dstot.DATOS.EndLoadData()
             MsgBox(Err.Description)
         End Try
 
@@ -203,6 +206,7 @@ Public Class AdministradorArchivos
                     End Try
 
                 End While
+                xstreamer.Close()
             End If
 
         End Sub

@@ -31,9 +31,11 @@ Public Class CargarSimulacionesVMdb21
 
         alternativo = c2
 
-        ' The label shows only the file name, and the accept handler compares against this exact
-        ' text.
-        If c1 = "C1-5izz.VMdb21" Then
+        ' In anonymous mode the label shows only the file name, and the accept handler compares
+        ' against this exact text. Otherwise it shows the path the accept handler takes.
+        If Not ModoAnonimo Then
+            LabelControl1.Text = casobase
+        ElseIf c1 = "C1-5izz.VMdb21" Then
             LabelControl1.Text = "C1-5izz.VMdb21"
         Else
             LabelControl1.Text = "C1.VMdb21"

@@ -120,6 +120,7 @@ Partial Public Class FormCyveNia
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLeeArchivoSE.ItemClick
         Dim r As New StreamReader("C:\Margo\c1\report\C001_2016rSE.csv")
+        r.Close()
 
 
     End Sub
@@ -243,12 +244,14 @@ Partial Public Class FormCyveNia
                 CosasDeFinDeUnaCorrida()
 
             Else
+                LeeArchivos.path = pathOriginal
                 MsgBox("No puede vaciar directorio Report", vbCritical)
             End If
         Catch ex As Exception
-            ' Any exception from the model call, the reload or the log read lands here and shows
-            ' the same message.
-            MsgBox("No puede vaciar directorio Report", vbCritical)
+            ' Any exception from the model call, the reload or the log read lands here.
+            LeeArchivos.path = pathOriginal
+            SplashScreenManager.CloseForm(False)
+            MsgBox("Error Correr Margo: " & ex.Message, vbCritical)
         End Try
 
 
@@ -410,7 +413,7 @@ Partial Public Class FormCyveNia
             RichEditControl1.ResetText()
 
         Catch ex As Exception
-
+            MsgBox("GUARDAR TXT " + Err.Description)
         End Try
     End Sub
 
@@ -513,6 +516,7 @@ Partial Public Class FormCyveNia
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
         Catch ex As Exception
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
+            MsgBox("Error Correr GENDM: " & ex.Message, vbCritical)
         End Try
     End Sub
 

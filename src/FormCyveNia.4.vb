@@ -219,6 +219,7 @@ Partial Public Class FormCyveNia
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
         Catch ex As Exception
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
+            MsgBox("Error Correr Ajugas: " & ex.Message, vbCritical)
         End Try
 
     End Sub
@@ -274,6 +275,7 @@ Partial Public Class FormCyveNia
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
         Catch ex As Exception
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
+            MsgBox("Error Correr Rutina Margo: " & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -321,6 +323,7 @@ Partial Public Class FormCyveNia
                     nombreArchivo = IO.Path.GetFileName(nombreArchivo)
 
                     Dim a As String = sr.ReadToEnd()
+                    sr.Close()
                     Dim dr As ds.DATOSRow = Dstot.DATOS.NewRow()
                     dr.nombre = nombreArchivo
                     dr.archivo = a
@@ -334,8 +337,11 @@ Partial Public Class FormCyveNia
     Private Sub BarButtonItem6_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem6.ItemClick
         Dim s As String
 
-        ' Needs a file named exactly "pmargo" in DATOS; FindBynombre returns Nothing otherwise and
-        ' reading .archivo throws.
+        ' Needs a file named exactly "pmargo" in DATOS.
+        If IsNothing(Dstot.DATOS.FindBynombre("pmargo")) Then
+            MsgBox("No se encuentra pmargo", vbCritical)
+            Exit Sub
+        End If
         s = Dstot.DATOS.FindBynombre("pmargo").archivo
 
         Me.RibbonPageTxt.Visible = True
@@ -346,8 +352,8 @@ Partial Public Class FormCyveNia
 
         RichEditControl1.ReadOnly = False
         RichEditControl1.Document.BeginUpdate()
-        ' AppendText adds to what the editor already holds, so opening it again appends a second
-        ' copy.
+        ' The editor is emptied first, so opening it again shows one copy.
+        RichEditControl1.ResetText()
         RichEditControl1.Document.AppendText(s)
         RichEditControl1.Document.EndUpdate()
         Me.TabEditCSV.PageVisible = False

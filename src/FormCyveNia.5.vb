@@ -26,7 +26,7 @@ Partial Public Class FormCyveNia
     Private Sub BarButtonCerrarVMdb_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonCerrarVMdb.ItemClick
         DsTOT.Clear()
         DsTOT.Dispose()
-        If Not IsNothing(Reportes) Then Reportes.Bal = Nothing
+        Reportes = Nothing
         ' Both binding sources are detached so the grid and pivot stop showing the tables of the
         ' closed base.
         gc1BindingSource.DataSource = Nothing
@@ -57,15 +57,21 @@ Partial Public Class FormCyveNia
             SplashScreenManager.ShowDefaultWaitForm()
             ' The whole XML is built in memory before File.Create runs, so a failure in WriteXml
             ' leaves any existing file on disk as it was.
-            Using dout As New MemoryStream(100000)
-                DsTOT.WriteXml(dout)
-                dout.Position = 0
-                Using fout As FileStream = File.Create(fname)
-                    Using compr As New Compression.GZipStream(fout, Compression.CompressionLevel.Optimal)
-                        dout.CopyTo(compr)
+            Try
+                Using dout As New MemoryStream(100000)
+                    DsTOT.WriteXml(dout)
+                    dout.Position = 0
+                    Using fout As FileStream = File.Create(fname)
+                        Using compr As New Compression.GZipStream(fout, Compression.CompressionLevel.Optimal)
+                            dout.CopyTo(compr)
+                        End Using
                     End Using
                 End Using
-            End Using
+            Catch ex As Exception
+                SplashScreenManager.CloseDefaultWaitForm()
+                MsgBox("Guardar " + fname + ": " + ex.Message)
+                Exit Sub
+            End Try
             ' Pending changes are cleared only after the compressed file has been fully written
             ' and closed.
             DsTOT.DesmarcarConCambios()
@@ -173,7 +179,7 @@ Partial Public Class FormCyveNia
             PE2 = BarPE2.EditValue
         Catch ex As Exception
         End Try
-        If Not IsNothing(Reportes.Bal) Then
+        If Not IsNothing(Reportes) Then
             If Reportes.Bal.BALs.Count > 0 Then
                 Reportes.Bal.Tabla.Clear()
                 Reportes.Bal.BALs.Clear()
@@ -254,9 +260,11 @@ Partial Public Class FormCyveNia
                 RibbonPageGroupAnalisis.Enabled = True
                 RibbonPageGroupAnalisis.Visible = True
             Catch ex As Exception
+                ' A file that fails to load leaves no part of it behind.
+                LimpiarDsTOT()
+                MsgBox("Abrir " + nomArch + ": " + ex.Message)
+                Exit Sub
             End Try
-            ' Exceptions above are swallowed, so this timing line and the enabled analysis group
-            ' appear even when the load failed partway.
             msg = vbCrLf + nomArch + ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg"
             RichTextBox1.AppendText(msg.ToString)
             RibbonPageGroupAnalisis.Enabled = True
@@ -289,16 +297,20 @@ Partial Public Class FormCyveNia
 
             DsTOT.AcceptChanges()
 
-            ' Escribo a archivo
-            Using dout As New MemoryStream(0)
-                DsTOT.WriteXml(dout)
-                dout.Position = 0
-                Using fout As FileStream = File.Create(fname)
-                    Using compr As New Compression.GZipStream(fout, Compression.CompressionLevel.Optimal)
-                        dout.CopyTo(compr)
+            ' Escribo a archivo. A failed write is reported and RTOT is still put back below.
+            Try
+                Using dout As New MemoryStream(0)
+                    DsTOT.WriteXml(dout)
+                    dout.Position = 0
+                    Using fout As FileStream = File.Create(fname)
+                        Using compr As New Compression.GZipStream(fout, Compression.CompressionLevel.Optimal)
+                            dout.CopyTo(compr)
+                        End Using
                     End Using
                 End Using
-            End Using
+            Catch ex As Exception
+                MsgBox("Guardar " + fname + ": " + ex.Message)
+            End Try
 
             ' Devuelvo el RTOT original
             DsTOT.EnforceConstraints = False
@@ -518,9 +530,8 @@ Partial Public Class FormCyveNia
             SpreadsheetControl1.Document.SaveDocument(config.corridaDir + "/" + Trim(TabEditCSV.Text), DevExpress.Spreadsheet.DocumentFormat.Csv)
         Catch ex As Exception
             MsgBox("GUARDAR CSV " + Err.Description)
+            Exit Sub
         End Try
-        ' This block also runs if the disk save above failed, and then it reads whatever file is
-        ' already on disk.
         Try
             Dim nomDato = Trim(TabEditCSV.Text)
             ' If no DATOS row has this name, only the file on disk changes.

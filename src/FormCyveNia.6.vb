@@ -200,6 +200,8 @@ Partial Public Class FormCyveNia
             res = dialogo.ShowDialog()
 
             If res = Windows.Forms.DialogResult.OK Then
+                ' Picking the file being opened keeps it as it is.
+                If IO.Path.GetFullPath(dialogo.FileName) = IO.Path.GetFullPath(filenameOriginal) Then Return filenameOriginal
 
                 ' File.Copy without overwrite throws if the target exists, so any existing file is
                 ' deleted first.
@@ -319,15 +321,16 @@ Partial Public Class FormCyveNia
 
                 End If
 
-                ' LeeArchivos.path is restored only on this branch. If the directories cannot be
-                ' emptied, or an exception is raised, it stays at config.corridaDir.
                 LeeArchivos.path = oldpath
                 CosasDeFinDeUnaCorrida()
             Else
+                LeeArchivos.path = oldpath
                 MsgBox("No puede vaciar directorio Report", MsgBoxStyle.Critical)
             End If
 
         Catch ex As Exception
+            LeeArchivos.path = oldpath
+            SplashScreenManager.CloseForm(False)
             MsgBox("Error Correr Margo R21: " & ex.Message, MsgBoxStyle.Critical)
         End Try
 
@@ -534,45 +537,50 @@ Partial Public Class FormCyveNia
         If IO.File.Exists(casobase) And IO.File.Exists(alternativo) Then
 
             SplashScreenManager.ShowDefaultWaitForm()
+            Try
 
-            Dim dsCasoBase As New ds
-            Dim dsAlternativo As New ds
-            Dim dsAnalisis As New ds
+                Dim dsCasoBase As New ds
+                Dim dsAlternativo As New ds
+                Dim dsAnalisis As New ds
 
-            CargarDsTOTDeArchivo(dsCasoBase, casobase)
-            CargarDsTOTDeArchivo(dsAlternativo, alternativo)
+                CargarDsTOTDeArchivo(dsCasoBase, casobase)
+                CargarDsTOTDeArchivo(dsAlternativo, alternativo)
 
-            Dim analisis As New analisis(dsCasoBase.RTOTR21, dsAlternativo.RTOTR21, dsAnalisis.RTOTR21, costos)
-            analisis.ArmaComparaCasos()
+                Dim analisis As New analisis(dsCasoBase.RTOTR21, dsAlternativo.RTOTR21, dsAnalisis.RTOTR21, costos)
+                analisis.ArmaComparaCasos()
 
-            analisis.CargaAnalisisROWs()
+                analisis.CargaAnalisisROWs()
 
-            analisis.normalizaANALISIS()
-            analisis.CalculaPE(dsAnalisis.IdBhR21)
-            analisis.normalizaFALLA()
-            analisis.CalculaPEFalla(dsAnalisis.IdBhR21)
-            analisis.normalizaTerEnergia()
-            analisis.CalculaPEFterEnergia(dsAnalisis.IdBhR21)
+                analisis.normalizaANALISIS()
+                analisis.CalculaPE(dsAnalisis.IdBhR21)
+                analisis.normalizaFALLA()
+                analisis.CalculaPEFalla(dsAnalisis.IdBhR21)
+                analisis.normalizaTerEnergia()
+                analisis.CalculaPEFterEnergia(dsAnalisis.IdBhR21)
 
-            ' All analysis pivots share the same IdBhR21 table filled by the CalculaPE steps.
-            gcR21BindingSource.DataSource = dsAnalisis.RTOTR21
-            pvR21BindingSource.DataSource = dsAnalisis.IdBhR21
-            pvBeneficiosBindingSource.DataSource = dsAnalisis.IdBhR21
-            pvENSBindingSource.DataSource = dsAnalisis.IdBhR21
-            pvGeneracionBindingSource.DataSource = dsAnalisis.IdBhR21
-            pvConsumoBindingSource.DataSource = dsAnalisis.IdBhR21
+                ' All analysis pivots share the same IdBhR21 table filled by the CalculaPE steps.
+                gcR21BindingSource.DataSource = dsAnalisis.RTOTR21
+                pvR21BindingSource.DataSource = dsAnalisis.IdBhR21
+                pvBeneficiosBindingSource.DataSource = dsAnalisis.IdBhR21
+                pvENSBindingSource.DataSource = dsAnalisis.IdBhR21
+                pvGeneracionBindingSource.DataSource = dsAnalisis.IdBhR21
+                pvConsumoBindingSource.DataSource = dsAnalisis.IdBhR21
 
-            XtraTabControl1.SelectedTabPage = XtraTabPageBeneficios
-            chBeneficio.Titles(0).Text = "Alternativa: " & alternativo
-            chENS.Titles(0).Text = "Alternativa: " & alternativo
-            chConsumo.Titles(0).Text = "Alternativa: " & alternativo
-            chGeneracion.Titles(0).Text = "Alternativa: " & alternativo
+                XtraTabControl1.SelectedTabPage = XtraTabPageBeneficios
+                chBeneficio.Titles(0).Text = "Alternativa: " & alternativo
+                chENS.Titles(0).Text = "Alternativa: " & alternativo
+                chConsumo.Titles(0).Text = "Alternativa: " & alternativo
+                chGeneracion.Titles(0).Text = "Alternativa: " & alternativo
 
-            If (Not RunAnonimo) Then
-                AdministradorDeRibbon.HabilitarModoAnalisis()
-            End If
+                If (Not RunAnonimo) Then
+                    AdministradorDeRibbon.HabilitarModoAnalisis()
+                End If
 
-            SplashScreenManager.CloseDefaultWaitForm()
+                SplashScreenManager.CloseDefaultWaitForm()
+            Catch ex As Exception
+                SplashScreenManager.CloseDefaultWaitForm()
+                MsgBox("Cargar simulaciones: " & ex.Message, MsgBoxStyle.Critical)
+            End Try
 
         End If
 

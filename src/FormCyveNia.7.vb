@@ -126,42 +126,47 @@ Partial Public Class FormCyveNia
         ' Both files must exist. If either is missing, a message names it and nothing is loaded.
         If IO.File.Exists(VMdbFileCasoBase) And IO.File.Exists(VMdbFileAlternativo) Then
             SplashScreenManager.ShowDefaultWaitForm(, )
-            Dim AnalisisR21 As analisis
-            Dim DsTOTCasoBase As New ds
-            Dim DsTOTAlternativo As New ds
-            Dim DsTOTAnalisis As New ds
-            CargarDsTOTDeArchivo(DsTOTCasoBase, VMdbFileCasoBase)
-            CargarDsTOTDeArchivo(DsTOTAlternativo, VMdbFileAlternativo)
-            ' Results are written into DsTOTAnalisis.RTOTR21 and IdBhR21. A new ds is created on
-            ' each run, so earlier analyses are not mixed in.
-            AnalisisR21 = New analisis(DsTOTCasoBase.RTOTR21, DsTOTAlternativo.RTOTR21, DsTOTAnalisis.RTOTR21, Cost)
-            AnalisisR21.ArmaComparaCasos()
-            AnalisisR21.CargaAnalisisROWs()
-            ' Each normaliza step comes before the CalculaPE call that fills IdBhR21 from it, and
-            ' these pairs are kept in this order.
-            AnalisisR21.normalizaANALISIS()
-            AnalisisR21.CalculaPE(DsTOTAnalisis.IdBhR21)
-            AnalisisR21.normalizaFALLA()
-            AnalisisR21.CalculaPEFalla(DsTOTAnalisis.IdBhR21)
-            AnalisisR21.normalizaTerEnergia()
-            AnalisisR21.CalculaPEFterEnergia(DsTOTAnalisis.IdBhR21)
+            Try
+                Dim AnalisisR21 As analisis
+                Dim DsTOTCasoBase As New ds
+                Dim DsTOTAlternativo As New ds
+                Dim DsTOTAnalisis As New ds
+                CargarDsTOTDeArchivo(DsTOTCasoBase, VMdbFileCasoBase)
+                CargarDsTOTDeArchivo(DsTOTAlternativo, VMdbFileAlternativo)
+                ' Results are written into DsTOTAnalisis.RTOTR21 and IdBhR21. A new ds is created on
+                ' each run, so earlier analyses are not mixed in.
+                AnalisisR21 = New analisis(DsTOTCasoBase.RTOTR21, DsTOTAlternativo.RTOTR21, DsTOTAnalisis.RTOTR21, Cost)
+                AnalisisR21.ArmaComparaCasos()
+                AnalisisR21.CargaAnalisisROWs()
+                ' Each normaliza step comes before the CalculaPE call that fills IdBhR21 from it, and
+                ' these pairs are kept in this order.
+                AnalisisR21.normalizaANALISIS()
+                AnalisisR21.CalculaPE(DsTOTAnalisis.IdBhR21)
+                AnalisisR21.normalizaFALLA()
+                AnalisisR21.CalculaPEFalla(DsTOTAnalisis.IdBhR21)
+                AnalisisR21.normalizaTerEnergia()
+                AnalisisR21.CalculaPEFterEnergia(DsTOTAnalisis.IdBhR21)
 
-            gcR21BindingSource.DataSource = DsTOTAnalisis.RTOTR21
-            pvR21BindingSource.DataSource = DsTOTAnalisis.IdBhR21
+                gcR21BindingSource.DataSource = DsTOTAnalisis.RTOTR21
+                pvR21BindingSource.DataSource = DsTOTAnalisis.IdBhR21
 
-            ' All four pivot views bind to the same IdBhR21 table and differ only in the fields
-            ' they show.
-            pvBeneficiosBindingSource.DataSource = DsTOTAnalisis.IdBhR21
-            pvENSBindingSource.DataSource = DsTOTAnalisis.IdBhR21
-            pvGeneracionBindingSource.DataSource = DsTOTAnalisis.IdBhR21
-            pvConsumoBindingSource.DataSource = DsTOTAnalisis.IdBhR21
+                ' All four pivot views bind to the same IdBhR21 table and differ only in the fields
+                ' they show.
+                pvBeneficiosBindingSource.DataSource = DsTOTAnalisis.IdBhR21
+                pvENSBindingSource.DataSource = DsTOTAnalisis.IdBhR21
+                pvGeneracionBindingSource.DataSource = DsTOTAnalisis.IdBhR21
+                pvConsumoBindingSource.DataSource = DsTOTAnalisis.IdBhR21
 
-            XtraTabControl1.SelectedTabPage = XtraTabPageBeneficios
-            If Not RunAnonimo Then
-                AdministradorDeRibbon.HabilitarModoAnalisis()
-            End If
-            ' The wait form is shown only inside this If, so it is closed here too.
-            SplashScreenManager.CloseDefaultWaitForm()
+                XtraTabControl1.SelectedTabPage = XtraTabPageBeneficios
+                If Not RunAnonimo Then
+                    AdministradorDeRibbon.HabilitarModoAnalisis()
+                End If
+                ' The wait form is shown only inside this If, so it is closed here too.
+                SplashScreenManager.CloseDefaultWaitForm()
+            Catch ex As Exception
+                SplashScreenManager.CloseDefaultWaitForm()
+                MsgBox("Cargar simulaciones: " & ex.Message, MsgBoxStyle.Critical)
+            End Try
         End If
     End Sub
 
@@ -439,7 +444,7 @@ Public Class AdministradorDeGrillas
             ' SelectAll replaces the user's current selection, so the whole view is copied.
             activeGridView.SelectAll()
             activeGridView.CopyToClipboard()
-            DevExpress.XtraSplashScreen.SplashScreenManager.CloseDefaultSplashScreen()
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseDefaultWaitForm()
         End If
     End Sub
 

@@ -92,7 +92,6 @@ Public Class LeeArchivos
                     mibh(nbh) = CInt(sline)
                 Else
                     VSL.Rows.Clear()
-                    VSL.Reset()
                     ssplit = Split(sline, ";")
                     For c As Integer = 0 To UBound(ssplit)
                         Dim rVSL As ds.VSLRow = VSL.NewVSLRow
@@ -366,6 +365,7 @@ terminar:   sr.Dispose()
 
                     End If
                 Loop
+                srt.Close()
             Catch ex As Exception
                 MsgBox(Err.Description)
             End Try
@@ -429,6 +429,7 @@ terminar:   sr.Dispose()
 
                     End If
                 Loop
+                srt.Close()
             Catch ex As Exception
                 MsgBox(Err.Description)
             End Try
@@ -469,10 +470,12 @@ terminar:   sr.Dispose()
                     rtotr.ItemArray = SA
                     tb.AddRTOTRow(rtotr)
                 Catch ex As Exception
-                    rtotr.Delete()
+                    ' Only a row of this line is dropped, never one added before it.
+                    If rtotr.RowState <> DataRowState.Added Then rtotr.Delete()
                 End Try
             Loop
             tb.EndLoadData()
+            sr.Close()
 
         Else
             MsgBox("No encontre archivo " & archivo)
@@ -511,10 +514,12 @@ terminar:   sr.Dispose()
                     rtotr.ItemArray = SA
                     tb.AddRTOTRow(rtotr)
                 Catch ex As Exception
-                    rtotr.Delete()
+                    ' Only a row of this line is dropped, never one added before it.
+                    If rtotr.RowState <> DataRowState.Added Then rtotr.Delete()
                 End Try
             Loop
             tb.EndLoadData()
+            sr.Close()
 
         Else
             MsgBox("No encontre archivo " & archivo)

@@ -591,6 +591,8 @@ Public Class Reportes
                 End If
             Next valor
             ' The last series is never followed by a week 1, so it is written here after the loop.
+            ' With no entries there is no series to write.
+            If IsNothing(encabezado) Then Exit Sub
             For j = 0 To 4
                 Dim r As ds.RTOT_REPRow = TablaReportes.NewRTOT_REPRow
                 r.BTipo = encabezado.btipo
@@ -934,6 +936,8 @@ Public Class Reportes
                     ultimaSE = valor.se
                 End If
             Next valor
+            ' With no entries there is no series to write.
+            If IsNothing(encabezado) Then Exit Sub
             For j = 0 To 4
                 Dim r As ds.RTOT_REPRow = TablaReportes.NewRTOT_REPRow
                 r.BTipo = encabezado.btipo
@@ -1263,6 +1267,8 @@ Public Class Reportes
                 End If
             Next valor
             ' The last series is never followed by a week 1, so it is written here after the loop.
+            ' With no entries there is no series to write.
+            If IsNothing(encabezado) Then Exit Sub
             For j = 0 To 4
                 Dim r As ds.RTOT_REPRow = TablaReportes.NewRTOT_REPRow
                 r.BTipo = encabezado.btipo

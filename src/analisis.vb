@@ -116,10 +116,11 @@ Public Class analisis
                 r3.PE = -1
                 dif.AddRTOTR21Row(r3)
             Else
-                ' The box has only an OK button, so this always exits. Rows already added stay in
-                ' dif, and EndLoadData is not called.
+                ' The box has only an OK button. The exception stops the caller, which would
+                ' otherwise go on with the rows already added to dif.
+                dif.EndLoadData()
                 If MsgBox("Error. Finalizando proceso.", MsgBoxStyle.Critical) = MsgBoxResult.Ok Then
-                    Exit Sub
+                    Throw New InvalidOperationException("Falta en el caso alternativo: " & r1.Tipo & " " & r1.Id1 & " " & r1.Anio & " " & r1.Izz)
                 End If
             End If
         Next
@@ -331,15 +332,19 @@ Public Class analisis
             End If
         Next
 
-        ' The last group is saved here without the size check. If there are no elements, R1 is
-        ' Nothing when GuardaPE runs.
-        If NZZ > 36 Then
-            p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
-        Else
-            p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
-        End If
+        ' The last group is saved here with the same size check. With no elements id is still -1
+        ' and nothing is saved.
+        If id = NZZ - 1 Then
+            If NZZ > 36 Then
+                p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
+            Else
+                p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
+            End If
 
-        GuardaPE(R1, p, tb)
+            GuardaPE(R1, p, tb)
+        ElseIf id <> -1 Then
+            MsgBox("Error. Finalizando proceso.", MsgBoxStyle.Critical)
+        End If
 
     End Sub
 
@@ -383,13 +388,17 @@ Public Class analisis
             End If
         Next
 
-        If NZZ > 36 Then
-            p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
-        Else
-            p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
-        End If
+        If id = NZZ - 1 Then
+            If NZZ > 36 Then
+                p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
+            Else
+                p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
+            End If
 
-        GuardaPE(R1, p, tb)
+            GuardaPE(R1, p, tb)
+        ElseIf id <> -1 Then
+            MsgBox("Error. Finalizando proceso.", MsgBoxStyle.Critical)
+        End If
 
     End Sub
 
@@ -433,13 +442,17 @@ Public Class analisis
             End If
         Next
 
-        If NZZ > 36 Then
-            p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
-        Else
-            p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
-        End If
+        If id = NZZ - 1 Then
+            If NZZ > 36 Then
+                p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
+            Else
+                p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
+            End If
 
-        GuardaPE(R1, p, tb)
+            GuardaPE(R1, p, tb)
+        ElseIf id <> -1 Then
+            MsgBox("Error. Finalizando proceso.", MsgBoxStyle.Critical)
+        End If
 
     End Sub
 

@@ -39,6 +39,7 @@ Public Class config
         Try
             TBparam.WriteXml(sArch)
         Catch ex As Exception
+            MsgBox("GUARDAR CONFIG " + ex.Message)
         End Try
     End Sub
 

@@ -51,6 +51,7 @@ Public Class rtotxs
 
         ' A field flagged "+" is collapsed to "---". Rows that differ only in collapsed fields
         ' build the same sid, so their weekly values add up in the dictionary below.
+        If fbtipo = "+" Then btipo = "---"
         If ftipo = "+" Then tipo = "---"
         If fid1 = "+" Then id1 = "---"
         If fid2 = "+" Then id2 = "---"
@@ -71,7 +72,7 @@ Public Class rtotxs
                     ' characters are "SE07". se = 12 gives "SE12".
                     rt.valor += rtot("SE" & Right("00" & se, 2)) * tcv
                 Else
-                    rt = New rtotx(btipo, tipo, id1, id2, id3, var, uni, rcal, caso, anio, se, bh, izz, rtot("SE" & Right("00" & se, 2)) * tcv, "-")
+                    rt = New rtotx(btipo, tipo, id1, id2, id3, var, uni, rcal, caso, anio, se, bh, izz, rtot("SE" & Right("00" & se, 2)) * tcv, -1)
                     RTOTXs.Add(rt.sid, rt)
                 End If
             End If

@@ -69,6 +69,31 @@ Public Class AnalisisTests
     End Sub
 
     ''' <summary>
+    ''' Data the comparison cannot take: cases with no failure or thermal rows give no rows; a base
+    ''' row missing from the alternative is reported and stops the job.
+    ''' </summary>
+    <Fact>
+    Public Sub ComparisonStopsOnIncompleteData()
+        Dim base As New ds, alternativa As New ds, vacio As New ds
+        For z As Short = 1 To 5
+            FilaR21(base, 1, z, "HID", "HIDA01", "A01", "ENERGIA", "GWh", 10)
+            FilaR21(alternativa, 2, z, "HID", "HIDA01", "A01", "ENERGIA", "GWh", 10)
+        Next
+        Comparar(base, alternativa, vacio)
+        Assert.Empty(vacio.IdBhR21)
+
+        For z As Short = 1 To 5
+            FilaR21(base, 1, z, "FAL", "FAL", "-", "ENERGIA", "GWh", 10 * z)
+            If z < 5 Then FilaR21(alternativa, 2, z, "FAL", "FAL", "-", "ENERGIA", "GWh", 8 * z)
+        Next
+        Aislado(Sub(corrida)
+                    Using Responder("OK")
+                        Assert.Throws(Of InvalidOperationException)(Sub() Comparar(base, alternativa, New ds))
+                    End Using
+                End Sub)
+    End Sub
+
+    ''' <summary>
     ''' The comparison job's steps on a base and an alternative, saved and opened as R21 bases.
     ''' </summary>
     Private Shared Function Comparar(ByVal base As ds, ByVal alternativa As ds, ByVal dsAnalisis As ds) As analisis

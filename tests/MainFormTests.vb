@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ''' <summary>
 ''' The main form under Xvfb, started as the program starts it.
 ''' </summary>
@@ -91,6 +93,152 @@ Public Class MainFormTests
                     Assert.True(f.BarCheckItemCasoBase.Checked)
                     AbrirBaseSinResultados(f)
                     Assert.Equal(2, CInt(f.BarEditCaso.EditValue))
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' J22: balance PE with no base open (no reports yet, no rows), then "Cerrar VMdb" and "Calcular
+    ''' PE": the reports are made again, empty, with no error.
+    ''' </summary>
+    <Fact>
+    Public Sub PercentileReportsRunWithNoBaseAndAfterClosing()
+        Aislado(Sub(corrida)
+                    Dim f = FormIniciado()
+                    f.BarButtonBalancePE.PerformClick()
+                    Assert.Empty(DirectCast(f.gc1BindingSource.DataSource, ds.RTOT_REPDataTable))
+                    f.BarButtonCerrarVMdb.PerformClick()
+                    f.BarButtonCalculaPE.PerformClick()
+                    Assert.Empty(DirectCast(f.gc1BindingSource.DataSource, ds.RTOT_REPDataTable))
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The pmargo editor: with no base open it says so; with one open it shows pmargo once, however
+    ''' often it is opened.
+    ''' </summary>
+    <Fact>
+    Public Sub ParameterEditorShowsPmargoOnce()
+        Aislado(Sub(corrida)
+                    Dim f = FormIniciado()
+                    f.config.xPlanDir = XPlantillas
+                    Using Responder("OK")
+                        f.BarButtonItem6.PerformClick()
+                    End Using
+                    AbrirBaseSinResultados(f)
+                    f.BarButtonItem6.PerformClick()
+                    f.BarButtonItem6.PerformClick()
+                    Dim primera = IO.File.ReadAllLines(IO.Path.Combine(Muestras, "pmargo"))(0)
+                    Assert.Equal(2, f.RichEditControl1.Text.Split({primera}, StringSplitOptions.None).Length)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' J21: "Abrir VMdb21", Yes to saving under another name, and the same file picked: the base
+    ''' opens and its file stays.
+    ''' </summary>
+    <Fact>
+    Public Sub SavingTheBaseUnderItsOwnNameKeepsIt()
+        Aislado(Sub(corrida)
+                    Dim f = FormIniciado()
+                    f.config.xPlanDir = XPlantillas
+                    Dim d As New ds
+                    Call New AdministradorArchivos(f).LeeDatosDesdeCarpeta(d, Muestras)
+                    Dim carpeta = CarpetaTemp()
+                    Dim archivo = IO.Path.Combine(carpeta, "C2.VMdb21")
+                    Call New BaseR21(archivo, d).Guardar()
+                    Using Responder(archivo, "Yes", archivo, "OK")
+                        f.BarAbrirVMdb21.PerformClick()
+                    End Using
+                    Assert.True(IO.File.Exists(archivo))
+                    Assert.Equal(archivo, f.BarStaticVMdb.Caption)
+                    IO.Directory.Delete(carpeta, True)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A file that is not a saved base, opened as a PE base or as the comparison's alternative (J25,
+    ''' anonymous), is reported and leaves nothing behind.
+    ''' </summary>
+    <Fact>
+    Public Sub CorruptFilesAreReportedOnOpen()
+        Aislado(Sub(corrida)
+                    Dim f = FormIniciado()
+                    f.config.xPlanDir = XPlantillas
+                    Dim roto = IO.Path.Combine(corrida, "roto.VMdbPE")
+                    IO.File.WriteAllText(roto, "no es gzip")
+                    Using Responder(roto, "OK")
+                        f.BarButtonAbrirVMdbPE.PerformClick()
+                    End Using
+                    Assert.False(f.RibbonPageGroupAnalisis.Visible)
+
+                    Dim alternativa = IO.Path.Combine(corrida, "roto.VMdb21")
+                    IO.File.Copy(roto, alternativa)
+                    Using Responder("Alternativa", alternativa, "Aceptar", "OK")
+                        f.BarButtonCargarSimulaciones.PerformClick()
+                    End Using
+                    Assert.NotSame(f.XtraTabPageBeneficios, f.XtraTabControl1.SelectedTabPage)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' J3 and J23: a base saved to a folder that refuses the file is reported, and the results stay
+    ''' loaded.
+    ''' </summary>
+    <Fact>
+    Public Sub SavingWhereTheFileIsRefusedKeepsTheResults()
+        Aislado(Sub(corrida)
+                    Dim f = FormIniciado()
+                    f.config.xPlanDir = XPlantillas
+                    f.BarButtonItemAbrirCasoBase.PerformClick()
+                    f.BarButtonVerResultados.PerformClick()
+                    Dim filas = DirectCast(f.gc1BindingSource.DataSource, ds.RTOTDataTable).Count
+                    Using Responder("/proc/cyvenia.VMdb", "OK")
+                        f.BarButtonGuardarVMdb.PerformClick()
+                    End Using
+                    Using Responder("/proc/cyvenia.VMdbPE", "OK")
+                        f.BarButtonGuardarVMdbPE.PerformClick()
+                    End Using
+                    f.BarButtonVerResultados.PerformClick()
+                    Assert.Equal(filas, DirectCast(f.gc1BindingSource.DataSource, ds.RTOTDataTable).Count)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' J21: a Res. 21 run whose base can no longer be saved (its folder is gone) is reported, and the
+    ''' results are read from the case folder again afterwards.
+    ''' </summary>
+    <Fact>
+    Public Sub FailedResolution21RunKeepsTheCaseFolder()
+        Aislado(Sub(corrida)
+                    Dim f = FormIniciado()
+                    f.config.xPlanDir = XPlantillas
+                    f.BarButtonItemAbrirCasoBase.PerformClick()
+                    AbrirBaseSinResultados(f)
+                    ' The form reads sem_mes.txt beside the program at start, here the test runner's folder.
+                    Dim archivos = DirectCast(GetType(FormCyveNia).GetField("AdministradorArchivos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), AdministradorArchivos)
+                    archivos.SEMEs = New AdministradorArchivos.semmes(XPlantillas)
+                    Dim lector = DirectCast(GetType(FormCyveNia).GetField("LeeArchivos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), LeeArchivos)
+                    Dim carpeta = lector.path
+                    Using Responder("OK")
+                        f.BarButtonCorreMargoR21.PerformClick()
+                    End Using
+                    Assert.Equal(carpeta, lector.path)
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' J25 (internal mode, "5 izz"): accepting the comparison dialog without picking a base keeps the
+    ''' base case the job passed, in the templates folder.
+    ''' </summary>
+    <Fact>
+    Public Sub ComparisonDialogKeepsThePassedBaseCase()
+        Aislado(Sub(corrida)
+                    Dim f = FormIniciado()
+                    f.config.xPlanDir = XPlantillas
+                    Dim dialogo As New CargarSimulacionesVMdb21(f.config, "C1-5izz.VMdb21", " ", New costo(1500, 5.2, 120, 250, 300), False)
+                    dialogo.Show()
+                    dialogo.SimpleButton3.PerformClick()
+                    Assert.Equal(XPlantillas & "C1-5izz.VMdb21", dialogo.casobase)
                 End Sub)
     End Sub
 End Class

@@ -55,6 +55,8 @@ Public Class PathsTests
                         Assert.Equal(r.archivo, leido.DATOS.FindBynombre(r.nombre).archivo)
                     Next
                     Assert.Null(leido.DATOS.FindBynombre("notas"))
+                    Assert.True(Libre(IO.Path.Combine(corrida, "notas")))
+                    Assert.True(Libre(IO.Path.Combine(corrida, "pmargo")))
                 End Sub)
     End Sub
 
@@ -95,6 +97,36 @@ Public Class PathsTests
                     Assert.Equal("GEN", d.RTOT.Single(Function(r) r.VAR = "POT").BTipo)
                     Assert.Equal("---", d.RTOT.Single(Function(r) r.Tipo = "MER").BTipo)
                     Assert.Equal(60.5F, d.RTOT.Single(Function(r) r.Tipo = "MER").SE52)
+                    Assert.True(Libre(IO.Path.Combine(report, "C001_2017rtot.csv")))
+
+                    ' report/sini.csv (Recargar): the plant list line fills VSL as in C001_sini.csv.
+                    IO.File.Copy(IO.Path.Combine(report, "C001_sini.csv"), IO.Path.Combine(report, "sini.csv"))
+                    Dim d2 As New ds
+                    Call New LeeArchivos(caso).Recargar(caso, New Periodo(2017, 1, 2017, 52), d2)
+                    Assert.Equal({"HIDA01", "HIDB02", "X"}, d2.VSL.Select(Function(r) r.ASL))
                 End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' J17: report/gendm.csv (and GENTH.csv, read the same way): a line with too few fields is left
+    ''' out and the line before it kept; the file is closed after the read.
+    ''' </summary>
+    <Fact>
+    Public Sub DemandFileKeepsTheLinesBeforeABadOne()
+        Dim caso = CarpetaTemp()
+        Dim report = IO.Path.Combine(caso, "report")
+        IO.Directory.CreateDirectory(report)
+        For Each archivo In {"gendm.csv", "GENTH.csv"}
+            IO.File.WriteAllText(IO.Path.Combine(report, archivo), LineaRtot(1, "DEM", "TOT", "ENERGIA", "GWh", "5") & vbLf & "1;2017;2;DEM" & vbLf)
+        Next
+        Dim la As New LeeArchivos(caso)
+        Dim demanda As New ds.RTOTDataTable, generacion As New ds.RTOTDataTable
+        la.leeGENDM(demanda)
+        la.leeGENTH(generacion)
+        Assert.Equal(5.0F, demanda.Single().SE01)
+        Assert.Equal(5.0F, generacion.Single().SE52)
+        Assert.True(Libre(IO.Path.Combine(report, "gendm.csv")))
+        Assert.True(Libre(IO.Path.Combine(report, "GENTH.csv")))
+        IO.Directory.Delete(caso, True)
     End Sub
 End Class

@@ -133,6 +133,19 @@ Friend Module Prueba
         Return d
     End Function
 
+    ''' <summary>
+    ''' True when no reader of the program holds the file open (Mono keeps file sharing within the
+    ''' process as Windows does).
+    ''' </summary>
+    Friend Function Libre(ByVal archivo As String) As Boolean
+        Try
+            IO.File.Open(archivo, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Dispose()
+            Return True
+        Catch ex As IO.IOException
+            Return False
+        End Try
+    End Function
+
     Friend Function Semana(ByVal r As DataRow, ByVal s As Integer) As Single
         Return CSng(r(FuncionesGenerales.NombreSE(s)))
     End Function
@@ -155,7 +168,8 @@ Friend Module Prueba
                                        dialogo.Controls.OfType(Of Windows.Forms.ComboBox).First(Function(c) c.DropDownStyle = Windows.Forms.ComboBoxStyle.DropDown).Text = respuesta
                                        boton = botones.First(Function(b) b.Text = "Open" OrElse b.Text = "Save")
                                    End If
-                                   boton.PerformClick()
+                                   ' Clicked once this tick is over, so a window the click opens is answered too.
+                                   dialogo.BeginInvoke(New Action(AddressOf boton.PerformClick))
                                End Sub
         reloj.Start()
         Return reloj

@@ -49,6 +49,9 @@ Namespace DevExpress.XtraSplashScreen
         Public Shared Sub CloseDefaultSplashScreen()
         End Sub
 
+        Public Shared Sub CloseForm(ByVal throwExceptionIfAlreadyClosed As Boolean)
+        End Sub
+
         Public Sub CloseWaitForm()
         End Sub
     End Class

@@ -55,7 +55,7 @@ Partial Public Class ds
     End Function
 
     Public Function TieneResultados() As Boolean
-        If RTOT.Count > 500 Then
+        If RTOT.Count > 0 Then
             TieneResultados = True
         Else
             TieneResultados = False

@@ -96,9 +96,8 @@ Public Class rtotxs
         Dim uni As String = rtot.UNI
         Dim rcal As String = rtot.RCAL
         Dim bh As String = rtot.Banda
-        ' PE becomes text with a percent sign, for example 90 gives "90%". This overload checks no
-        ' period, so all 52 weeks are added.
-        Dim PE As String = rtot.PE.ToString & "%"
+        ' This overload checks no period, so all 52 weeks are added.
+        Dim PE As Integer = rtot.PE
 
 
         For se As Integer = 1 To 52

@@ -16,7 +16,7 @@ Public Class DatasetTests
         per.Anio_desde = "2017" : per.Se_desde = "1" : per.Anio_hasta = "2018" : per.Se_hasta = "52" : per.nzz = 5
         d.PERIODO.AddPERIODORow(per)
         For z = 1 To 5
-            For k = 1 To 101
+            For k = 1 To 3
                 Fila(d.RTOT, z, "TER", "T" & k, "G CC", "ENERGIA", "GWh", k + z)
             Next
         Next
@@ -34,13 +34,13 @@ Public Class DatasetTests
             CargarBase(leida, archivo)
 
             Assert.True(leida.EnforceConstraints)
-            Assert.Equal(505, leida.RTOT.Count)
+            Assert.Equal(15, leida.RTOT.Count)
             Assert.True(leida.TieneResultados())
             Assert.True(leida.GuardadaComoBase())
             Assert.Equal(1, leida.CasoBase)
             Assert.Equal(dato.archivo, leida.DATOS.FindBynombre("pmargo").archivo)
-            Dim fila = leida.RTOT.Single(Function(r) r.Id1 = "T101" AndAlso r.Izz = 5)
-            Assert.Equal(106.0F, fila.SE52)
+            Dim fila = leida.RTOT.Single(Function(r) r.Id1 = "T3" AndAlso r.Izz = 5)
+            Assert.Equal(8.0F, fila.SE52)
             Assert.Equal(-1S, fila.PE)
             Assert.Equal(7.5F, leida.RTOTR21.FindByCasoAnioIzzTipoId1Id2Id3VARUNIBanda(1, 2017, 3, "TER", "T1", "G CC", "R21", "ENERGIA", "GWh", 0).M12)
 

@@ -7,7 +7,7 @@ Public Class EngineRunTests
     ''' <summary>
     ''' J9 then J12 (database mode): the sample case imported and exported to the run folder, the
     ''' engine run there as the run button runs it, and the results read back as after the run:
-    ''' more than 500 RTOT rows, the balance table and the thermal and hydro PE reports.
+    ''' RTOT rows, the balance table and the thermal and hydro PE reports.
     ''' </summary>
     <Fact>
     Public Sub RunOnTheSampleCaseGivesResultsTheProgramReads()

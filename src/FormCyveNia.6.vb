@@ -538,7 +538,6 @@ Partial Public Class FormCyveNia
 
             SplashScreenManager.ShowDefaultWaitForm()
             Try
-
                 Dim dsCasoBase As New ds
                 Dim dsAlternativo As New ds
                 Dim dsAnalisis As New ds

@@ -338,11 +338,12 @@ Partial Public Class FormCyveNia
         Dim s As String
 
         ' Needs a file named exactly "pmargo" in DATOS.
-        If IsNothing(Dstot.DATOS.FindBynombre("pmargo")) Then
+        Dim pmargo As ds.DATOSRow = Dstot.DATOS.FindBynombre("pmargo")
+        If IsNothing(pmargo) Then
             MsgBox("No se encuentra pmargo", vbCritical)
             Exit Sub
         End If
-        s = Dstot.DATOS.FindBynombre("pmargo").archivo
+        s = pmargo.archivo
 
         Me.RibbonPageTxt.Visible = True
         Me.RibbonPageCSV.Visible = False

@@ -210,8 +210,7 @@ Partial Public Class FormCyveNia
         Try
             Dim status(0) As Double
             Me.XtraTabControl1.SelectedTabPage = Me.XtraTabPageConsola
-            ' The logger is finalised on both the normal and the exception path; the exception
-            ' itself is not reported.
+            ' The logger is finalised on both the normal and the exception path.
             DECLARACIONESDLL.LOGGER_mp_inicializarlogger(w_logger)
             w_corrida = 1
             Call CallMargo.LlamarAAJGAS()
@@ -237,6 +236,7 @@ Partial Public Class FormCyveNia
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
         Catch ex As Exception
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
+            MsgBox("Error Correr GENHY: " & ex.Message, vbCritical)
         End Try
 
     End Sub
@@ -254,6 +254,7 @@ Partial Public Class FormCyveNia
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
         Catch ex As Exception
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
+            MsgBox("Error Correr GenEO: " & ex.Message, vbCritical)
         End Try
 
     End Sub
@@ -293,6 +294,7 @@ Partial Public Class FormCyveNia
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
         Catch ex As Exception
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
+            MsgBox("Error Correr GENTH: " & ex.Message, vbCritical)
         End Try
     End Sub
 

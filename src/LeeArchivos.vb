@@ -367,6 +367,7 @@ terminar:   sr.Dispose()
                 Loop
                 srt.Close()
             Catch ex As Exception
+                If Not IsNothing(srt) Then srt.Close()
                 MsgBox(Err.Description)
             End Try
         Next
@@ -431,6 +432,7 @@ terminar:   sr.Dispose()
                 Loop
                 srt.Close()
             Catch ex As Exception
+                If Not IsNothing(srt) Then srt.Close()
                 MsgBox(Err.Description)
             End Try
         Next

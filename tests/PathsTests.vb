@@ -67,7 +67,7 @@ Public Class PathsTests
     ''' <summary>
     ''' J18: LeeSINI and leearchivo read report/C001_sini.csv and report/C001_2017rtot.csv under
     ''' their path: period, scenarios (also in the form's scenario list), plants, and the rows, with
-    ''' scenario 0 left out and each GWh row given its MW twin.
+    ''' scenario 0 left out and each GWh row given its MW twin; the file is closed after the read.
     ''' </summary>
     <Fact>
     Public Sub ResultFilesAreReadUnderTheCasePath()
@@ -97,6 +97,12 @@ Public Class PathsTests
                     Assert.Equal("GEN", d.RTOT.Single(Function(r) r.VAR = "POT").BTipo)
                     Assert.Equal("---", d.RTOT.Single(Function(r) r.Tipo = "MER").BTipo)
                     Assert.Equal(60.5F, d.RTOT.Single(Function(r) r.Tipo = "MER").SE52)
+                    Assert.True(Libre(IO.Path.Combine(report, "C001_2017rtot.csv")))
+                    ' A line that is not a result row is reported, and the year's file is closed all the same.
+                    IO.File.AppendAllText(IO.Path.Combine(report, "C001_2017rtot.csv"), "1;2017;x" & vbLf)
+                    Using Responder("OK")
+                        la.leearchivo(New ds)
+                    End Using
                     Assert.True(Libre(IO.Path.Combine(report, "C001_2017rtot.csv")))
 
                     ' report/sini.csv (Recargar): the plant list line fills VSL as in C001_sini.csv.

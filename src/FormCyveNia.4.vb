@@ -352,6 +352,8 @@ Partial Public Class FormCyveNia
         Me.TabEditTXT.PageVisible = True
         Me.TabEdit.SelectedTabPage = Me.TabEditTXT
         Me.ribbonControl.SelectedPage = Me.RibbonPageTxt
+        ' Guardar TXT saves under the tab's name.
+        Me.TabEditTXT.Text = "pmargo"
 
         RichEditControl1.ReadOnly = False
         RichEditControl1.Document.BeginUpdate()

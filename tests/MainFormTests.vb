@@ -114,7 +114,7 @@ Public Class MainFormTests
 
     ''' <summary>
     ''' The pmargo editor: with no base open it says so; with one open it shows pmargo once, however
-    ''' often it is opened.
+    ''' often it is opened, and saves an edit to pmargo.
     ''' </summary>
     <Fact>
     Public Sub ParameterEditorShowsPmargoOnce()
@@ -129,6 +129,14 @@ Public Class MainFormTests
                     f.BarButtonItem6.PerformClick()
                     Dim primera = IO.File.ReadAllLines(IO.Path.Combine(Muestras, "pmargo"))(0)
                     Assert.Equal(2, f.RichEditControl1.Text.Split({primera}, StringSplitOptions.None).Length)
+                    ' An edit saved with Guardar TXT goes to pmargo (the base's folder is gone, so
+                    ' saving the base is reported).
+                    f.RichEditControl1.Document.AppendText("* editado")
+                    Using Responder("OK")
+                        f.BarButtonSaveTXT.PerformClick()
+                    End Using
+                    Dim datos = DirectCast(GetType(FormCyveNia).GetField("DsTOT", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ds).DATOS
+                    Assert.EndsWith("* editado", datos.FindBynombre("pmargo").archivo)
                 End Sub)
     End Sub
 

@@ -329,6 +329,7 @@ Partial Public Class FormCyveNia
         actual_t = DateAndTime.Timer
 
         ' Reloads results from the files already on disk without running the model again.
+        If Not IO.Directory.Exists(LeeArchivos.path & "/report") Then MsgBox("No encontre directorio " & LeeArchivos.path & "/report") : Exit Sub
         LimpiarDsTOT()
         Reportes = Nothing
         Reportes = New Reportes(DsTOT.RTOT_REP)
@@ -697,8 +698,9 @@ Partial Public Class FormCyveNia
 
         keyPV = "Balance GWh"
         If Not PVDTXs.ContainsKey(keyPV) Then
-            rtotx = New rtotxs
             ' Needs Reportes from a model run or an RTOT load. Before either, Reportes is Nothing.
+            If IsNothing(Reportes) Then MsgBox("No haya Balances para mostar") : Exit Sub
+            rtotx = New rtotxs
             rtotx.CargaGWhBalance(Reportes.Bal, periodoActual)
             PVDTXs.Add(keyPV, rtotx)
         End If

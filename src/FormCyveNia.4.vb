@@ -429,7 +429,7 @@ Partial Public Class FormCyveNia
                     Consola.EscribirLinea(filename & ": " & "<FIN exportar datos y leer SINI VMdb>" & CInt(Math.Round(DateAndTime.Timer - inicio, 1)) & " seg")
                     ArmarTreeListAnalisis(DsTOT)
                     Consola.EscribirLinea(filename & ": " & "<FIN armar treelist Analisis>" & CInt(Math.Round(DateAndTime.Timer - inicio, 1)) & " seg")
-                    Reportes = New Reportes()
+                    Reportes = New Reportes(DsTOT.RTOT_REP)
                     Reportes.Bal.LlenaBalances(DsTOT)
                     Reportes.Bal.LlenaTabla()
                     Consola.EscribirLinea(filename & ": " & "<balance>" & CInt(Math.Round(DateAndTime.Timer - inicio, 1)) & " seg")
@@ -460,6 +460,9 @@ Partial Public Class FormCyveNia
             Dstot.Dispose()
         End If
         DsTOT = New ds
+        ' Views and reports built from the old dataset are dropped with it.
+        PVDTXs.Clear()
+        Reportes = Nothing
     End Sub
 
 
@@ -527,8 +530,9 @@ finxml:
         ' Same per-name cache as the other views: the balance table is built only on the first
         ' click.
         If Not PVDTXs.ContainsKey(cad) Then
-            rt = New rtotxs()
             ' Needs Reportes.Bal; BarAbrirVMdb fills it only when the opened file has results.
+            If IsNothing(Reportes) Then MsgBox("No haya Balances para mostar") : Exit Sub
+            rt = New rtotxs()
             rt.CargaMWBalanceBH0(Reportes.Bal, periodoActual)
             PVDTXs.Add(cad, rt)
 
@@ -553,6 +557,7 @@ finxml:
         Dim rt As rtotxs
         Dim s As String
         If Not PVDTXs.ContainsKey(cad) Then
+            If IsNothing(Reportes) Then MsgBox("No haya Balances para mostar") : Exit Sub
             rt = New rtotxs()
             rt.CargaMWBalanceBH14(Reportes.Bal, periodoActual)
             PVDTXs.Add(cad, rt)

@@ -188,7 +188,7 @@ Partial Public Class FormCyveNia
                 FreeMemory.FlushMemory()
             End If
         End If
-        If IsNothing(Reportes) Then Reportes = New Reportes
+        If IsNothing(Reportes) Then Reportes = New Reportes(DsTOT.RTOT_REP)
         Reportes.Bal.LlenaBalances(DsTOT)
         ' BeginLoadData suspends notifications, index upkeep and constraints while the tables are
         ' filled. EndLoadData turns them back on after both reports have been added.
@@ -365,7 +365,7 @@ Partial Public Class FormCyveNia
             gc1.RefreshDataSource()
             XtraTabControl1.SelectedTabPage = XtraTabPageGV
         Else
-            If IsNothing(Reportes) Then Reportes = New Reportes
+            If IsNothing(Reportes) Then Reportes = New Reportes(DsTOT.RTOT_REP)
             Reportes.Hid.LlenaHidros(DsTOT)
             Reportes.TablaReporte.BeginLoadData()
             Reportes.Hid.LlenaTablaPE(periodoActual, PE1, PE2)
@@ -404,7 +404,7 @@ Partial Public Class FormCyveNia
             Reportes.CountTerPE = 0
             FreeMemory.FlushMemory()
         End If
-        If IsNothing(Reportes) Then Reportes = New Reportes
+        If IsNothing(Reportes) Then Reportes = New Reportes(DsTOT.RTOT_REP)
         Reportes.TablaReporte.BeginLoadData()
         Reportes.Bal.LlenaBalances(DsTOT)
         Reportes.Bal.LlenaTablaPE(periodoActual, PE1, PE2)
@@ -445,6 +445,7 @@ Partial Public Class FormCyveNia
 
     End Sub
     Private Sub BarButtonVerPE_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonVerPE.ItemClick
+        If IsNothing(Reportes) Then Reportes = New Reportes(DsTOT.RTOT_REP)
         VerReporte()
     End Sub
     Private Sub TreeList1_FocusedNodeChanged(sender As Object, e As DevExpress.XtraTreeList.FocusedNodeChangedEventArgs) Handles TreeList1.FocusedNodeChanged

@@ -39,7 +39,7 @@ Partial Public Class FormCyveNia
 
         Else
             If IsNothing(Reportes) Then
-                Reportes = New Reportes
+                Reportes = New Reportes(DsTOT.RTOT_REP)
             End If
 
 
@@ -394,7 +394,9 @@ Partial Public Class FormCyveNia
                             "por resultasod de Res21 y Balance" & vbCrLf & _
                             "Desea Continuar...."
         Dim res As DialogResult = XtraMessageBox.Show(Me, msg, "Alerta !!!!!", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If res = Windows.Forms.DialogResult.Yes Then
+        ' Results that are already those of Res. 21 (a Res. 21 base or run, or a report made
+        ' before) are not built again.
+        If res = Windows.Forms.DialogResult.Yes AndAlso Not DsTOT.ResultadosR21 Then
             Dim TerId1 As String = BarEditItemTermica1.EditValue
             Dim TerId2 As String = BarEditItemTermica2.EditValue
             Dim TerId3 As String = BarEditItemTermica3.EditValue

@@ -9,7 +9,7 @@ Public Class Reportes
     Public R21 As rep21s
     ''' <summary>
     ''' Being Shared, these counters total report rows across every Reportes instance. Each flushed
-    ''' series adds five rows.
+    ''' series adds five rows; a new Reportes, made for a new dataset, starts them again at 0.
     ''' </summary>
     Public Shared CountBalPE As Integer
     Public Shared CountTerPE As Integer
@@ -23,6 +23,7 @@ Public Class Reportes
     ''' </summary>
     Public Sub New()
         TablaReporte = New ds.RTOT_REPDataTable
+        CountBalPE = 0 : CountTerPE = 0 : CountHidPE = 0
         Ter = New termicos(TablaReporte)
         Bal = New balances(TablaReporte)
         Hid = New hidros(TablaReporte)
@@ -35,6 +36,7 @@ Public Class Reportes
     ''' </summary>
     Public Sub New(ByRef TablaReporte As ds.RTOT_REPDataTable)
         Me.TablaReporte = TablaReporte
+        CountBalPE = 0 : CountTerPE = 0 : CountHidPE = 0
         Ter = New termicos(TablaReporte)
         Bal = New balances(TablaReporte)
         Hid = New hidros(TablaReporte)

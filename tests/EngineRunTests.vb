@@ -97,7 +97,7 @@ Public Class EngineRunTests
 
     ''' <summary>
     ''' J12: "Correr MARGO" on an opened base without results loads the results and turns on the
-    ''' result groups, whose items show them.
+    ''' result groups, whose items show them, again after a second run.
     ''' </summary>
     <Fact>
     Public Sub RunButtonEnablesTheResultGroups()
@@ -111,6 +111,13 @@ Public Class EngineRunTests
                     Assert.True(f.RibbonPageGroupResultadosR21.Enabled)
                     f.BarButtonVerResultados.PerformClick()
                     Assert.NotEmpty(DirectCast(f.gc1BindingSource.DataSource, ds.RTOTDataTable))
+                    ' The thermal PE report of a second run is made from that run.
+                    f.BarButtonDatosTermicosPE.PerformClick()
+                    Dim filas = DirectCast(f.gc1BindingSource.DataSource, ds.RTOT_REPDataTable).Count
+                    Assert.NotEqual(0, filas)
+                    f.BarButtonRunMARGOALL.PerformClick()
+                    f.BarButtonDatosTermicosPE.PerformClick()
+                    Assert.Equal(filas, DirectCast(f.gc1BindingSource.DataSource, ds.RTOT_REPDataTable).Count)
                 End Sub)
     End Sub
 End Class

@@ -97,18 +97,66 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' J22: balance PE with no base open (no reports yet, no rows), then "Cerrar VMdb" and "Calcular
-    ''' PE": the reports are made again, empty, with no error.
+    ''' J22: balance PE and the PE report with no base open (no reports yet, no rows), then "Cerrar
+    ''' VMdb" and "Calcular PE": the reports are made again, empty, with no error. The balance views
+    ''' and "Leer resultados" (J18) with no results say so.
     ''' </summary>
     <Fact>
     Public Sub PercentileReportsRunWithNoBaseAndAfterClosing()
         Aislado(Sub(corrida)
                     Dim f = FormIniciado()
+                    Using Responder("OK", "OK", "OK", "OK")
+                        f.BarButtonBalance.PerformClick()
+                        f.BarButtonBalanceMW0.PerformClick()
+                        f.BarButtonBalance14.PerformClick()
+                        f.BarButtonRTOT.PerformClick()
+                    End Using
+                    f.BarButtonVerPE.PerformClick()
+                    Assert.Same(f.XtraTabPagePV, f.XtraTabControl1.SelectedTabPage)
                     f.BarButtonBalancePE.PerformClick()
                     Assert.Empty(DirectCast(f.gc1BindingSource.DataSource, ds.RTOT_REPDataTable))
                     f.BarButtonCerrarVMdb.PerformClick()
                     f.BarButtonCalculaPE.PerformClick()
                     Assert.Empty(DirectCast(f.gc1BindingSource.DataSource, ds.RTOT_REPDataTable))
+                End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' J23 and J24 on the base case: the PE reports go into the base's own report table, which
+    ''' "Guardar VMdbPE" writes; "Generar reporte R21" leaves its Res. 21 results as they are. A base
+    ''' opened next, with no results, shows none of the first base's reports or views.
+    ''' </summary>
+    <Fact>
+    Public Sub PercentileReportsBelongToTheOpenBase()
+        Aislado(Sub(corrida)
+                    Dim f = FormIniciado()
+                    f.config.xPlanDir = XPlantillas
+                    f.BarButtonItemAbrirCasoBase.PerformClick()
+                    f.BarButtonCalculaPE.PerformClick()
+                    Dim reporte = DirectCast(f.gc1BindingSource.DataSource, ds.RTOT_REPDataTable)
+                    Assert.NotEmpty(reporte)
+                    Dim archivo = IO.Path.Combine(corrida, "c1.VMdbPE")
+                    Using Responder(archivo)
+                        f.BarButtonGuardarVMdbPE.PerformClick()
+                    End Using
+                    Dim leida As New ds
+                    CargarBase(leida, archivo)
+                    Assert.Equal(reporte.Count, leida.RTOT_REP.Count)
+
+                    Dim r21 = leida.RTOTR21.Count
+                    Using Responder("Yes")
+                        f.BarButtonGeneraReporteR21.PerformClick()
+                    End Using
+                    f.BarButtonVerResultados.PerformClick()
+                    Assert.Equal(r21, DirectCast(f.gc1BindingSource.DataSource, ds.RTOTDataTable).Count)
+
+                    f.BarButtonDatosTermicosPE.PerformClick()
+                    Assert.NotEmpty(DirectCast(f.gc1BindingSource.DataSource, ds.RTOT_REPDataTable))
+                    AbrirBaseSinResultados(f)
+                    f.BarButtonDatosTermicosPE.PerformClick()
+                    Assert.Empty(DirectCast(f.gc1BindingSource.DataSource, ds.RTOT_REPDataTable))
+                    f.BarButtonBalance.PerformClick()
+                    Assert.Empty(DirectCast(f.pvBindingSource.DataSource, DataTable).Rows)
                 End Sub)
     End Sub
 

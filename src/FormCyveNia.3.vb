@@ -240,18 +240,17 @@ Partial Public Class FormCyveNia
                     AdministradorDeRibbon.HabilitarResultados()
                 End If
 
-                LeeArchivos.path = pathOriginal
                 CosasDeFinDeUnaCorrida()
 
             Else
-                LeeArchivos.path = pathOriginal
                 MsgBox("No puede vaciar directorio Report", vbCritical)
             End If
         Catch ex As Exception
             ' Any exception from the model call, the reload or the log read lands here.
-            LeeArchivos.path = pathOriginal
             SplashScreenManager.CloseForm(False)
             MsgBox("Error Correr Margo: " & ex.Message, vbCritical)
+        Finally
+            LeeArchivos.path = pathOriginal
         End Try
 
 

@@ -321,17 +321,16 @@ Partial Public Class FormCyveNia
 
                 End If
 
-                LeeArchivos.path = oldpath
                 CosasDeFinDeUnaCorrida()
             Else
-                LeeArchivos.path = oldpath
                 MsgBox("No puede vaciar directorio Report", MsgBoxStyle.Critical)
             End If
 
         Catch ex As Exception
-            LeeArchivos.path = oldpath
             SplashScreenManager.CloseForm(False)
             MsgBox("Error Correr Margo R21: " & ex.Message, MsgBoxStyle.Critical)
+        Finally
+            LeeArchivos.path = oldpath
         End Try
 
     End Sub

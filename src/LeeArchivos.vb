@@ -365,10 +365,10 @@ terminar:   sr.Dispose()
 
                     End If
                 Loop
-                srt.Close()
             Catch ex As Exception
-                If Not IsNothing(srt) Then srt.Close()
                 MsgBox(Err.Description)
+            Finally
+                If Not IsNothing(srt) Then srt.Close()
             End Try
         Next
         rtot.EndLoadData()
@@ -430,10 +430,10 @@ terminar:   sr.Dispose()
 
                     End If
                 Loop
-                srt.Close()
             Catch ex As Exception
-                If Not IsNothing(srt) Then srt.Close()
                 MsgBox(Err.Description)
+            Finally
+                If Not IsNothing(srt) Then srt.Close()
             End Try
         Next
         rtot.EndLoadData()

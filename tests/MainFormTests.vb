@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The main form under Xvfb, started as the program starts it.
 ''' </summary>
@@ -183,7 +181,7 @@ Public Class MainFormTests
                     Using Responder("OK")
                         f.BarButtonSaveTXT.PerformClick()
                     End Using
-                    Dim datos = DirectCast(GetType(FormCyveNia).GetField("DsTOT", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ds).DATOS
+                    Dim datos = Campo(Of ds)(f, "DsTOT").DATOS
                     Assert.EndsWith("* editado", datos.FindBynombre("pmargo").archivo)
                 End Sub)
     End Sub
@@ -271,9 +269,9 @@ Public Class MainFormTests
                     f.BarButtonItemAbrirCasoBase.PerformClick()
                     AbrirBaseSinResultados(f)
                     ' The form reads sem_mes.txt beside the program at start, here the test runner's folder.
-                    Dim archivos = DirectCast(GetType(FormCyveNia).GetField("AdministradorArchivos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), AdministradorArchivos)
+                    Dim archivos = Campo(Of AdministradorArchivos)(f, "AdministradorArchivos")
                     archivos.SEMEs = New AdministradorArchivos.semmes(XPlantillas)
-                    Dim lector = DirectCast(GetType(FormCyveNia).GetField("LeeArchivos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), LeeArchivos)
+                    Dim lector = Campo(Of LeeArchivos)(f, "LeeArchivos")
                     Dim carpeta = lector.path
                     Using Responder("OK")
                         f.BarButtonCorreMargoR21.PerformClick()

@@ -71,6 +71,13 @@ Friend Module Prueba
     End Function
 
     ''' <summary>
+    ''' A private field of the form, by name (DsTOT, LeeArchivos, AdministradorArchivos).
+    ''' </summary>
+    Friend Function Campo(Of T)(ByVal f As FormCyveNia, ByVal nombre As String) As T
+        Return DirectCast(GetType(FormCyveNia).GetField(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), T)
+    End Function
+
+    ''' <summary>
     ''' The form's own loader of .VMdb files (CargarDsTOTDeArchivo(ds, file), Private). It uses
     ''' nothing of the form, so it runs on a form object that was never constructed.
     ''' </summary>

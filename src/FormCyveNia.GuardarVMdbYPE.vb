@@ -78,8 +78,7 @@ Partial Public Class FormCyveNia
             SplashScreenManager.CloseDefaultWaitForm()
             ' The time is rounded to one decimal and then CInt rounds it to a whole number using
             ' banker's rounding. For example, 2.46 becomes 2.5 and then 2, and 3.5 becomes 4.
-            Dim msg As String = vbCrLf + "Guardar " + fname + ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg"
-            RichTextBox1.AppendText(msg.ToString)
+            RichTextBox1.AppendText(vbCrLf + "Guardar " + fname + ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
 
             BarStaticVMdb.Caption = fname
             FreeMemory.FlushMemory()
@@ -123,8 +122,7 @@ Partial Public Class FormCyveNia
 
             nds.Clear()
             nds.Dispose()
-            Dim msg As String = vbCrLf + "Guardar " + fname + ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg"
-            RichTextBox1.AppendText(msg.ToString)
+            RichTextBox1.AppendText(vbCrLf + "Guardar " + fname + ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
             BarStaticVMdb.Caption = fname
         End If
 
@@ -199,8 +197,7 @@ Partial Public Class FormCyveNia
         gc1BindingSource.DataSource = Reportes.TablaReporte
         gc1.RefreshDataSource()
         XtraTabControl1.SelectedTabPage = XtraTabPageGV
-        Dim msg As String = vbCrLf + "Carga Balance por PE: " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg"
-        RichTextBox1.AppendText(msg.ToString)
+        RichTextBox1.AppendText(vbCrLf + "Carga Balance por PE: " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
         FreeMemory.FlushMemory()
     End Sub
 
@@ -217,7 +214,6 @@ Partial Public Class FormCyveNia
 
         Dim drArch As DialogResult = fD.ShowDialog()
         If drArch = Windows.Forms.DialogResult.OK Then
-            Dim msg As String
             Dim ts As Single = Microsoft.VisualBasic.DateAndTime.Timer
 
             LimpiarDsTOT()
@@ -246,15 +242,12 @@ Partial Public Class FormCyveNia
                 ' loaded.
                 LeeArchivos.LeeSINIdesdeVMdb(periodoActual, DsTOT)
 
-                msg = vbCrLf + nomArch + ": <FIN lectura VMdb>" & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg"
-                RichTextBox1.AppendText(msg.ToString)
+                RichTextBox1.AppendText(vbCrLf + nomArch + ": <FIN lectura VMdb>" & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
 
                 gc1BindingSource.DataSource = DsTOT.RTOT_REP
                 gc1.RefreshDataSource()
-                msg = vbCrLf + nomArch + ": <carga gc>" & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg"
-                RichTextBox1.AppendText(msg.ToString)
-                msg = vbCrLf + nomArch + ": <balance>" & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg"
-                RichTextBox1.AppendText(msg.ToString)
+                RichTextBox1.AppendText(vbCrLf + nomArch + ": <carga gc>" & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
+                RichTextBox1.AppendText(vbCrLf + nomArch + ": <balance>" & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
 
                 ArmarTreeListAnalisisPE(DsTOT)
                 RibbonPageGroupAnalisis.Enabled = True
@@ -265,8 +258,7 @@ Partial Public Class FormCyveNia
                 MsgBox("Abrir " + nomArch + ": " + ex.Message)
                 Exit Sub
             End Try
-            msg = vbCrLf + nomArch + ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg"
-            RichTextBox1.AppendText(msg.ToString)
+            RichTextBox1.AppendText(vbCrLf + nomArch + ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
             RibbonPageGroupAnalisis.Enabled = True
             RibbonPageGroupAnalisis.Visible = True
         End If
@@ -337,8 +329,7 @@ Partial Public Class FormCyveNia
             trtot = Nothing
             FreeMemory.FlushMemory()
 
-            Dim msg As String = vbCrLf + "Guardar " + fname + ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg"
-            RichTextBox1.AppendText(msg.ToString)
+            RichTextBox1.AppendText(vbCrLf + "Guardar " + fname + ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
         End If
     End Sub
 
@@ -375,8 +366,7 @@ Partial Public Class FormCyveNia
             gc1.RefreshDataSource()
             XtraTabControl1.SelectedTabPage = XtraTabPageGV
         End If
-        Dim msg As String = vbCrLf + "Carga Termicos por PE: " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg"
-        RichTextBox1.AppendText(msg.ToString)
+        RichTextBox1.AppendText(vbCrLf + "Carga Termicos por PE: " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
         FreeMemory.FlushMemory()
     End Sub
     Private Sub BarButtonCalculaPE_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonCalculaPE.ItemClick
@@ -416,8 +406,7 @@ Partial Public Class FormCyveNia
         gc1.RefreshDataSource()
         XtraTabControl1.SelectedTabPage = XtraTabPageGV
         VerReporte()
-        Dim msg As String = vbCrLf + "Carga Balance por PE: " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg"
-        RichTextBox1.AppendText(msg.ToString)
+        RichTextBox1.AppendText(vbCrLf + "Carga Balance por PE: " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
         FreeMemory.FlushMemory()
     End Sub
 
@@ -438,8 +427,7 @@ Partial Public Class FormCyveNia
         pv.RefreshData()
         XtraTabControl1.SelectedTabPage = XtraTabPagePV
 
-        Dim msg As String = vbCrLf + "Carga " & nparam & ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg"
-        RichTextBox1.AppendText(msg.ToString)
+        RichTextBox1.AppendText(vbCrLf + "Carga " & nparam & ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
 
         label.Text = "Vista : " + nparam
 

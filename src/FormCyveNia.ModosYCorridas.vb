@@ -261,9 +261,9 @@ Partial Public Class FormCyveNia
         SplashScreenManager.CloseDefaultWaitForm()
     End Sub
     Private Sub BarEditItemIZZ_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BarEditItemIZZ.EditValueChanged
-        Dim t1, t2 As Single
+        Dim t1 As Single
         Dim izz As Integer
-        Dim PVkey, resultado As String
+        Dim PVkey As String
         Dim rtotx As rtotxs
 
         t1 = DateAndTime.Timer
@@ -284,8 +284,7 @@ Partial Public Class FormCyveNia
 
         ' Timer counts seconds since midnight. Round to one decimal, then CInt, gives whole
         ' seconds with banker's rounding, e.g. 2.46 -> 2.5 -> 2.
-        resultado = vbCrLf & "Carga " & PVkey & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg"
-        RichTextBox1.AppendText(resultado.ToString)
+        RichTextBox1.AppendText(vbCrLf & "Carga " & PVkey & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg")
     End Sub
 
     Private Sub BarButtonItem1_ItemClick_1(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonLeePlantillaPV.ItemClick
@@ -384,8 +383,8 @@ Partial Public Class FormCyveNia
 
     End Sub
     Private Sub BarButtonSaveTXT_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonSaveTXT.ItemClick
-        Dim s1, s2 As String
-        Dim rtotREP As ds.DATOSRow
+        Dim contenido, nombreArchivo As String
+        Dim filaDatos As ds.DATOSRow
 
         Try
 
@@ -394,15 +393,15 @@ Partial Public Class FormCyveNia
             ' changes.
             RichEditControl1.Document.SaveDocument(config.corridaDir + "/" + Trim(TabEditTXT.Text), DocumentFormat.PlainText)
 
-            s2 = Trim(TabEditTXT.Text)
-            rtotREP = DsTOT.DATOS.FindBynombre(s2)
+            nombreArchivo = Trim(TabEditTXT.Text)
+            filaDatos = DsTOT.DATOS.FindBynombre(nombreArchivo)
 
-            If Not IsNothing(rtotREP) Then
+            If Not IsNothing(filaDatos) Then
                 Dim sr As StreamReader = New StreamReader(config.corridaDir + "/" + Trim(TabEditTXT.Text), System.Text.Encoding.UTF8)
-                s1 = sr.ReadToEnd()
+                contenido = sr.ReadToEnd()
                 sr.Close()
-                rtotREP.nombre = s2
-                rtotREP.archivo = s1
+                filaDatos.nombre = nombreArchivo
+                filaDatos.archivo = contenido
                 Me.DsTOT.DATOS.AcceptChanges()
                 ' The stored results are cleared before the base is saved, because one of its
                 ' input texts has just changed.
@@ -439,13 +438,12 @@ Partial Public Class FormCyveNia
 
     Private Sub siInfo_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles siInfo.ItemClick
         Dim fbd As FolderBrowserDialog
-        Dim selectedPath, filename As String
+        Dim selectedPath, directorioAnterior As String
         Dim result As DialogResult
-        Dim s As String
 
         fbd = New FolderBrowserDialog()
         fbd.Description = "Seleccione el directorio -->>  corre  <<---"
-        filename = Me.siInfo.Caption
+        directorioAnterior = Me.siInfo.Caption
         result = fbd.ShowDialog
         If result = System.Windows.Forms.DialogResult.OK Then
             selectedPath = fbd.SelectedPath
@@ -457,7 +455,7 @@ Partial Public Class FormCyveNia
 
             ' Config and LeeArchivos are updated only when the chosen folder differs from the
             ' caption shown before.
-            If filename <> siInfo.Caption Then
+            If directorioAnterior <> siInfo.Caption Then
                 Me.config.ActualizaCurdir(siInfo.Caption)
                 Me.LeeArchivos.actualiza(siInfo.Caption)
             End If
@@ -487,7 +485,7 @@ Partial Public Class FormCyveNia
 #End Region
 
     Private Sub BarButtonRunGenDM_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonRunGenDM.ItemClick
-        Dim casobase, mensajeSalidaLogger As Integer
+        Dim casobase, estadoLogger As Integer
 
         Try
             Dim interno(0) As Double
@@ -495,7 +493,7 @@ Partial Public Class FormCyveNia
 
             ' The logger is opened before the model call and closed on both the normal path and
             ' the Catch path. Errors are otherwise ignored.
-            DECLARACIONESDLL.LOGGER_mp_inicializarlogger(mensajeSalidaLogger)
+            DECLARACIONESDLL.LOGGER_mp_inicializarlogger(estadoLogger)
             casobase = 1
             ' This run always uses case 1.
             CallMargo.LlamarAGENDM(casobase)
@@ -521,7 +519,6 @@ Partial Public Class FormCyveNia
     End Sub
 
     Private Sub BarButtonLeeGenDM_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonLeeGenDM.ItemClick
-        Dim resultado As String
         Dim t1 As Single
 
         t1 = DateAndTime.Timer
@@ -535,8 +532,7 @@ Partial Public Class FormCyveNia
         DsDM = New ds
         CargaGENDM(DsDM)
 
-        resultado = vbCrLf & "Carga tot: " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg"
-        RichTextBox1.AppendText(resultado.ToString)
+        RichTextBox1.AppendText(vbCrLf & "Carga tot: " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg")
 
     End Sub
 
@@ -580,8 +576,8 @@ Partial Public Class FormCyveNia
                 Select rtotRow _
                 Where rtotRow.UNI = key.Substring(0, key.Length - 2)
 
-            For Each rtotRowxx In r
-                rtotx.Normalizar(rtotRowxx)
+            For Each fila In r
+                rtotx.Normalizar(fila)
             Next
             rtotx.LlenaTb()
             Me.pv.Prefilter.Clear()
@@ -604,8 +600,8 @@ Partial Public Class FormCyveNia
                 Select rtotRow _
                 Where rtotRow.UNI = key.Substring(0, key.Length - 2)
 
-            For Each rtotRowxx In r
-                rtotx.Normalizar(rtotRowxx)
+            For Each fila In r
+                rtotx.Normalizar(fila)
             Next
             rtotx.LlenaTb()
             Me.pv.Prefilter.Clear()
@@ -652,7 +648,7 @@ Partial Public Class FormCyveNia
     End Sub
 
     Private Sub BarButtonHID_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonHID.ItemClick
-        Dim resultado, keyPV As String
+        Dim keyPV As String
         Dim t1 As Single
         Dim rtotx As rtotxs
         t1 = DateAndTime.Timer
@@ -673,8 +669,7 @@ Partial Public Class FormCyveNia
         Me.pv.RefreshData()
         Me.XtraTabControl1.SelectedTabPage = XtraTabPagePV
 
-        resultado = vbCrLf & "Carga " & keyPV & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg"
-        RichTextBox1.AppendText(resultado.ToString)
+        RichTextBox1.AppendText(vbCrLf & "Carga " & keyPV & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg")
         label.Text = "Vista : " & keyPV
     End Sub
 
@@ -686,7 +681,7 @@ Partial Public Class FormCyveNia
     End Sub
 
     Private Sub BarButtonGWh_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonBalance.ItemClick
-        Dim resultado, keyPV As String
+        Dim keyPV As String
         Dim t1 As Single
 
         Dim rtotx As rtotxs
@@ -712,9 +707,7 @@ Partial Public Class FormCyveNia
         Me.pvBindingSource.DataSource = PVDTXs(keyPV).tb
         Me.XtraTabControl1.SelectedTabPage = XtraTabPagePV
 
-        resultado = vbCrLf & "Carga " & keyPV & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg"
-
-        RichTextBox1.AppendText(resultado.ToString)
+        RichTextBox1.AppendText(vbCrLf & "Carga " & keyPV & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg")
         label.Text = "Vista : " & keyPV
     End Sub
 
@@ -723,8 +716,7 @@ Partial Public Class FormCyveNia
 
     Private Sub BarButtonItem1_ItemClick_2(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
         Dim t1 As Single
-        Dim resultado, PVkey As String
-        Dim valor As String
+        Dim PVkey As String
         Dim rtotx As rtotxs
 
         t1 = DateAndTime.Timer
@@ -741,8 +733,7 @@ Partial Public Class FormCyveNia
         Me.pv.Prefilter.Clear()
         Me.pvBindingSource.DataSource = PVDTXs(PVkey).tb
         Me.pv.RefreshData()
-        resultado = vbCrLf & "Carga " & PVkey & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg"
-        RichTextBox1.AppendText(resultado.ToString)
+        RichTextBox1.AppendText(vbCrLf & "Carga " & PVkey & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg")
         label.Text = "Vista : " & PVkey
     End Sub
 
@@ -750,9 +741,9 @@ Partial Public Class FormCyveNia
     'Called when a user double clicks the TreeListAnalisis
     Private Sub TreeListAnalisis_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TreeListAnalisis.DoubleClick
         Dim nodo As TreeListNode
-        Dim keyPV, nombreElement, titulo As String
+        Dim keyPV, nombreElement As String
         Dim t1 As Single
-        Dim resultado, entidad As String
+        Dim entidad As String
         Dim rtotx As rtotxs
 
         Try
@@ -784,8 +775,7 @@ Partial Public Class FormCyveNia
 
                 Me.XtraTabControl1.SelectedTabPage = XtraTabPagePV
 
-                resultado = vbCrLf & "Carga " & keyPV & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg"
-                RichTextBox1.AppendText(resultado.ToString)
+                RichTextBox1.AppendText(vbCrLf & "Carga " & keyPV & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg")
                 label.Text = "Vista : " & keyPV
             End If
         Catch EX As Exception

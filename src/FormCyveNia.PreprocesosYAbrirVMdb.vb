@@ -46,34 +46,32 @@ Partial Public Class FormCyveNia
 
     Private Sub pv_CustomSummary(ByVal sender As Object, ByVal e As PivotGridCustomSummaryEventArgs) Handles pv.CustomSummary
 
-        Dim ds As PivotDrillDownDataSource
+        Dim drillDown As PivotDrillDownDataSource
         Dim valores() As Single
         Dim i As Integer
-        Dim fieldvalue As Integer
+        Dim posicionPercentil As Integer
 
         Dim FuePctl As Boolean = True
         Dim nombreCampoValores As String
-        Dim campo As String
         Try
-            ds = e.CreateDrillDownDataSource()
+            drillDown = e.CreateDrillDownDataSource()
             ' RowCount 0 gives an empty array (0 To -1), which VB allows; the array is sized again
             ' below from the grouped count.
-            ReDim valores(0 To ds.RowCount - 1)
+            ReDim valores(0 To drillDown.RowCount - 1)
             i = 0
 
             FuePctl = True
             nombreCampoValores = e.DataField.Name
-            campo = e.DataField.Name
             ' Only these three data fields get a percentile, each tied to its own bar editor. For
             ' any other field FuePctl is False and CustomValue stays unset, so the pivot keeps its
             ' own summary.
-            Select Case campo
+            Select Case nombreCampoValores
                 Case "fieldPE"
-                    fieldvalue = CInt(BarPE.EditValue)
+                    posicionPercentil = CInt(BarPE.EditValue)
                 Case "fieldX11"
-                    fieldvalue = CInt(BarPE1.EditValue)
+                    posicionPercentil = CInt(BarPE1.EditValue)
                 Case "fieldX12"
-                    fieldvalue = CInt(BarPE2.EditValue)
+                    posicionPercentil = CInt(BarPE2.EditValue)
                 Case Else
                     FuePctl = False
             End Select
@@ -82,8 +80,8 @@ Partial Public Class FormCyveNia
                 ' so the percentile is taken over hourly averages, not over single records.
                 ' Cast(Of Single) needs the field values to be boxed Single; any other type throws
                 ' and ends in the Catch. The query is deferred, so Count and the loop below each
-                ' run it again over ds.
-                Dim q = From row As PivotDrillDownDataRow In ds
+                ' run it again over drillDown.
+                Dim q = From row As PivotDrillDownDataRow In drillDown
                         Group By gClave = (row("Hora")) Into g = Group
                         Let valor = g.Select(Function(x) x.GetFieldValue(nombreCampoValores)).Cast(Of Single).ToList().Average
                         Order By valor
@@ -99,13 +97,13 @@ Partial Public Class FormCyveNia
                         i = i + 1
                     Next
                     'aplico percentil 
-                    fieldvalue = CInt((fieldvalue / 100) * q.Count) - 1
+                    posicionPercentil = CInt((posicionPercentil / 100) * q.Count) - 1
                     ' The clamp keeps the index inside the array: 100% always lands on the largest
                     ' hourly average, and 1% of 24 hours (CInt(0.24) - 1 = -1) lands on the
                     ' smallest.
-                    If fieldvalue > q.Count - 1 Then fieldvalue = q.Count - 1
-                    If fieldvalue < 0 Then fieldvalue = 0
-                    e.CustomValue = valores(fieldvalue)
+                    If posicionPercentil > q.Count - 1 Then posicionPercentil = q.Count - 1
+                    If posicionPercentil < 0 Then posicionPercentil = 0
+                    e.CustomValue = valores(posicionPercentil)
                 End If
             End If
 
@@ -132,18 +130,18 @@ Partial Public Class FormCyveNia
 
 
     Private Sub BarButtonItemLeerGENTH_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLeerGENTH.ItemClick
-        If Not IsNothing(Dstot) Then
-            gc1BindingSource.DataSource = Dstot.RTOT
+        If Not IsNothing(DsTOT) Then
+            gc1BindingSource.DataSource = DsTOT.RTOT
             gc1.RefreshDataSource()
             ' The path is built by plain concatenation, so xPlanDir must end with a path
             ' separator.
-            Me.gv1.RestoreLayoutFromXml(Config.xPlanDir + "gvGenTH.xpln")
+            Me.gv1.RestoreLayoutFromXml(config.xPlanDir + "gvGenTH.xpln")
             Me.XtraTabControl1.SelectedTabPage = Me.XtraTabPageGV
         End If
     End Sub
 
     Private Sub BarButtonExportaToXLS_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonExportaToXLS.ItemClick
-        Dim sfd As SaveFileDialog = CrearSaveFileDialog("Guardar vista pivot como ...", "xlsx files (*.xlsx)|*.xlsx", Config.planDir, "xlsx")
+        Dim sfd As SaveFileDialog = CrearSaveFileDialog("Guardar vista pivot como ...", "xlsx files (*.xlsx)|*.xlsx", config.planDir, "xlsx")
         Dim res As DialogResult = sfd.ShowDialog()
         If res = Windows.Forms.DialogResult.OK Then
             ' Value mode writes the raw cell values rather than their display text.
@@ -160,19 +158,17 @@ Partial Public Class FormCyveNia
         Dim cad As String = "CVP"
         Me.SplitContainerAnalisis.PanelVisibility = DevExpress.XtraEditors.SplitPanelVisibility.Both
         Dim rt As rtotxs
-        Dim s As String
         ' Tables are built once per view name and cached in PVDTXs; later clicks reuse the cached
-        ' table, so it reflects Dstot and periodoActual as they were when it was first built.
+        ' table, so it reflects DsTOT and periodoActual as they were when it was first built.
         If Not PVDTXs.ContainsKey(cad) Then
 
             rt = New rtotxs()
-            rt.CargaCVP(Dstot, periodoActual)
+            rt.CargaCVP(DsTOT, periodoActual)
             PVDTXs.Add(cad, rt)
         End If
         pvBindingSource.DataSource = PVDTXs(cad).tb
         pv.RefreshData()
-        s = vbCrLf & "Carga " & cad & ": " & CInt(Math.Round(DateAndTime.Timer - inicio, 1)) & " seg"
-        RichTextBox1.AppendText(s.ToString)
+        RichTextBox1.AppendText(vbCrLf & "Carga " & cad & ": " & CInt(Math.Round(DateAndTime.Timer - inicio, 1)) & " seg")
         Me.label.Text = "Vista : " & cad
 
     End Sub
@@ -195,7 +191,7 @@ Partial Public Class FormCyveNia
         ' results; otherwise the results button, disabled before the run, is turned back on.
         If CInt(status(0)) = 0 Then
             Me.LimpiarDsTOT()
-            CargaRTOT(Dstot)
+            CargaRTOT(DsTOT)
         Else
             Me.BarButtonRTOT.Enabled = True
         End If
@@ -205,14 +201,11 @@ Partial Public Class FormCyveNia
     End Sub
 
     Private Sub BarButtonRunAjugas_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonRunAjugas.ItemClick
-        Dim w_corrida As Integer
         Dim w_logger As Integer
         Try
-            Dim status(0) As Double
             Me.XtraTabControl1.SelectedTabPage = Me.XtraTabPageConsola
             ' The logger is finalised on both the normal and the exception path.
             DECLARACIONESDLL.LOGGER_mp_inicializarlogger(w_logger)
-            w_corrida = 1
             Call CallMargo.LlamarAAJGAS()
             Me.RichTextBox1.AppendText("Fin corre Ajugas ")
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
@@ -224,13 +217,10 @@ Partial Public Class FormCyveNia
     End Sub
 
     Private Sub BarButtonRunGenHY_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonRunGenHY.ItemClick
-        Dim w_corrida As Integer
         Dim w_logger As Integer
         Try
-            Dim status(0) As Double
             Me.XtraTabControl1.SelectedTabPage = Me.XtraTabPageConsola
             DECLARACIONESDLL.LOGGER_mp_inicializarlogger(w_logger)
-            w_corrida = 1
             Call CallMargo.LlamarAGENHY()
             Me.RichTextBox1.AppendText("Fin corre GENHY ")
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
@@ -242,13 +232,10 @@ Partial Public Class FormCyveNia
     End Sub
 
     Private Sub BarButtonRunGENEO_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonRunGENEO.ItemClick
-        Dim w_corrida As Integer
         Dim w_logger As Integer
         Try
-            Dim status(0) As Double
             Me.XtraTabControl1.SelectedTabPage = Me.XtraTabPageConsola
             DECLARACIONESDLL.LOGGER_mp_inicializarlogger(w_logger)
-            w_corrida = 1
             Call CallMargo.LlamarAGENEO()
             Me.RichTextBox1.AppendText("Fin corre GenEO ")
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
@@ -261,18 +248,15 @@ Partial Public Class FormCyveNia
 
 
     Private Sub BarButtonRunMargo_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonRunMargo.ItemClick
-        Dim w_corrida As Integer
         Dim w_logger As Integer
         Try
-            Dim status(0) As Double
             Me.XtraTabControl1.SelectedTabPage = Me.XtraTabPageConsola
             DECLARACIONESDLL.LOGGER_mp_inicializarlogger(w_logger)
-            w_corrida = 1
             Call CallMargo.LlamarAMARGO()
             Me.RichTextBox1.AppendText("Fin corre Rutina Margo ")
             Me.LimpiarDsTOT()
-            CargaRTOT(Dstot)
-            ArmarTreeListAnalisis(Dstot)
+            CargaRTOT(DsTOT)
+            ArmarTreeListAnalisis(DsTOT)
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
         Catch ex As Exception
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
@@ -282,13 +266,10 @@ Partial Public Class FormCyveNia
 
 
     Private Sub BarButtonRunGenTH_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonRunGenTH.ItemClick
-        Dim w_corrida As Integer
         Dim w_logger As Integer
         Try
-            Dim status(0) As Double
             Me.XtraTabControl1.SelectedTabPage = Me.XtraTabPageConsola
             DECLARACIONESDLL.LOGGER_mp_inicializarlogger(w_logger)
-            w_corrida = 1
             Call CallMargo.LlamarAGENTH()
             Me.RichTextBox1.AppendText("Fin corre GENTH ")
             DECLARACIONESDLL.LOGGER_mp_finalizarlogger()
@@ -309,10 +290,10 @@ Partial Public Class FormCyveNia
         If res = Windows.Forms.DialogResult.OK Then
             ruta = fbdRead.SelectedPath
             If res = Windows.Forms.DialogResult.OK Then
-                If IsNothing(Dstot) Then
-                    Dstot = New ds
+                If IsNothing(DsTOT) Then
+                    DsTOT = New ds
                 Else
-                    Dstot.DATOS.Clear()
+                    DsTOT.DATOS.Clear()
                 End If
 
                 ' The import replaces the DATOS contents; each file's full text is stored under
@@ -326,10 +307,10 @@ Partial Public Class FormCyveNia
 
                     Dim a As String = sr.ReadToEnd()
                     sr.Close()
-                    Dim dr As ds.DATOSRow = Dstot.DATOS.NewRow()
+                    Dim dr As ds.DATOSRow = DsTOT.DATOS.NewRow()
                     dr.nombre = nombreArchivo
                     dr.archivo = a
-                    Dstot.DATOS.AddDATOSRow(dr)
+                    DsTOT.DATOS.AddDATOSRow(dr)
                 Next
             End If
         End If
@@ -340,7 +321,7 @@ Partial Public Class FormCyveNia
         Dim s As String
 
         ' Needs a file named exactly "pmargo" in DATOS.
-        Dim pmargo As ds.DATOSRow = Dstot.DATOS.FindBynombre("pmargo")
+        Dim pmargo As ds.DATOSRow = DsTOT.DATOS.FindBynombre("pmargo")
         If IsNothing(pmargo) Then
             MsgBox("No se encuentra pmargo", vbCritical)
             Exit Sub
@@ -366,7 +347,7 @@ Partial Public Class FormCyveNia
 
 
     Private Sub BarButtonGuardarPlantillaGV_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonGuardarPlantillaGV.ItemClick
-        Dim sfd As SaveFileDialog = CrearSaveFileDialog("Guardar plantilla como ...", "pln files (*.pln)|*.pln", Config.planDir, "pln")
+        Dim sfd As SaveFileDialog = CrearSaveFileDialog("Guardar plantilla como ...", "pln files (*.pln)|*.pln", config.planDir, "pln")
         Dim res As DialogResult = sfd.ShowDialog()
         If res = Windows.Forms.DialogResult.OK Then
             ' Saves the layout of the grid gv1, not of the pivot.
@@ -380,7 +361,7 @@ Partial Public Class FormCyveNia
         Dim ofd As New OpenFileDialog
         ofd.Title = "Abrir plantilla ..."
         ofd.DefaultExt = "pln"
-        Dim planDir As String = Config.planDir
+        Dim planDir As String = config.planDir
         ofd.Filter = "pln files (*.pln)|*.pln"
 
         ofd.FilterIndex = 1
@@ -396,15 +377,15 @@ Partial Public Class FormCyveNia
         Me.AdministradorArchivos.ImportarDatos(DsTOT, Me.siInfo.Caption)
         ' The run directory is emptied before the export so it holds only the data just imported,
         ' with no files left from earlier runs.
-        AdministradorArchivos.VaciarDirectorio(Config.corridaDir)
-        Me.AdministradorArchivos.ExportaDatos(DsTOT, Config.corridaDir)
+        AdministradorArchivos.VaciarDirectorio(config.corridaDir)
+        Me.AdministradorArchivos.ExportaDatos(DsTOT, config.corridaDir)
         Call AdministradorDeRibbon.HabilitarCorrer()
     End Sub
 
     Private Sub BarAbrirVMdb_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarAbrirVMdb.ItemClick
 
         Dim filename As String
-        Dim ofd As OpenFileDialog = CrearOpenFileDialogVMdb(Config)
+        Dim ofd As OpenFileDialog = CrearOpenFileDialogVMdb(config)
         Dim res As DialogResult = ofd.ShowDialog()
         filename = ofd.FileName
         If res.Equals(DialogResult.OK) Then
@@ -419,8 +400,8 @@ Partial Public Class FormCyveNia
                 Call CargarDsTOTDeArchivo(filename)
                 Consola.EscribirLinea(filename & ": " & "<FIN lectura VMdb>" & CInt(Math.Round(DateAndTime.Timer - inicio, 1)) & " seg")
                 ' Writes the opened inputs to the run directory so the next model run uses them.
-                AdministradorArchivos.VaciarDirectorio(Config.corridaDir)
-                Me.AdministradorArchivos.ExportaDatos(DsTOT, Config.corridaDir)
+                AdministradorArchivos.VaciarDirectorio(config.corridaDir)
+                Me.AdministradorArchivos.ExportaDatos(DsTOT, config.corridaDir)
                 ObtenerTermicasParaLookupEditDesdeTerpal()
 
                 Consola.EscribirLinea(filename & ": " & "<FIN obtener termicas combo-box de terpal>" & CInt(Math.Round(DateAndTime.Timer - inicio, 1)) & " seg")
@@ -455,9 +436,9 @@ Partial Public Class FormCyveNia
     ''' bound again.
     ''' </summary>
     Private Sub LimpiarDsTOT()
-        If Not IsNothing(Dstot) Then
+        If Not IsNothing(DsTOT) Then
             DsTOT.Clear()
-            Dstot.Dispose()
+            DsTOT.Dispose()
         End If
         DsTOT = New ds
         ' Views and reports built from the old dataset are dropped with it.
@@ -479,12 +460,11 @@ Partial Public Class FormCyveNia
         DsTOT.BeginInit()
         Dim fi As New System.IO.FileInfo(filename)
         Using fistream As IO.FileStream = fi.OpenRead()
-            Dim archOrigen As String = fi.FullName
-            Using decompressedFileStream As MemoryStream = New MemoryStream(1000000)
+            Using decompressedStream As MemoryStream = New MemoryStream(1000000)
                 Using decompressionStream As GZipStream = New GZipStream(fistream, CompressionMode.Decompress)
-                    decompressionStream.CopyTo(decompressedFileStream)
-                    decompressedFileStream.Position = 0
-                    DsTOT.ReadXml(decompressedFileStream)
+                    decompressionStream.CopyTo(decompressedStream)
+                    decompressedStream.Position = 0
+                    DsTOT.ReadXml(decompressedStream)
                     ' The GoTo leaves the Using blocks, so all three streams are disposed before
                     ' EndInit runs.
                     GoTo finxml
@@ -505,12 +485,11 @@ finxml:
         ds.BeginInit()
         Dim fi As New System.IO.FileInfo(filename)
         Using fistream As IO.FileStream = fi.OpenRead()
-            Dim archOrigen As String = fi.FullName
-            Using decompressedFileStream As MemoryStream = New MemoryStream(1000000)
+            Using decompressedStream As MemoryStream = New MemoryStream(1000000)
                 Using decompressionStream As GZipStream = New GZipStream(fistream, CompressionMode.Decompress)
-                    decompressionStream.CopyTo(decompressedFileStream)
-                    decompressedFileStream.Position = 0
-                    ds.ReadXml(decompressedFileStream)
+                    decompressionStream.CopyTo(decompressedStream)
+                    decompressedStream.Position = 0
+                    ds.ReadXml(decompressedStream)
                     GoTo finxml
                 End Using
             End Using
@@ -526,7 +505,6 @@ finxml:
         Dim inicio As Single = DateAndTime.Timer
         Dim cad As String = "Balance MW medios"
         Dim rt As rtotxs
-        Dim s As String
         ' Same per-name cache as the other views: the balance table is built only on the first
         ' click.
         If Not PVDTXs.ContainsKey(cad) Then
@@ -538,13 +516,12 @@ finxml:
 
         End If
         ' The path is built by plain concatenation, so xPlanDir must end with a path separator.
-        Me.pv.RestoreLayoutFromXml(Config.xPlanDir & "BalGWh.xpln")
+        Me.pv.RestoreLayoutFromXml(config.xPlanDir & "BalGWh.xpln")
         Me.chartControl.SeriesTemplate.ChangeView(ViewType.StackedBar)
         AjustaPrefiltroAnio()
         pvBindingSource.DataSource = PVDTXs(cad).tb
         Me.XtraTabControl1.SelectedTabPage = XtraTabPagePV
-        s = vbCrLf & "Carga " & cad & ": " & CInt(Math.Round(DateAndTime.Timer - inicio, 1)) & " seg"
-        RichTextBox1.AppendText(s.ToString)
+        RichTextBox1.AppendText(vbCrLf & "Carga " & cad & ": " & CInt(Math.Round(DateAndTime.Timer - inicio, 1)) & " seg")
         Me.label.Text = "Vista : " & cad
 
     End Sub
@@ -555,7 +532,6 @@ finxml:
         Dim inicio As Single = DateAndTime.Timer
         Dim cad As String = "Balance MW x bh"
         Dim rt As rtotxs
-        Dim s As String
         If Not PVDTXs.ContainsKey(cad) Then
             If IsNothing(Reportes) Then MsgBox("No haya Balances para mostar") : Exit Sub
             rt = New rtotxs()
@@ -563,14 +539,13 @@ finxml:
             PVDTXs.Add(cad, rt)
 
         End If
-        Me.pv.RestoreLayoutFromXml(Config.xPlanDir & "BalMW.xpln")
+        Me.pv.RestoreLayoutFromXml(config.xPlanDir & "BalMW.xpln")
         Me.chartControl.SeriesTemplate.ChangeView(ViewType.Bar)
         AjustaPrefiltroAnio()
 
         pvBindingSource.DataSource = PVDTXs(cad).tb
         Me.XtraTabControl1.SelectedTabPage = XtraTabPagePV
-        s = vbCrLf & "Carga " & cad & ": " & CInt(Math.Round(DateAndTime.Timer - inicio, 1)) & " seg"
-        RichTextBox1.AppendText(s.ToString)
+        RichTextBox1.AppendText(vbCrLf & "Carga " & cad & ": " & CInt(Math.Round(DateAndTime.Timer - inicio, 1)) & " seg")
         Me.label.Text = "Vista : " & cad
 
 

@@ -58,9 +58,7 @@ Partial Public Class FormCyveNia
 
         ' The value is rounded to one decimal and then CInt rounds again to a whole number with
         ' banker's rounding. For example, 2.46 becomes 2.5, which becomes 2.
-        Dim params As String = "" & vbCrLf & _
-                          "Carga Termicos por PE: " & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg"
-        RichTextBox1.AppendText(params.ToString())
+        RichTextBox1.AppendText(vbCrLf & "Carga Termicos por PE: " & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg")
         FreeMemory.FlushMemory()
     End Sub
 
@@ -415,7 +413,6 @@ Partial Public Class FormCyveNia
         SplitContainerAnalisis.PanelVisibility = DevExpress.XtraEditors.SplitPanelVisibility.Panel2
         Dim segmentStart As Single = DateAndTime.Timer
 
-        Dim params As String
         Dim IdPVDT As String = "Analisis General"
         ' Views are built once per key and cached. Later changes to RTOT are not reflected until
         ' the key is removed from PVDTXs.
@@ -435,9 +432,7 @@ Partial Public Class FormCyveNia
         pv.RefreshData()
         XtraTabControl1.SelectedTabPage = XtraTabPagePV
 
-        params = "" & vbCrLf & _
-                          "Carga " & IdPVDT & ": " & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg"
-        RichTextBox1.AppendText(params.ToString())
+        RichTextBox1.AppendText(vbCrLf & "Carga " & IdPVDT & ": " & CInt(Math.Round((DateAndTime.Timer - segmentStart), 1)) & " seg")
         label.Text = "Vista : " & IdPVDT
 
     End Sub

@@ -36,8 +36,8 @@ Public Class callmargo
     ''' The caller's iout array is handed to the native routine as is.
     ''' </summary>
     Public Sub LlamarMARGO(caso As Integer, izz As Integer, iout() As Double)
-        Dim chk As Long = 0
-        DECLARACIONESDLL.margodll(caso, izz, iout, chk)
+        Dim escribirReportes As Long = 0
+        DECLARACIONESDLL.margodll(caso, izz, iout, escribirReportes)
     End Sub
 
     Public Sub LlamarAOscar()

@@ -58,34 +58,28 @@ Public Class CargarSimulacionesVMdb21
 
 
         TextEditCostoFalla.Properties.ReadOnly = True
-        TextEditCostoFalla.Properties.ReadOnly = True
         TextEditCostoCarbon.Properties.ReadOnly = True
         TextEditCostoFuelOil.Properties.ReadOnly = True
         TextEditCostoGasOil.Properties.ReadOnly = True
         TextEditCostoGas.Properties.ReadOnly = True
     End Sub
     Private Sub ButtonC1_Click(sender As Object, e As EventArgs) Handles ButtonC1.Click
-        Dim Direccion As String
-        Dim Form As Windows.Forms.OpenFileDialog = FuncionesGenerales.CrearOpenFileDialogVMdb21(config)
+        Dim dialogo As Windows.Forms.OpenFileDialog = FuncionesGenerales.CrearOpenFileDialogVMdb21(config)
 
-        Dim Resultado As DialogResult = Form.ShowDialog()
-        Direccion = Form.FileName
-
+        Dim Resultado As DialogResult = dialogo.ShowDialog()
 
         ' Cancelling keeps the previous label text.
         If Resultado.Equals(DialogResult.OK) Then
-            LabelControl1.Text = Direccion
+            LabelControl1.Text = dialogo.FileName
         End If
     End Sub
 
-    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles ButtonC2.Click
-        Dim Direccion As String
-        Dim Form As Windows.Forms.OpenFileDialog = FuncionesGenerales.CrearOpenFileDialogVMdb21(config)
-        Dim Resultado As DialogResult = Form.ShowDialog()
-        Direccion = Form.FileName
+    Private Sub ButtonC2_Click(sender As Object, e As EventArgs) Handles ButtonC2.Click
+        Dim dialogo As Windows.Forms.OpenFileDialog = FuncionesGenerales.CrearOpenFileDialogVMdb21(config)
+        Dim Resultado As DialogResult = dialogo.ShowDialog()
 
         If Resultado.Equals(DialogResult.OK) Then
-            LabelControl2.Text = Direccion
+            LabelControl2.Text = dialogo.FileName
         End If
     End Sub
 

@@ -125,7 +125,7 @@ Partial Public Class FormCyveNia
         End If
         ' Both files must exist. If either is missing, a message names it and nothing is loaded.
         If IO.File.Exists(VMdbFileCasoBase) And IO.File.Exists(VMdbFileAlternativo) Then
-            SplashScreenManager.ShowDefaultWaitForm(, )
+            SplashScreenManager.ShowDefaultWaitForm()
             Try
                 Dim AnalisisR21 As analisis
                 Dim DsTOTCasoBase As New ds
@@ -175,6 +175,6 @@ Partial Public Class FormCyveNia
     ''' convention.
     ''' </summary>
     <UnmanagedFunctionPointer(CallingConvention.Cdecl)>
-    Public Delegate Sub WriteDelegate(ByVal SomeString As StringBuilder)
+    Public Delegate Sub WriteDelegate(ByVal texto As StringBuilder)
 
 End Class

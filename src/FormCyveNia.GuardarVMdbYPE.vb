@@ -98,8 +98,7 @@ Partial Public Class FormCyveNia
             ' AcceptChanges commits the pending edits of the live DsTOT before it is copied, so
             ' its rows lose their Added or Modified state.
             DsTOT.AcceptChanges()
-            Dim nds = New ds
-            nds = CType(DsTOT.Copy(), ds)
+            Dim nds As ds = CType(DsTOT.Copy(), ds)
             ' The result tables are emptied only in the copy. DsTOT keeps its results, and only
             ' the data goes to the file.
             nds.RTOT.Clear()
@@ -226,7 +225,6 @@ Partial Public Class FormCyveNia
                 nomArch = fD.FileName
                 Dim cfi As FileInfo = New FileInfo(nomArch)
                 Using fin = cfi.OpenRead
-                    Dim fpath = cfi.FullName
                     Using dout As New MemoryStream(1000000)
                         ' The whole file is decompressed into memory before ReadXml parses it.
                         Using compr As New Compression.GZipStream(fin, Compression.CompressionMode.Decompress)
@@ -414,22 +412,22 @@ Partial Public Class FormCyveNia
 
         SplitContainerAnalisis.PanelVisibility = DevExpress.XtraEditors.SplitPanelVisibility.Panel2
         Dim ts As Single = Microsoft.VisualBasic.DateAndTime.Timer
-        Dim nparam = "Reporte [PE]"
+        Dim PVkey = "Reporte [PE]"
         ' CargaReporte runs only when this key is not yet in PVDTXs. Later calls show the stored
         ' entry without calling it again.
-        If Not PVDTXs.ContainsKey(nparam) Then
-            Dim nrpal = New rtotxs
-            nrpal.CargaReporte(Reportes, periodoActual)
-            PVDTXs.Add(nparam, nrpal)
+        If Not PVDTXs.ContainsKey(PVkey) Then
+            Dim reportePE = New rtotxs
+            reportePE.CargaReporte(Reportes, periodoActual)
+            PVDTXs.Add(PVkey, reportePE)
         End If
         pv.Prefilter.Clear()
-        pvBindingSource.DataSource = PVDTXs(nparam).tb
+        pvBindingSource.DataSource = PVDTXs(PVkey).tb
         pv.RefreshData()
         XtraTabControl1.SelectedTabPage = XtraTabPagePV
 
-        RichTextBox1.AppendText(vbCrLf + "Carga " & nparam & ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
+        RichTextBox1.AppendText(vbCrLf + "Carga " & PVkey & ": " & CInt(Math.Round(Microsoft.VisualBasic.DateAndTime.Timer - ts, 1)) & " seg")
 
-        label.Text = "Vista : " + nparam
+        label.Text = "Vista : " + PVkey
 
     End Sub
     Private Sub BarButtonVerPE_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonVerPE.ItemClick
@@ -450,26 +448,26 @@ Partial Public Class FormCyveNia
 
     Private Sub TreeList1_Click(sender As Object, e As EventArgs) Handles TreeList1.Click
         Try
-            Dim nodeSelected As String = CStr(sender.FocusedNode.Item(0))
-            Dim nodeS As TreeListNode = CType(sender.FocusedNode, TreeListNode)
+            Dim nombreArchivo As String = CStr(sender.FocusedNode.Item(0))
+            Dim nodo As TreeListNode = CType(sender.FocusedNode, TreeListNode)
             Dim dirc = config.corridaDir
-            If nodeS.Level = 1 And nodeS.Selected = True Then
+            If nodo.Level = 1 And nodo.Selected = True Then
                 ' Only level-1 nodes open a file. Column 1 holds the file type and is compared
                 ' after Trim and UCase, so " csv" also matches.
-                Select Case UCase(Trim(CStr(nodeS(1))))
+                Select Case UCase(Trim(CStr(nodo(1))))
                     Case "TXT"
                         RibbonPageTxt.Visible = True
                         RibbonPageCSV.Visible = False
                         TabEditTXT.PageVisible = True
                         TabEdit.SelectedTabPage = TabEditTXT
                         ribbonControl.SelectedPage = RibbonPageTxt
-                        TabEditTXT.Text = nodeSelected
+                        TabEditTXT.Text = nombreArchivo
                         RichEditControl1.ReadOnly = False
                         ' ReadOnly is cleared before loading, and the final value is set after the
                         ' checks below.
-                        RichEditControl1.Document.LoadDocument(dirc + "/" + nodeSelected, DevExpress.XtraRichEdit.DocumentFormat.PlainText)
+                        RichEditControl1.Document.LoadDocument(dirc + "/" + nombreArchivo, DevExpress.XtraRichEdit.DocumentFormat.PlainText)
                         TabEditCSV.PageVisible = False
-                        If nodeS.RootNode.Item(0) = "Datos editables Res. 21" Then
+                        If nodo.RootNode.Item(0) = "Datos editables Res. 21" Then
                             RichEditControl1.ReadOnly = False
                         Else
                             RichEditControl1.ReadOnly = True
@@ -490,10 +488,10 @@ Partial Public Class FormCyveNia
                         TabEditCSV.PageVisible = True
                         ribbonControl.SelectedPage = RibbonPageCSV
                         TabEdit.SelectedTabPage = TabEditCSV
-                        TabEditCSV.Text = nodeSelected
-                        SpreadsheetControl1.Document.LoadDocument(dirc + "/" + nodeSelected, DevExpress.Spreadsheet.DocumentFormat.Csv)
+                        TabEditCSV.Text = nombreArchivo
+                        SpreadsheetControl1.Document.LoadDocument(dirc + "/" + nombreArchivo, DevExpress.Spreadsheet.DocumentFormat.Csv)
                         TabEditTXT.PageVisible = False
-                        If nodeS.RootNode.Item(0) = "Datos editables Res. 21" Then
+                        If nodo.RootNode.Item(0) = "Datos editables Res. 21" Then
                             SpreadsheetControl1.ReadOnly = False
                         Else
                             SpreadsheetControl1.ReadOnly = True
@@ -526,12 +524,12 @@ Partial Public Class FormCyveNia
             ' If no DATOS row has this name, only the file on disk changes.
             Dim altDat As ds.DATOSRow = DsTOT.DATOS.FindBynombre(nomDato)
             If Not IsNothing(altDat) Then
-                Dim x As String
+                Dim contenidoCsv As String
                 Using lector As StreamReader = New StreamReader(config.corridaDir + "/" + Trim(TabEditCSV.Text), System.Text.Encoding.UTF8)
-                    x = lector.ReadToEnd()
+                    contenidoCsv = lector.ReadToEnd()
                 End Using
                 altDat.nombre = nomDato
-                altDat.archivo = x
+                altDat.archivo = contenidoCsv
                 DsTOT.DATOS.AcceptChanges()
                 ' Stored results are cleared before the base is saved, so the saved base never
                 ' pairs the new input with old results.
@@ -547,12 +545,9 @@ Partial Public Class FormCyveNia
     Private Sub BarButtonExportarDatosCorrida_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonExportarDatosCorrida.ItemClick
         Dim fBD As FolderBrowserDialog = New FolderBrowserDialog()     ' abre un dialogo para seleccionar directorio
         fBD.Description = "Seleccione el directorio a exportar datos:"
-        Dim dirSave As String
-        Dim fname = siInfo.Caption
         Dim dr As DialogResult = fBD.ShowDialog()
         If dr = Windows.Forms.DialogResult.OK Then
-            dirSave = fBD.SelectedPath
-            AdministradorArchivos.ExportaDatos(DsTOT, dirSave)
+            AdministradorArchivos.ExportaDatos(DsTOT, fBD.SelectedPath)
         End If
 
     End Sub

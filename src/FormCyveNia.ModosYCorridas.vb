@@ -92,8 +92,8 @@ Partial Public Class FormCyveNia
     '**************************************
     ' Para escribir en la consola
     '************************************
-    Public Sub TextoDesdeFortran(ByVal s1 As Text.StringBuilder)
-        RichTextBox1.AppendText(s1.ToString)
+    Public Sub TextoDesdeFortran(ByVal texto As Text.StringBuilder)
+        RichTextBox1.AppendText(texto.ToString)
         ' DoEvents repaints the console while a long call holds the UI thread. It also runs any
         ' queued clicks, so handlers can start again in the middle of a call.
         Application.DoEvents()

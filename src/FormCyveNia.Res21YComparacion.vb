@@ -240,7 +240,7 @@ Partial Public Class FormCyveNia
         SplitContainerAnalisis.PanelVisibility = DevExpress.XtraEditors.SplitPanelVisibility.Both
 
         Dim oldpath As String = LeeArchivos.path
-        Dim saltos(0) As Double
+        Dim estado(0) As Double
 
         ' A base with fewer than 30 DATOS rows is treated as if no VMdb21 were open.
         If DsTOT.DATOS.Count < 30 Then
@@ -271,14 +271,14 @@ Partial Public Class FormCyveNia
             If AdministradorArchivos.VaciarDirectorio(config.corridaDir & "/report") = 0 And
                AdministradorArchivos.VaciarDirectorio(config.corridaDir & "/internos") = 0 And
                AdministradorArchivos.VaciarDirectorio(config.corridaDir & "/logs") = 0 Then
-                CallMargo.LlamarMARGO(caso, 0, saltos)
-                Consola.EscribirLinea("Fin corre Margo status: " & saltos(0))
+                CallMargo.LlamarMARGO(caso, 0, estado)
+                Consola.EscribirLinea("Fin corre Margo status: " & estado(0))
 
                 SplashScreenManager.ShowDefaultWaitForm()
 
-                ' The run status is read back from saltos(0). Results are reloaded only when it is
+                ' The run status is read back from estado(0). Results are reloaded only when it is
                 ' 0; on any other value DsTOT keeps its pre-run contents.
-                If CType(saltos(0), Int32) = 0 Then
+                If CType(estado(0), Int32) = 0 Then
                     LimpiarDsTOT()
                     ' The old Reportes is released before the reload, then rebuilt from the new
                     ' RTOT_REP.

@@ -126,7 +126,7 @@ Public Class FuncionesGenerales
             Return {}
         End If
         Dim i As Integer
-        Dim y(x.Count - 1 + 1 - 1) As Double
+        Dim y(x.Count - 1) As Double
         x.CopyTo(y, 0)
         ' The sort is applied to x itself, so the caller's array comes back in ascending order,
         ' while y holds the same values in descending order.

@@ -6,7 +6,7 @@ Public Class costo
     ''' Only the five costs come from the arguments; the int values are always set to these
     ''' constants.
     ''' </summary>
-    Public Sub New(ByVal Cfalla As Double, ByVal Cgas As Double, ByVal Ccarbon As Double, ByVal CFuel As Double, ByVal GGasOil As Double)
+    Public Sub New(ByVal Cfalla As Double, ByVal Cgas As Double, ByVal Ccarbon As Double, ByVal CFuel As Double, ByVal CGasOil As Double)
         intFalla = 0.001
         intGas = 3.6700000000000004E-05
         intCarbon = 0.000001
@@ -16,6 +16,6 @@ Public Class costo
         Gas = Cgas
         Carbon = Ccarbon
         FuelOil = CFuel
-        GasOil = GGasOil
+        GasOil = CGasOil
     End Sub
 End Class

@@ -118,7 +118,7 @@ Partial Public Class FormCyveNia
     ' TEST
     '************************************
 
-    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLeeArchivoSE.ItemClick
+    Private Sub BarButtonItemLeeArchivoSE_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLeeArchivoSE.ItemClick
         Dim r As New StreamReader("C:\Margo\c1\report\C001_2016rSE.csv")
         r.Close()
 
@@ -137,7 +137,7 @@ Partial Public Class FormCyveNia
 
     End Sub
 
-    Private Sub BarButtonItem5_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLeeTOT.ItemClick
+    Private Sub BarButtonItemLeeTOT_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItemLeeTOT.ItemClick
 
     End Sub
 
@@ -153,7 +153,7 @@ Partial Public Class FormCyveNia
 
     End Sub
 
-    Private Sub BarButtonMARGO_ItemClick_1(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonRunMARGOALL.ItemClick
+    Private Sub BarButtonRunMARGOALL_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonRunMARGOALL.ItemClick
         Dim casobase As Integer
         Dim resultado(0) As Double
 
@@ -287,7 +287,7 @@ Partial Public Class FormCyveNia
         RichTextBox1.AppendText(vbCrLf & "Carga " & PVkey & ": " & CInt(Math.Round(DateAndTime.Timer - t1, 1)) & " seg")
     End Sub
 
-    Private Sub BarButtonItem1_ItemClick_1(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonLeePlantillaPV.ItemClick
+    Private Sub BarButtonLeePlantillaPV_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonLeePlantillaPV.ItemClick
         Dim ofd As OpenFileDialog
         Dim resultado As System.Windows.Forms.DialogResult
         Dim plantillaDir As String
@@ -308,7 +308,7 @@ Partial Public Class FormCyveNia
 
     End Sub
 
-    Private Sub BarButtonItem5_ItemClick_1(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonGuardarPlanntillaPV.ItemClick
+    Private Sub BarButtonGuardarPlanntillaPV_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonGuardarPlanntillaPV.ItemClick
         Dim sfd As SaveFileDialog
         Dim plantillaDir As String
         Dim resultado As System.Windows.Forms.DialogResult
@@ -680,7 +680,7 @@ Partial Public Class FormCyveNia
         series.ChangeView(ViewType.StackedBar)
     End Sub
 
-    Private Sub BarButtonGWh_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonBalance.ItemClick
+    Private Sub BarButtonBalance_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonBalance.ItemClick
         Dim keyPV As String
         Dim t1 As Single
 
@@ -714,7 +714,7 @@ Partial Public Class FormCyveNia
     Private Sub BarEditItemGlobalPE_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub BarButtonItem1_ItemClick_2(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
         Dim t1 As Single
         Dim PVkey As String
         Dim rtotx As rtotxs

@@ -279,7 +279,7 @@ Partial Public Class FormCyveNia
         End Try
     End Sub
 
-    Private Sub BarButtonItem5_ItemClick_2(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem5.ItemClick
+    Private Sub BarButtonItem5_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem5.ItemClick
         Dim fbdRead As New FolderBrowserDialog
         Dim ruta As String
         Dim res As DialogResult

@@ -14,7 +14,6 @@ Public Class AdministradorArchivos
         mifoldBrowser.Description = "Seleccione el directorio con datos MARGO a importar"
 
         Dim midirSel As String
-        Dim midirout = Midir
         Dim resu As DialogResult = mifoldBrowser.ShowDialog()
         If resu = DialogResult.OK Then
             midirSel = mifoldBrowser.SelectedPath
@@ -125,7 +124,7 @@ Public Class AdministradorArchivos
         Return elContador
     End Function
 
-#Region "semmarmo"
+#Region "semmes"
     Public SEMEs As semmes
     Public Class semmes
         Public Class semmesdia
@@ -154,12 +153,10 @@ Public Class AdministradorArchivos
             End Sub
             Public Shared Function semmesId(s As Integer, m As Integer, d As Integer) As String
                 ' For example, s=2, m=3, d=365 gives "2|3|365".
-                Dim S_Id = s.ToString & "|" & m.ToString & "|" & d.ToString
-                Return S_Id
+                Return s.ToString & "|" & m.ToString & "|" & d.ToString
             End Function
             Public Shared Function semmesId(sm As semmesdia) As String
-                Dim S_Id = sm.se.ToString & "|" & sm.mes.ToString & "|" & sm.dia.ToString
-                Return S_Id
+                Return sm.se.ToString & "|" & sm.mes.ToString & "|" & sm.dia.ToString
             End Function
         End Class
         Private SMESs As New Dictionary(Of String, semmesdia)
@@ -173,8 +170,7 @@ Public Class AdministradorArchivos
             Dim smb = From sm In SMESs.Values Where sm.se = se And sm.dia = 365
             Dim lista As New List(Of Object)
             For Each sm In smb
-                Dim valorch = New With {.mes = sm.mes, .coef = sm.coef}
-                lista.Add(valorch)
+                lista.Add(New With {.mes = sm.mes, .coef = sm.coef})
             Next
             Return lista
         End Function

@@ -172,13 +172,13 @@ terminar:
 
     End Sub
     Public Sub LeeSINIdesdeVMdb(ByRef periodo As Periodo, ByRef ds1 As ds)
-        Dim Periodo1 As ds.PERIODORow
+        Dim periodoRow As ds.PERIODORow
         ' Takes the first PERIODO row, so an empty table raises.
-        Periodo1 = ds1.PERIODO.Rows(0)
+        periodoRow = ds1.PERIODO.Rows(0)
         If Not IsNothing(periodo) Then
             periodo = Nothing
         End If
-        periodo = New Periodo(Periodo1.Anio_desde, Periodo1.Se_desde, Periodo1.Anio_hasta, Periodo1.Se_hasta)
+        periodo = New Periodo(periodoRow.Anio_desde, periodoRow.Se_desde, periodoRow.Anio_hasta, periodoRow.Se_hasta)
 
     End Sub
     Public Sub LeeSINI(ByRef periodo As Periodo, ByRef ds1 As ds)
@@ -319,16 +319,16 @@ terminar:   sr.Dispose()
                     registro = srt.ReadLine()
                     Dim ssplit() As String
                     ssplit = Split(registro, ";")
-                    Dim i As Integer
+                    Dim izz As Integer
                     Dim rtox() As String
 
 
                     ' Field 2 must be an integer, and rows where it is zero or less are skipped. A
                     ' non-integer or short line jumps to the Catch, which shows the message and
                     ' drops the rest of that year's file.
-                    i = CInt(ssplit(2))
+                    izz = CInt(ssplit(2))
 
-                    If i > 0 Then
+                    If izz > 0 Then
                         ' Row columns are the file fields shifted one to the right. Column 0 holds
                         ' the type from BTIPO of file fields 3, 7 and 8, and the last column is
                         ' set to -1.
@@ -392,16 +392,16 @@ terminar:   sr.Dispose()
 
                 Do Until srt.EndOfStream
                     Dim ssplit() As String
-                    Dim r As Integer
+                    Dim izz As Integer
                     Dim rtox() As String
                     rtotr = rtot.NewRTOTRow
 
                     registro = srt.ReadLine()
                     ssplit = Split(registro, ";")
 
-                    r = CInt(ssplit(2))
+                    izz = CInt(ssplit(2))
 
-                    If r > 0 Then
+                    If izz > 0 Then
                         ReDim rtox(rtotr.ItemArray.Count - 1)
                         Dim ix As Integer
 

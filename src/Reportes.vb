@@ -183,10 +183,6 @@ Public Class Reportes
                               , ByVal terId3 As String _
                               )
             ' The three arguments are the only Id1 values kept for TER rows.
-            Dim xc As String = terId1
-            Dim xh As String = terId2
-            Dim xt As String = terId3
-
             ' Only balance rows in GWh are taken.
             Dim qrtot_bal = From rtot In balances.Tabla _
                 Where rtot.UNI = "GWh" _
@@ -199,7 +195,7 @@ Public Class Reportes
                 Where rtot.Id1 = "MER" And rtot.VAR = "PN" And rtot.Izz > 0 _
                 Select rtot
             Dim qrtot_ter = From rtot In ds1.RTOT _
-                Where rtot.Tipo = "TER" And (rtot.Id1 = xc Or rtot.Id1 = xh Or rtot.Id1 = xt) And rtot.Izz > 0 _
+                Where rtot.Tipo = "TER" And (rtot.Id1 = terId1 Or rtot.Id1 = terId2 Or rtot.Id1 = terId3) And rtot.Izz > 0 _
                 Select rtot
             For Each rtot In qrtot_bal
                 Agrega(rtot, rtot.Id1, "TOT", "TOT", "TOT")
@@ -404,10 +400,10 @@ Public Class Reportes
         ''' is applied.
         ''' </summary>
         Public Sub LlenaBalancesR21(ByRef ds1 As ds)
-            Dim brtot_gd = From rtot In ds1.RTOT _
+            Dim brtot_bal = From rtot In ds1.RTOT _
                 Where rtot.Id3 = "BAL"
                 Select rtot
-            For Each rtot In brtot_gd
+            For Each rtot In brtot_bal
                 Agrega(rtot)
             Next
         End Sub
@@ -481,7 +477,7 @@ Public Class Reportes
             PE(3) = p1
             PE(4) = p2
             rtotxs = New rtotxs
-            For Each bal As balance In From rtot In BALs.Values Select rtot
+            For Each bal As balance In BALs.Values
                 rtotxs.Normalizar(bal, periodo, "-")
             Next
             ' The sort puts each series' weeks in order, with each week's values ascending by
@@ -771,11 +767,11 @@ Public Class Reportes
         ''' Takes every TER row with Izz &gt; 0.
         ''' </summary>
         Public Sub LlenaTermicos(ByRef ds1 As ds)
-            Dim qtersasig_dem_energia = From rtot In ds1.RTOT _
+            Dim qTermicos = From rtot In ds1.RTOT _
                 Where rtot.Tipo = "TER" _
                 And rtot.Izz > 0 _
                 Select rtot
-            For Each rtot In qtersasig_dem_energia
+            For Each rtot In qTermicos
                 Agrega(rtot)
             Next
         End Sub
@@ -1103,11 +1099,11 @@ Public Class Reportes
         ''' Takes every HID row with Izz &gt; 0.
         ''' </summary>
         Public Sub LlenaHidros(ByRef ds1 As ds)
-            Dim qHidsasig_dem_energia = From rtot In ds1.RTOT _
+            Dim qHidros = From rtot In ds1.RTOT _
                 Where rtot.Tipo = "HID" _
                 And rtot.Izz > 0 _
                 Select rtot
-            For Each rtot In qHidsasig_dem_energia
+            For Each rtot In qHidros
                 Agrega(rtot)
             Next
         End Sub

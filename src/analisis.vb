@@ -21,37 +21,37 @@ Public Class analisis
 
         Dim id As Integer
         Dim n As Integer
-        Dim myArray() As Integer
+        Dim casos() As Integer
 
         Dim Caso = (From R1 In c1
                  Select c = R1.Caso).Distinct()
 
         n = Caso.Count
-        ReDim myArray(0 To n - 1)
+        ReDim casos(0 To n - 1)
 
         id = 0
 
         For Each r In Caso
-            myArray(id) = r
+            casos(id) = r
             id = id + 1
         Next
 
         ' Only the first distinct case is kept, so c1 and c2 are each expected to hold one case.
-        ' An empty table leaves myArray empty, and myArray(0) then throws.
-        casoC1 = myArray(0)
+        ' An empty table leaves casos empty, and casos(0) then throws.
+        casoC1 = casos(0)
 
         Caso = (From R1 In c2
                 Select c = R1.Caso).Distinct()
 
         n = Caso.Count
-        ReDim myArray(0 To n - 1)
+        ReDim casos(0 To n - 1)
         id = 0
         For Each r In Caso
-            myArray(id) = r
+            casos(id) = r
             id = id + 1
         Next
 
-        casoC2 = myArray(0)
+        casoC2 = casos(0)
 
         Dim Izz = (From R In c1
                        Where R.Izz > 0
@@ -74,10 +74,6 @@ Public Class analisis
                            (r.Tipo = "TER" And r.VAR = "VolCoCup" And (r.Id1 = "C" Or r.Id1 = "D" Or r.Id1 = "F" Or r.Id1 = "G")))
                   Select r
 
-
-        Dim id As Integer
-
-        id = 0
         For Each r1 In toc1
             ' Looks up the same key in c2 under its own case. CByte needs casoC2 between 0 and
             ' 255.
@@ -132,7 +128,6 @@ Public Class analisis
                           (r.Tipo = "TER" And r.Banda = 0 And ((r.VAR = "VolCoCup" Or r.VAR = "POT" Or r.VAR = "ENERGIA") And Not r.Id2 = "TOT"))
                   Select r
 
-        id = 0
         ' Copies the band-0 thermal rows of c2 unchanged. Id3 is set to "TER" so they do not clash
         ' with the R21 differences in dif, and so CargaAnalisisROWs can select them on their own.
         For Each r In toc2
@@ -175,7 +170,7 @@ Public Class analisis
     Public ANROWs As New Dictionary(Of Integer, analisisrow)
     Public ANNORMs As New Dictionary(Of String, analisiselemento)
 
-    Public FallaROWSs As New Dictionary(Of String, analisisrow)
+    Public FallaROWs As New Dictionary(Of String, analisisrow)
     Public TerEnergiaROWs As New Dictionary(Of String, analisisrow)
     Public TerConsumoROWs As New Dictionary(Of String, analisisrow)
 
@@ -208,8 +203,8 @@ Public Class analisis
 
         For Each r In tocFALLA
             ar = New analisisrow(r)
-            ar.id = FallaROWSs.Count
-            FallaROWSs.Add(CStr(ar.id), ar)
+            ar.id = FallaROWs.Count
+            FallaROWs.Add(CStr(ar.id), ar)
         Next
 
         'carga el BH de la energía térmica
@@ -255,7 +250,7 @@ Public Class analisis
     Public Sub normalizaFALLA()
         Dim ENS As analisiselemento
 
-        For Each ar In FallaROWSs.Values
+        For Each ar In FallaROWs.Values
             For m = 1 To 12
                 If ar.anio = 2016 And m < 8 Then Continue For
                 ENS = New analisiselemento(ar, m, "ENS", "TOT", "TOT", "TOT", "ENS", "GWh")

@@ -130,8 +130,7 @@ Partial Public Class ds
             newfila.RCAL = fila.RCAL
             newfila.Banda = fila.Banda
             For s As Integer = 1 To 52
-                Dim listMES As New List(Of Object)
-                listMES = SEMEs.SemMes(s)
+                Dim listMES As List(Of Object) = SEMEs.SemMes(s)
                 For i As Integer = 0 To listMES.Count - 1
                     Dim mes As Integer = listMES(i).mes
                     Dim coeficiente As Single = listMES(i).coef

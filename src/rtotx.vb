@@ -55,12 +55,10 @@ Public Class rtotx
 
         ' Str puts a leading space before non-negative numbers, e.g. Str(5) gives " 5". Code that
         ' rebuilds or parses a key must call ARMAID rather than format the numbers itself.
-        Dim iD As String = Trim(BTIPO) + "|" + Trim(TIPO) + "|" + Trim(ID1) + "|" + Trim(ID2) + "|" + Trim(ID3) + "|" + _
+        Return Trim(BTIPO) + "|" + Trim(TIPO) + "|" + Trim(ID1) + "|" + Trim(ID2) + "|" + Trim(ID3) + "|" + _
             Trim(VAR) + "|" + Trim(UNI) + "|" + Trim(RCAL) + "|" + _
             Str(CASO) + "|" + Str(ANIO) + "|" + Str(SE) + "|" + Str(BH) + "|" + _
             Str(IZZ) + "|" + Str(PE)
-
-        Return iD
     End Function
 
     ''' <summary>
@@ -70,10 +68,8 @@ Public Class rtotx
     Public Shared Function ArmaIdNoTemporal(ByVal TIPO As String, ByVal ID1 As String, ByVal ID2 As String, ByVal ID3 As String, _
                                             ByVal VAR As String, ByVal UNI As String) As String
 
-        Dim iD As String = Trim(TIPO) + "|" + Trim(ID1) + "|" + Trim(ID2) + "|" + Trim(ID3) + "|" + _
+        Return Trim(TIPO) + "|" + Trim(ID1) + "|" + Trim(ID2) + "|" + Trim(ID3) + "|" + _
             Trim(VAR) + "|" + Trim(UNI)
-
-        Return iD
     End Function
 
     ''' <summary>
@@ -81,10 +77,8 @@ Public Class rtotx
     ''' </summary>
     Public Shared Function ArmaIdNoTemporal(r As rtotx) As String
 
-        Dim iD As String = Trim(r.tipo) + "|" + Trim(r.id1) + "|" + Trim(r.id2) + "|" + Trim(r.id3) + "|" + _
+        Return Trim(r.tipo) + "|" + Trim(r.id1) + "|" + Trim(r.id2) + "|" + Trim(r.id3) + "|" + _
             Trim(r.var) + "|" + Trim(r.uni)
-
-        Return iD
     End Function
 
 

@@ -354,10 +354,9 @@ Public Class rtotxs
         ' rellena Tb (notar que no esta inicializado) con RTOTX values de las rtotx temporales
         ' pasos: 1er carga diccionario RTOTX, 2do carga tb vacio ds.tb(ref) con rtotx values
         ' mapea de rtotx a los campos de Tb
-        Dim r = From rtotx In RTOTXs.Values
         ' Each call appends every entry now in RTOTXs. Neither RTOTXs nor tb is cleared, so a
         ' second call duplicates rows in tb.
-        For Each item As rtotx In r
+        For Each item As rtotx In RTOTXs.Values
             Dim row As ds.IdBHRow = tb.NewIdBHRow()
             row.Btipo = item.btipo
             row.Tipo = item.tipo
@@ -409,7 +408,7 @@ Public Class rtotxs
     End Sub
     Public Sub CargaHIDpe(ByRef ds1 As ds, ByRef periodo As Periodo)
         ' 4.4.2 energia por craza para impresa en hid.txt
-        Dim idsinsignos As String = "-", cuenta As Integer = 0, bh As String
+        Dim idsinsignos As String = "-", cuenta As Integer = 0, etiquetaVar As String
 
         Dim nPE1 As Integer = FormCyveNia.BarPE1.EditValue
         Dim nPE2 As Integer = FormCyveNia.BarPE2.EditValue
@@ -486,7 +485,7 @@ Public Class rtotxs
              Order By r.caso, r.anio, r.se, r.id1, r.var, r.uni, r.bh, r.x, r.izz
              Where (r.var = "POT") And (r.uni = "MW")
         idsinsignos = "-"
-        bh = "-"
+        etiquetaVar = "-"
         For Each r1 In q1
             ' The run key appends bh, so MW med (bh 0) and MW pico (bh 1) of one series are ranked
             ' separately, each starting again at 1.
@@ -495,9 +494,9 @@ Public Class rtotxs
                 cuenta = 1
                 Select Case r1.bh
                     Case 0
-                        bh = "MW med"
+                        etiquetaVar = "MW med"
                     Case 1
-                        bh = "MW pico"
+                        etiquetaVar = "MW pico"
                 End Select
             Else
                 cuenta = cuenta + 1
@@ -505,7 +504,7 @@ Public Class rtotxs
             ' This overwrites var on the entry inside RTOTXs, not on a copy. After this call those
             ' POT rows carry "MW med" or "MW pico" as var, and any later grouping or loading sees
             ' that label.
-            r1.var = bh
+            r1.var = etiquetaVar
             If (cuenta > maxrows) Then
                 MsgBox("error calculo PE HID")
             End If
@@ -711,8 +710,7 @@ Public Class rtotxs
     End Sub
     Public Sub CargaReporte(ByRef reportes As Reportes, ByRef periodo As Periodo)
 
-        Dim q = From rtot In reportes.TablaReporte
-        For Each r1 In q
+        For Each r1 In reportes.TablaReporte
             Normalizar(r1, periodo)
         Next
         LlenaTb()

@@ -9,8 +9,8 @@ Public Class AnalisisTests
     End Sub
 
     ''' <summary>
-    ''' J25: a base (case 1) and an alternative (case 2) of five scenarios, saved as the R21 run saves
-    ''' them and opened as the comparison job opens them, give the differences (case 202) and the
+    ''' A base (case 1) and an alternative (case 2) of five scenarios, saved as the R21 run saves
+    ''' them and opened as the comparison opens them, give the differences (case 202) and the
     ''' 2.5/5/10/50 % rows of benefit, unserved energy and thermal energy for every month.
     ''' </summary>
     <Fact>
@@ -43,7 +43,7 @@ Public Class AnalisisTests
 
     ''' <summary>
     ''' The failure rows come for every band, band 0 being their total: the ENS and benefit pivots of
-    ''' the comparison, bound as the job binds them, count band 0 alone.
+    ''' the comparison, bound as the form binds them, count band 0 alone.
     ''' </summary>
     <Fact>
     Public Sub ComparisonPivotsCountTheFailureTotalOnce()
@@ -70,7 +70,7 @@ Public Class AnalisisTests
 
     ''' <summary>
     ''' Data the comparison cannot take: cases with no failure or thermal rows give no rows; a base
-    ''' row missing from the alternative is reported and stops the job.
+    ''' row missing from the alternative is reported and stops the comparison.
     ''' </summary>
     <Fact>
     Public Sub ComparisonStopsOnIncompleteData()
@@ -94,7 +94,7 @@ Public Class AnalisisTests
     End Sub
 
     ''' <summary>
-    ''' The comparison job's steps on a base and an alternative, saved and opened as R21 bases.
+    ''' The comparison's steps on a base and an alternative, saved and opened as R21 bases.
     ''' </summary>
     Private Shared Function Comparar(ByVal base As ds, ByVal alternativa As ds, ByVal dsAnalisis As ds) As analisis
         Dim carpeta = CarpetaTemp()

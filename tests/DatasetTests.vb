@@ -1,7 +1,7 @@
 Public Class DatasetTests
 
     ''' <summary>
-    ''' J24 then J7/J14 then J3/J4: a base with results, marked as base and written by BaseR21.Guardar
+    ''' A base with results, marked as base and written by BaseR21.Guardar
     ''' (gzip of WriteXml), opens again through the form's CargarDsTOTDeArchivo with constraints on,
     ''' and the open's next step finds its period.
     ''' </summary>
@@ -55,7 +55,7 @@ Public Class DatasetTests
 
     ''' <summary>
     ''' The open turns constraints back on after reading: a base whose RTOTR21 repeats a key is
-    ''' refused (the open job shows the error) rather than loaded.
+    ''' refused (the form shows the error) rather than loaded.
     ''' </summary>
     <Fact>
     Public Sub BaseWithARepeatedR21KeyIsRefusedOnOpen()
@@ -78,7 +78,7 @@ Public Class DatasetTests
     End Sub
 
     ''' <summary>
-    ''' J14: RTOTtoRTOTr21 spreads weeks over months with the sem_mes.txt coefficients the program
+    ''' RTOTtoRTOTr21 spreads weeks over months with the sem_mes.txt coefficients the program
     ''' reads (AdministradorArchivos.semmes); GWh months are sums, MW months means.
     ''' </summary>
     <Fact>

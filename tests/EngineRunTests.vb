@@ -5,7 +5,7 @@
 Public Class EngineRunTests
 
     ''' <summary>
-    ''' J9 then J12 (database mode): the sample case imported and exported to the run folder, the
+    ''' Database mode: the sample case imported and exported to the run folder, the
     ''' engine run there as the run button runs it, and the results read back as after the run:
     ''' RTOT rows, the balance table and the thermal and hydro PE reports.
     ''' </summary>
@@ -21,9 +21,9 @@ Public Class EngineRunTests
 
                     My.Computer.FileSystem.CurrentDirectory = config.corridaDir
                     Assert.Equal(0, AdministradorArchivos.VaciarDirectorio(config.corridaDir & "/report"))
-                    Dim resultado(0) As Double
-                    Call New callmargo().LlamarMARGO(1, 0, resultado)
-                    Assert.Equal(0.0, resultado(0))
+                    Dim estado(0) As Double
+                    Call New callmargo().LlamarMARGO(1, 0, estado)
+                    Assert.Equal(0.0, estado(0))
                     Assert.Contains("MARGO", f.RichTextBox1.Text)
 
                     Dim d As New ds
@@ -68,7 +68,7 @@ Public Class EngineRunTests
     End Sub
 
     ''' <summary>
-    ''' J16 then J17: "Correr GenDM" in the case folder, then "Leer GENDM": the grid shows every row
+    ''' "Correr GenDM" in the case folder, then "Leer GENDM": the grid shows every row
     ''' of report/gendm.csv, and "GWh DM" and "MW DM" show the rows of their own unit.
     ''' </summary>
     <Fact>
@@ -96,7 +96,7 @@ Public Class EngineRunTests
     End Sub
 
     ''' <summary>
-    ''' J12: "Correr MARGO" on an opened base without results loads the results and turns on the
+    ''' "Correr MARGO" on an opened base without results loads the results and turns on the
     ''' result groups, whose items show them, again after a second run.
     ''' </summary>
     <Fact>

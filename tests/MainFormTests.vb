@@ -4,7 +4,7 @@
 Public Class MainFormTests
 
     ''' <summary>
-    ''' J1: Show runs Load (engine callback, config, case folder, percentiles; anonymous mode without
+    ''' Show runs Load (engine callback, config, case folder, percentiles; anonymous mode without
     ''' a Pelvavan domain), and a click on a ribbon item that needs no file runs its handler.
     ''' </summary>
     <Fact>
@@ -25,7 +25,7 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' J28: the mode selector shows the pages of the chosen mode.
+    ''' The mode selector shows the pages of the chosen mode.
     ''' </summary>
     <Fact>
     Public Sub ModeSelectorShowsThePagesOfTheMode()
@@ -43,7 +43,7 @@ Public Class MainFormTests
 
     ''' <summary>
     ''' The run buttons and result groups start off and follow AdministradorDeRibbon, which the open,
-    ''' import and run jobs call.
+    ''' import and run handlers call.
     ''' </summary>
     <Fact>
     Public Sub RunAndResultItemsFollowAdministradorDeRibbon()
@@ -79,7 +79,7 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' J20 then J21 (anonymous): after the base case, a base that is not case 1 opens as case 2, the
+    ''' Anonymous mode: after the base case, a base that is not case 1 opens as case 2, the
     ''' case the Res. 21 run then takes.
     ''' </summary>
     <Fact>
@@ -95,9 +95,9 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' J22: balance PE and the PE report with no base open (no reports yet, no rows), then "Cerrar
+    ''' Balance PE and the PE report with no base open (no reports yet, no rows), then "Cerrar
     ''' VMdb" and "Calcular PE": the reports are made again, empty, with no error. The balance views
-    ''' and "Leer resultados" (J18) with no results say so.
+    ''' and "Leer resultados" with no results say so.
     ''' </summary>
     <Fact>
     Public Sub PercentileReportsRunWithNoBaseAndAfterClosing()
@@ -120,7 +120,7 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' J23 and J24 on the base case: the PE reports go into the base's own report table, which
+    ''' On the base case, the PE reports go into the base's own report table, which
     ''' "Guardar VMdbPE" writes; "Generar reporte R21" leaves its Res. 21 results as they are. A base
     ''' opened next, with no results, shows none of the first base's reports or views.
     ''' </summary>
@@ -187,7 +187,7 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' J21: "Abrir VMdb21", Yes to saving under another name, and the same file picked: the base
+    ''' "Abrir VMdb21", Yes to saving under another name, and the same file picked: the base
     ''' opens and its file stays.
     ''' </summary>
     <Fact>
@@ -210,8 +210,8 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' A file that is not a saved base, opened as a PE base or as the comparison's alternative (J25,
-    ''' anonymous), is reported and leaves nothing behind.
+    ''' A file that is not a saved base, opened as a PE base or as the comparison's alternative
+    ''' (anonymous mode), is reported and leaves nothing behind.
     ''' </summary>
     <Fact>
     Public Sub CorruptFilesAreReportedOnOpen()
@@ -235,7 +235,7 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' J3 and J23: a base saved to a folder that refuses the file is reported, and the results stay
+    ''' A base saved to a folder that refuses the file is reported, and the results stay
     ''' loaded.
     ''' </summary>
     <Fact>
@@ -258,7 +258,7 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' J21: a Res. 21 run whose base can no longer be saved (its folder is gone) is reported, and the
+    ''' A Res. 21 run whose base can no longer be saved (its folder is gone) is reported, and the
     ''' results are read from the case folder again afterwards.
     ''' </summary>
     <Fact>
@@ -281,8 +281,8 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' J25 (internal mode, "5 izz"): accepting the comparison dialog without picking a base keeps the
-    ''' base case the job passed, in the templates folder.
+    ''' Internal mode ("5 izz"): accepting the comparison dialog without picking a base keeps the
+    ''' base case the form passed, in the templates folder.
     ''' </summary>
     <Fact>
     Public Sub ComparisonDialogKeepsThePassedBaseCase()

@@ -4,7 +4,7 @@
 Public Class PathsTests
 
     ''' <summary>
-    ''' J2 then J1: the case folder the user picks (ActualizaCurdir) is written to configvmargo.xml
+    ''' The case folder the user picks (ActualizaCurdir) is written to configvmargo.xml
     ''' beside the program, and the next start (LeeConfigXML, CargaPARAM) comes back to it; "Lee
     ''' GenDM" follows report/gendm.csv in that folder.
     ''' </summary>
@@ -31,7 +31,7 @@ Public Class PathsTests
     End Sub
 
     ''' <summary>
-    ''' J9/J10: the sample case imported (LeeDatosDesdeCarpeta, ArchivosMargo filter) and exported to
+    ''' The sample case imported (LeeDatosDesdeCarpeta, ArchivosMargo filter) and exported to
     ''' the run folder (ExportaDatos) comes back whole from it; files not in the list or with an
     ''' extension stay out.
     ''' </summary>
@@ -65,7 +65,7 @@ Public Class PathsTests
     End Function
 
     ''' <summary>
-    ''' J18: LeeSINI and leearchivo read report/C001_sini.csv and report/C001_2017rtot.csv under
+    ''' LeeSINI and leearchivo read report/C001_sini.csv and report/C001_2017rtot.csv under
     ''' their path: period, scenarios (also in the form's scenario list), plants, and the rows, with
     ''' scenario 0 left out and each GWh row given its MW twin; the file is closed after the read.
     ''' </summary>
@@ -114,7 +114,7 @@ Public Class PathsTests
     End Sub
 
     ''' <summary>
-    ''' J17: report/gendm.csv (and GENTH.csv, read the same way): a line with too few fields is left
+    ''' report/gendm.csv (and GENTH.csv, read the same way): a line with too few fields is left
     ''' out and the line before it kept; the file is closed after the read.
     ''' </summary>
     <Fact>

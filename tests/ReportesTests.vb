@@ -6,7 +6,7 @@ Public Class ReportesTests
     End Function
 
     ''' <summary>
-    ''' J12/J18: Bal.LlenaBalances and LlenaTabla sum the plants of each type per scenario into BAL
+    ''' Bal.LlenaBalances and LlenaTabla sum the plants of each type per scenario into BAL
     ''' rows; demand only from its TOT row; no scenario 0, no "---" types, no other variables.
     ''' </summary>
     <Fact>
@@ -32,7 +32,7 @@ Public Class ReportesTests
     End Sub
 
     ''' <summary>
-    ''' J22 balance PE: five rows a series (PE 1, 50, 100, p1, p2, scenario -1) with, each week, the
+    ''' Balance PE: five rows a series (PE 1, 50, 100, p1, p2, scenario -1) with, each week, the
     ''' lowest, highest and p-th of the scenarios' values.
     ''' </summary>
     <Fact>
@@ -53,7 +53,7 @@ Public Class ReportesTests
     End Sub
 
     ''' <summary>
-    ''' J22 thermal PE: units grouped by fuel letter (first of Id2), prices left out.
+    ''' Thermal PE: units grouped by fuel letter (first of Id2), prices left out.
     ''' </summary>
     <Fact>
     Public Sub ThermalPERowsGroupByFuelAndLeaveOutPrices()
@@ -70,7 +70,7 @@ Public Class ReportesTests
     End Sub
 
     ''' <summary>
-    ''' J22 hydro PE through the Reportes the run and reload jobs make (New Reportes(RTOT_REP)): the
+    ''' Hydro PE through the Reportes that the run and reload handlers make (New Reportes(RTOT_REP)): the
     ''' rows land in the data set's RTOT_REP and count as hydro rows, which the hydro and thermal PE
     ''' buttons read (CountHidPE, CountTerPE).
     ''' </summary>
@@ -93,7 +93,7 @@ Public Class ReportesTests
     End Sub
 
     ''' <summary>
-    ''' J14/J23: LlenaRep21 and LlenaTabla make the R21 rows: balance GWh, fuel volumes by fuel
+    ''' LlenaRep21 and LlenaTabla make the R21 rows: balance GWh, fuel volumes by fuel
     ''' letter, the market price, and the chosen units; all with Id3 "R21".
     ''' </summary>
     <Fact>

@@ -158,7 +158,7 @@ Friend Module Prueba
     End Function
 
     ''' <summary>
-    ''' Answers the modal windows that a job opens, in turn, from a timer on the job's thread (Mono's
+    ''' Answers the modal windows that a click opens, in turn, from a timer on that click's thread (Mono's
     ''' own dialogs): a file dialog gets the answer typed as its file name, then its Open or Save
     ''' button; a message box gets the button of that text ("Yes", "No", "OK").
     ''' </summary>

@@ -4,7 +4,7 @@
 Public Class VistasTests
 
     ''' <summary>
-    ''' J20 scenario selector (CargaTOTizz): one scenario, the weeks of the period, thermal rows
+    ''' Scenario selector (CargaTOTizz): one scenario, the weeks of the period, thermal rows
     ''' tagged with their fuel letter.
     ''' </summary>
     <Fact>
@@ -21,7 +21,7 @@ Public Class VistasTests
     End Sub
 
     ''' <summary>
-    ''' J20 element view (tree double click, CargaGral): every variable of one unit in every
+    ''' Element view (tree double click, CargaGral): every variable of one unit in every
     ''' scenario above 0.
     ''' </summary>
     <Fact>
@@ -37,7 +37,7 @@ Public Class VistasTests
     End Sub
 
     ''' <summary>
-    ''' J20 variable cost (CargaCVP): thermal prices of band 0 in the first scenario only.
+    ''' Variable cost (CargaCVP): thermal prices of band 0 in the first scenario only.
     ''' </summary>
     <Fact>
     Public Sub VariableCostViewTakesPricesOfTheFirstScenario()
@@ -52,7 +52,7 @@ Public Class VistasTests
     End Sub
 
     ''' <summary>
-    ''' J21 balance pivot in GWh (CargaGWhBalance): generation balances of band 0 per type,
+    ''' Balance pivot in GWh (CargaGWhBalance): generation balances of band 0 per type,
     ''' scenario and week of the period.
     ''' </summary>
     <Fact>

@@ -262,9 +262,8 @@ Namespace DevExpress.XtraBars
                 If Not view.Visible OrElse Not view.IsHandleCreated Then Continue For
                 Dim menu As New ContextMenuStrip
                 For Each item In ItemLinks
-                    Dim sub_ As BarItem = item
-                    Dim entry As New ToolStripMenuItem(sub_.Caption) With {.Enabled = sub_.Enabled}
-                    AddHandler entry.Click, Sub() sub_.PerformClick()
+                    Dim entry As New ToolStripMenuItem(item.Caption) With {.Enabled = item.Enabled}
+                    AddHandler entry.Click, Sub() item.PerformClick()
                     menu.Items.Add(entry)
                 Next
                 If view.ContextMenuStrip IsNot Nothing Then view.ContextMenuStrip.Dispose()

@@ -45,14 +45,13 @@ Namespace DevExpress.XtraGrid
             Dim shown = view.Columns.Where(Function(c) c.Visible).OrderBy(Function(c) If(c.VisibleIndex < 0, Integer.MaxValue, c.VisibleIndex)).ToList()
             Dim menu As New ContextMenuStrip
             For Each direction In {-1, 1}
-                Dim steps = direction
-                Dim entry As New ToolStripMenuItem(If(steps < 0, "Move left", "Move right")) With {.Enabled = clicked IsNot Nothing}
+                Dim entry As New ToolStripMenuItem(If(direction < 0, "Move left", "Move right")) With {.Enabled = clicked IsNot Nothing}
                 AddHandler entry.Click,
                     Sub()
                         Dim i = shown.IndexOf(clicked)
-                        If i + steps < 0 OrElse i + steps >= shown.Count Then Return
+                        If i + direction < 0 OrElse i + direction >= shown.Count Then Return
                         shown.RemoveAt(i)
-                        shown.Insert(i + steps, clicked)
+                        shown.Insert(i + direction, clicked)
                         view.ArrangeColumns(shown)
                     End Sub
                 menu.Items.Add(entry)
@@ -66,11 +65,10 @@ Namespace DevExpress.XtraGrid
             menu.Items.Add(hide)
             Dim showAgain As New ToolStripMenuItem("Show column")
             For Each column In view.Columns.Where(Function(c) Not c.Visible)
-                Dim c = column
-                Dim entry As New ToolStripMenuItem(If(c.Caption = "", c.FieldName, c.Caption))
+                Dim entry As New ToolStripMenuItem(If(column.Caption = "", column.FieldName, column.Caption))
                 AddHandler entry.Click,
                     Sub()
-                        shown.Add(c)
+                        shown.Add(column)
                         view.ArrangeColumns(shown)
                     End Sub
                 showAgain.DropDownItems.Add(entry)

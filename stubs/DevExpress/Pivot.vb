@@ -417,16 +417,14 @@ Namespace DevExpress.XtraPivotGrid
             Dim menu = DirectCast(sender, ContextMenuStrip)
             menu.Items.Clear()
             For Each field In _fields
-                Dim f = field
-                Dim entry As New ToolStripMenuItem(If(f.Name = "", f.DisplayCaption, f.DisplayCaption & " (" & f.Name & ")"))
+                Dim entry As New ToolStripMenuItem(If(field.Name = "", field.DisplayCaption, field.DisplayCaption & " (" & field.Name & ")"))
                 For Each area As PivotArea In [Enum].GetValues(GetType(PivotArea))
-                    Dim a = area
-                    Dim choice As New ToolStripMenuItem(a.ToString()) With {.Checked = f.Visible AndAlso f.Area = a}
-                    AddHandler choice.Click, Sub() MoveField(f, a, True)
+                    Dim choice As New ToolStripMenuItem(area.ToString()) With {.Checked = field.Visible AndAlso field.Area = area}
+                    AddHandler choice.Click, Sub() MoveField(field, area, True)
                     entry.DropDownItems.Add(choice)
                 Next
-                Dim hide As New ToolStripMenuItem("Hidden") With {.Checked = Not f.Visible}
-                AddHandler hide.Click, Sub() MoveField(f, f.Area, False)
+                Dim hide As New ToolStripMenuItem("Hidden") With {.Checked = Not field.Visible}
+                AddHandler hide.Click, Sub() MoveField(field, field.Area, False)
                 entry.DropDownItems.Add(hide)
                 menu.Items.Add(entry)
             Next

@@ -162,7 +162,7 @@ typedef struct {
     char buf[2048];
     char *tok[48];
     int ntok;
-    char hid[16]; /* id of a '#' line (its columns 2-9) */
+    char hash_id[16]; /* id of a '#' line (its columns 2-9) */
     int hash;
 } Rd;
 
@@ -214,7 +214,7 @@ static int rd_next(Rd *r)
             n = strlen(s);
             while (n && (s[n - 1] == ' ' || s[n - 1] == '\t'))
                 s[--n] = 0;
-            strcpy(r->hid, s);
+            strcpy(r->hash_id, s);
             r->hash = 1;
             p = strlen(p) > 9 ? p + 9 : p + strlen(p);
         }
@@ -448,11 +448,11 @@ static int load_terpal(void)
             rd_close(&r);
             return rd_bad(&r, "se esperaba '#ID tec comb1 comb2 pot disp cons1 cons2 om'");
         }
-        if (!r.hid[0] || find_unit(r.hid) >= 0) {
+        if (!r.hash_id[0] || find_unit(r.hash_id) >= 0) {
             rd_close(&r);
             return rd_bad(&r, "id vacio o repetido");
         }
-        copy_id(u->id, sizeof u->id, r.hid);
+        copy_id(u->id, sizeof u->id, r.hash_id);
         copy_id(u->tec, sizeof u->tec, r.tok[0]);
         copy_id(u->c1, sizeof u->c1, r.tok[1]);
         copy_id(u->c2, sizeof u->c2, r.tok[2]);

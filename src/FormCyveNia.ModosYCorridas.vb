@@ -723,7 +723,7 @@ Partial Public Class FormCyveNia
         ' This key does not include ModoPE, so a table built in one mode is reused in the other.
         ' The tree handler below adds " [modo PE]" to its keys instead.
         PVkey = "TER|DSUDCC"
-        If Not PVDTXs.ContainsKey("TER|DSUDCC") Then
+        If Not PVDTXs.ContainsKey(PVkey) Then
             rtotx = New rtotxs
             rtotx.CargaGral(DsTOT, periodoActual, "TER", "DSUDCC", ModoPE)
             PVDTXs.Add(PVkey, rtotx)

@@ -5,15 +5,15 @@ Option Strict On
 ''' Compares two single-case RTOTR21 tables and writes their difference into dif.
 ''' </summary>
 Public Class analisis
-    Public c1 As Ds.RTOTR21DataTable
-    Public c2 As Ds.RTOTR21DataTable
-    Public dif As Ds.RTOTR21DataTable
+    Public c1 As ds.RTOTR21DataTable
+    Public c2 As ds.RTOTR21DataTable
+    Public dif As ds.RTOTR21DataTable
     Public casoC1 As Integer
     Public casoC2 As Integer
     Public costo As CyveNia.costo
     Public NZZ As Integer
 
-    Public Sub New(ByRef MyC1 As Ds.RTOTR21DataTable, ByRef MyC2 As Ds.RTOTR21DataTable, ByRef MyDIF As Ds.RTOTR21DataTable, ByRef MyCosto As CyveNia.costo)
+    Public Sub New(ByRef MyC1 As ds.RTOTR21DataTable, ByRef MyC2 As ds.RTOTR21DataTable, ByRef MyDIF As ds.RTOTR21DataTable, ByRef MyCosto As CyveNia.costo)
         c1 = MyC1
         c2 = MyC2
         dif = MyDIF
@@ -285,7 +285,7 @@ Public Class analisis
     ''' The sort keeps equal PEid values together, with the scenario values in descending order
     ''' inside each group. Each group is passed to CalculoPEprom once it is complete.
     ''' </summary>
-    Public Sub CalculaPE(ByRef tb As Ds.IdBhR21DataTable)
+    Public Sub CalculaPE(ByRef tb As ds.IdBhR21DataTable)
 
         Dim ordered = From R In ANNORMs.Values
                    Select R Order By R.tipo, R.id1, R.id2, R.id3, R.var, R.uni, R.caso, R.anio, R.banda, R.mes, R.x Descending
@@ -346,7 +346,7 @@ Public Class analisis
     ''' <summary>
     ''' Same grouping and percentile steps as CalculaPE, applied to the ENS elements.
     ''' </summary>
-    Public Sub CalculaPEFalla(ByRef tb As Ds.IdBhR21DataTable)
+    Public Sub CalculaPEFalla(ByRef tb As ds.IdBhR21DataTable)
 
         Dim ordered = From R In FallaNORMs.Values
                    Select R Order By R.tipo, R.id1, R.id2, R.id3, R.var, R.uni, R.caso, R.anio, R.banda, R.mes, R.x Descending
@@ -400,7 +400,7 @@ Public Class analisis
     ''' <summary>
     ''' Same grouping and percentile steps as CalculaPE, applied to the thermal energy elements.
     ''' </summary>
-    Public Sub CalculaPEFterEnergia(ByRef tb As Ds.IdBhR21DataTable)
+    Public Sub CalculaPEFterEnergia(ByRef tb As ds.IdBhR21DataTable)
 
         Dim ordered = From R In TerEnergiaNORMs.Values
                    Select R Order By R.tipo, R.id1, R.id2, R.id3, R.var, R.uni, R.caso, R.anio, R.banda, R.mes, R.x Descending
@@ -456,7 +456,7 @@ Public Class analisis
     ''' Writes four rows per group, and v(id) pairs with Perc(id). An izz of -1 marks a row as a
     ''' value taken across all scenarios.
     ''' </summary>
-    Public Sub GuardaPE(ByVal r As analisiselemento, ByVal v() As Double, ByRef tb As Ds.IdBhR21DataTable)
+    Public Sub GuardaPE(ByVal r As analisiselemento, ByVal v() As Double, ByRef tb As ds.IdBhR21DataTable)
         Dim Perc(3) As Single
         Perc(0) = 2.5
         Perc(1) = 5
@@ -488,22 +488,22 @@ Public Class analisis
     ''' Writes every per-scenario Beneficio element. An sPE of -1 marks a row that is not a
     ''' percentile, and the month goes in the SE column.
     ''' </summary>
-    Public Sub DebugGuardaFuncionCOsto(ByRef tb As Ds.IdBHDataTable)
-        For Each x In ANNORMs.Values
+    Public Sub DebugGuardaFuncionCOsto(ByRef tb As ds.IdBHDataTable)
+        For Each elemento In ANNORMs.Values
             Dim r = tb.NewIdBHRow
-            r.Tipo = x.tipo
-            r.Id1 = x.id1
-            r.Id2 = x.id2
-            r.Id3 = x.id3
-            r.VAR = x.var
-            r.UNI = x.uni
-            r.Caso = x.caso
-            r.Anio = x.anio
-            r.izz = x.izz
+            r.Tipo = elemento.tipo
+            r.Id1 = elemento.id1
+            r.Id2 = elemento.id2
+            r.Id3 = elemento.id3
+            r.VAR = elemento.var
+            r.UNI = elemento.uni
+            r.Caso = elemento.caso
+            r.Anio = elemento.anio
+            r.izz = elemento.izz
             r.sPE = -1
-            r.BH = CShort(x.banda)
-            r.SE = CShort(x.mes)
-            r.X = CSng(x.x)
+            r.BH = CShort(elemento.banda)
+            r.SE = CShort(elemento.mes)
+            r.X = CSng(elemento.x)
             tb.AddIdBHRow(r)
         Next
     End Sub

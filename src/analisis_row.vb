@@ -26,7 +26,7 @@ Partial Public Class analisis
         ''' </summary>
         Public x(12) As Double
 
-        Public Sub New(ByVal r As Ds.RTOTR21Row)
+        Public Sub New(ByVal r As ds.RTOTR21Row)
             tipo = r.Tipo
             id1 = r.Id1
             id2 = r.Id2

@@ -155,7 +155,7 @@ Partial Public Class FormCyveNia
 
     Private Sub BarButtonRunMARGOALL_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonRunMARGOALL.ItemClick
         Dim casobase As Integer
-        Dim resultado(0) As Double
+        Dim estado(0) As Double
 
         XtraTabControl1.SelectedTabPage = XtraTabPageConsola
         BarButtonRTOT.Enabled = False
@@ -199,20 +199,20 @@ Partial Public Class FormCyveNia
              AdministradorArchivos.VaciarDirectorio(config.corridaDir + "/internos") = 0 And
              AdministradorArchivos.VaciarDirectorio(config.corridaDir + "/logs") = 0 Then
 
-                ' resultado is a one-element array that receives the run status. A status of 0
+                ' estado is a one-element array that receives the run status. A status of 0
                 ' (see below) is the only one that triggers a reload.
-                CallMargo.LlamarMARGO(casobase, 0, resultado)
+                CallMargo.LlamarMARGO(casobase, 0, estado)
 
                 '***************************************************
                 ' COMIENZO MARGO
                 '***************************************************
 
-                RichTextBox1.AppendText("Fin corre Margo status: " & resultado(0))
+                RichTextBox1.AppendText("Fin corre Margo status: " & estado(0))
                 ' The wait form is shown whatever the status. CosasDeFinDeUnaCorrida closes it
                 ' after the log is loaded.
                 SplashScreenManager.ShowDefaultWaitForm(Nothing, Nothing)
 
-                If CInt(resultado(0)) = 0 Then
+                If CInt(estado(0)) = 0 Then
                     ' The previous dataset and reports are released before the new files are read,
                     ' so two runs are not held in memory together.
                     LimpiarDsTOT()
@@ -488,7 +488,6 @@ Partial Public Class FormCyveNia
         Dim casobase, estadoLogger As Integer
 
         Try
-            Dim interno(0) As Double
             XtraTabControl1.SelectedTabPage = XtraTabPageConsola
 
             ' The logger is opened before the model call and closed on both the normal path and

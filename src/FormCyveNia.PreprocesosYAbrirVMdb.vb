@@ -174,7 +174,7 @@ Partial Public Class FormCyveNia
     End Sub
 
     Private Sub BarButtonRunMARGOallIZZ_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonRunMARGOallIZZ.ItemClick
-        Dim status(0) As Double
+        Dim estado(0) As Double
         Dim w_corrida As Integer
         Me.XtraTabControl1.SelectedTabPage = Me.XtraTabPageConsola
         Me.BarButtonRTOT.Enabled = False
@@ -185,11 +185,11 @@ Partial Public Class FormCyveNia
             w_corrida = CInt(BarEditItemCorreIZZ.EditValue)
         Catch ex As Exception
         End Try
-        CallMargo.LlamarMARGO(1, w_corrida, status)
-        Consola.EscribirLinea("Fin corre Margo status: " & status(0))
-        ' status(0) is read after the call and zero is taken as success, which reloads the
+        CallMargo.LlamarMARGO(1, w_corrida, estado)
+        Consola.EscribirLinea("Fin corre Margo status: " & estado(0))
+        ' estado(0) is read after the call and zero is taken as success, which reloads the
         ' results; otherwise the results button, disabled before the run, is turned back on.
-        If CInt(status(0)) = 0 Then
+        If CInt(estado(0)) = 0 Then
             Me.LimpiarDsTOT()
             CargaRTOT(DsTOT)
         Else

@@ -22,12 +22,7 @@ Public Class Reportes
     ''' together, and balances.Reset clears all of them.
     ''' </summary>
     Public Sub New()
-        TablaReporte = New ds.RTOT_REPDataTable
-        CountBalPE = 0 : CountTerPE = 0 : CountHidPE = 0
-        Ter = New termicos(TablaReporte)
-        Bal = New balances(TablaReporte)
-        Hid = New hidros(TablaReporte)
-        R21 = New rep21s(TablaReporte)
+        Me.New(New ds.RTOT_REPDataTable)
     End Sub
 
     ''' <summary>

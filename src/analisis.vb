@@ -296,27 +296,11 @@ Public Class analisis
         Dim X(NZZ - 1) As Double
         Dim PEID As String = "-"
         Dim id = -1
-        Dim p As Double()
 
         For Each r2 In ordered
             ' The first row finds id = -1, so no group is saved before it.
             If Not PEID = r2.PEid Then
-                If id <> -1 Then
-                    If id = NZZ - 1 Then
-                        If NZZ > 36 Then
-                            p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
-                        Else
-                            p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
-                        End If
-                        ' GuardaPE reads p(0) to p(3), so CalculoPEprom must return at least four
-                        ' values.
-                        GuardaPE(R1, p, tb)
-                    Else
-                        If MsgBox("Error. Finalizando proceso.", MsgBoxStyle.Critical) = MsgBoxResult.Ok Then
-                            Exit Sub
-                        End If
-                    End If
-                End If
+                If id <> -1 AndAlso Not GuardaGrupo(id, X, R1, tb) Then Exit Sub
                 R1 = r2
                 PEID = r2.PEid
                 id = 0
@@ -329,17 +313,7 @@ Public Class analisis
 
         ' The last group is saved here with the same size check. With no elements id is still -1
         ' and nothing is saved.
-        If id = NZZ - 1 Then
-            If NZZ > 36 Then
-                p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
-            Else
-                p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
-            End If
-
-            GuardaPE(R1, p, tb)
-        ElseIf id <> -1 Then
-            MsgBox("Error. Finalizando proceso.", MsgBoxStyle.Critical)
-        End If
+        If id <> -1 Then GuardaGrupo(id, X, R1, tb)
 
     End Sub
 
@@ -355,24 +329,10 @@ Public Class analisis
         Dim X(NZZ - 1) As Double
         Dim PEID As String = "-"
         Dim id = -1
-        Dim p As Double()
 
         For Each r2 In ordered
             If Not PEID = r2.PEid Then
-                If id <> -1 Then
-                    If id = NZZ - 1 Then
-                        If NZZ > 36 Then
-                            p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
-                        Else
-                            p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
-                        End If
-                        GuardaPE(R1, p, tb)
-                    Else
-                        If MsgBox("Error. Finalizando proceso.", MsgBoxStyle.Critical) = MsgBoxResult.Ok Then
-                            Exit Sub
-                        End If
-                    End If
-                End If
+                If id <> -1 AndAlso Not GuardaGrupo(id, X, R1, tb) Then Exit Sub
                 R1 = r2
                 PEID = r2.PEid
                 id = 0
@@ -383,17 +343,7 @@ Public Class analisis
             End If
         Next
 
-        If id = NZZ - 1 Then
-            If NZZ > 36 Then
-                p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
-            Else
-                p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
-            End If
-
-            GuardaPE(R1, p, tb)
-        ElseIf id <> -1 Then
-            MsgBox("Error. Finalizando proceso.", MsgBoxStyle.Critical)
-        End If
+        If id <> -1 Then GuardaGrupo(id, X, R1, tb)
 
     End Sub
 
@@ -409,24 +359,10 @@ Public Class analisis
         Dim X(NZZ - 1) As Double
         Dim PEID As String = "-"
         Dim id = -1
-        Dim p As Double()
 
         For Each r2 In ordered
             If Not PEID = r2.PEid Then
-                If id <> -1 Then
-                    If id = NZZ - 1 Then
-                        If NZZ > 36 Then
-                            p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
-                        Else
-                            p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
-                        End If
-                        GuardaPE(R1, p, tb)
-                    Else
-                        If MsgBox("Error. Finalizando proceso.", MsgBoxStyle.Critical) = MsgBoxResult.Ok Then
-                            Exit Sub
-                        End If
-                    End If
-                End If
+                If id <> -1 AndAlso Not GuardaGrupo(id, X, R1, tb) Then Exit Sub
                 R1 = r2
                 PEID = r2.PEid
                 id = 0
@@ -437,20 +373,29 @@ Public Class analisis
             End If
         Next
 
-        If id = NZZ - 1 Then
-            If NZZ > 36 Then
-                p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
-            Else
-                p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
-            End If
-
-            GuardaPE(R1, p, tb)
-        ElseIf id <> -1 Then
-            MsgBox("Error. Finalizando proceso.", MsgBoxStyle.Critical)
-        End If
+        If id <> -1 Then GuardaGrupo(id, X, R1, tb)
 
     End Sub
 
+
+    ''' <summary>
+    ''' Saves one group of the percentile steps when it holds NZZ values (id is its last index). A
+    ''' shorter group shows the error message instead, and False tells the caller to stop.
+    ''' </summary>
+    Private Function GuardaGrupo(id As Integer, X() As Double, R1 As analisiselemento, ByRef tb As ds.IdBhR21DataTable) As Boolean
+        If id <> NZZ - 1 Then
+            Return MsgBox("Error. Finalizando proceso.", MsgBoxStyle.Critical) <> MsgBoxResult.Ok
+        End If
+        Dim p As Double()
+        If NZZ > 36 Then
+            p = FuncionesGenerales.CalculoPEprom(X, 2, 4, 7, 36, False)
+        Else
+            p = FuncionesGenerales.CalculoPEprom(X, 1, 2, 3, 5, False)
+        End If
+        ' GuardaPE reads p(0) to p(3), so CalculoPEprom must return at least four values.
+        GuardaPE(R1, p, tb)
+        Return True
+    End Function
 
     ''' <summary>
     ''' Writes four rows per group, and v(id) pairs with Perc(id). An izz of -1 marks a row as a

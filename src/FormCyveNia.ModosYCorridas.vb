@@ -216,7 +216,6 @@ Partial Public Class FormCyveNia
                     ' The previous dataset and reports are released before the new files are read,
                     ' so two runs are not held in memory together.
                     LimpiarDsTOT()
-                    Reportes = Nothing
                     FreeMemory.FlushMemory()
 
                     If (Not BarCheckRunMargoFiles.Checked) Then
@@ -329,7 +328,6 @@ Partial Public Class FormCyveNia
         ' Reloads results from the files already on disk without running the model again.
         If Not IO.Directory.Exists(LeeArchivos.path & "/report") Then MsgBox("No encontre directorio " & LeeArchivos.path & "/report") : Exit Sub
         LimpiarDsTOT()
-        Reportes = Nothing
         Reportes = New Reportes(DsTOT.RTOT_REP)
         CargaRTOT(DsTOT)
 

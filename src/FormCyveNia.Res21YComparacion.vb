@@ -279,10 +279,9 @@ Partial Public Class FormCyveNia
                 ' The run status is read back from estado(0). Results are reloaded only when it is
                 ' 0; on any other value DsTOT keeps its pre-run contents.
                 If CType(estado(0), Int32) = 0 Then
+                    ' LimpiarDsTOT releases the old Reportes before the reload; it is rebuilt
+                    ' from the new RTOT_REP.
                     LimpiarDsTOT()
-                    ' The old Reportes is released before the reload, then rebuilt from the new
-                    ' RTOT_REP.
-                    Me.Reportes = Nothing
                     FreeMemory.FlushMemory()
                     AdministradorArchivos.LeeDatosDesdeCarpeta(DsTOT, config.corridaDir)
                     Me.Reportes = New Reportes(DsTOT.RTOT_REP)

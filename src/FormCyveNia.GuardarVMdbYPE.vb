@@ -531,10 +531,12 @@ Partial Public Class FormCyveNia
                 altDat.nombre = nomDato
                 altDat.archivo = contenidoCsv
                 DsTOT.DATOS.AcceptChanges()
-                ' Stored results are cleared before the base is saved, so the saved base never
-                ' pairs the new input with old results.
-                baseR21Actual.BorrarResultados()
-                baseR21Actual.Guardar()
+                ' With a Res. 21 base open, its stored results are cleared before it is saved, so
+                ' the saved base never pairs the new input with old results.
+                If Not IsNothing(baseR21Actual) Then
+                    baseR21Actual.BorrarResultados()
+                    baseR21Actual.Guardar()
+                End If
             End If
 
         Catch ex As Exception

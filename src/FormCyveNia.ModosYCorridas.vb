@@ -401,10 +401,12 @@ Partial Public Class FormCyveNia
                 filaDatos.nombre = nombreArchivo
                 filaDatos.archivo = contenido
                 Me.DsTOT.DATOS.AcceptChanges()
-                ' The stored results are cleared before the base is saved, because one of its
-                ' input texts has just changed.
-                baseR21Actual.BorrarResultados()
-                baseR21Actual.Guardar()
+                ' With a Res. 21 base open, its stored results are cleared before it is saved,
+                ' because one of its input texts has just changed.
+                If Not IsNothing(baseR21Actual) Then
+                    baseR21Actual.BorrarResultados()
+                    baseR21Actual.Guardar()
+                End If
             End If
             ' Inside the Try, so the editor keeps its text when the save or read fails.
             RichEditControl1.ResetText()

@@ -159,8 +159,9 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' The pmargo editor: with no base open it says so; with one open it shows pmargo once, however
-    ''' often it is opened, and saves an edit to pmargo.
+    ''' The pmargo editor: with no base open it says so; after "Importar datos corrida" (no Res. 21
+    ''' base open) Guardar TXT saves an edit to DATOS with no message; with a base open it shows
+    ''' pmargo once, however often it is opened, and saves an edit to pmargo.
     ''' </summary>
     <Fact>
     Public Sub ParameterEditorShowsPmargoOnce()
@@ -170,6 +171,14 @@ Public Class MainFormTests
                     Using Responder("OK")
                         f.BarButtonItem6.PerformClick()
                     End Using
+                    Using Responder(Muestras)
+                        f.BarButtonImportarDatosCorrida.PerformClick()
+                    End Using
+                    f.BarButtonItem6.PerformClick()
+                    f.RichEditControl1.Document.AppendText("* importado")
+                    f.BarButtonSaveTXT.PerformClick()
+                    Assert.Equal("", f.RichEditControl1.Text)
+                    Assert.EndsWith("* importado", Campo(Of ds)(f, "DsTOT").DATOS.FindBynombre("pmargo").archivo)
                     AbrirBaseSinResultados(f)
                     f.BarButtonItem6.PerformClick()
                     f.BarButtonItem6.PerformClick()

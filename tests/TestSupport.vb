@@ -160,7 +160,8 @@ Friend Module Prueba
     ''' <summary>
     ''' Answers the modal windows that a click opens, in turn, from a timer on that click's thread (Mono's
     ''' own dialogs): a file dialog gets the answer typed as its file name, then its Open or Save
-    ''' button; a message box gets the button of that text ("Yes", "No", "OK").
+    ''' button; a folder dialog gets it as its selected path, then OK; a message box gets the button
+    ''' of that text ("Yes", "No", "OK").
     ''' </summary>
     Friend Function Responder(ParamArray respuestas As String()) As Windows.Forms.Timer
         Dim pendientes As New Queue(Of String)(respuestas)
@@ -171,7 +172,13 @@ Friend Module Prueba
                                    Dim respuesta = pendientes.Dequeue()
                                    Dim botones = dialogo.Controls.OfType(Of Windows.Forms.Button)()
                                    Dim boton = botones.FirstOrDefault(Function(b) b.Text = respuesta)
-                                   If boton Is Nothing Then
+                                   Dim arbol = dialogo.Controls.OfType(Of Windows.Forms.TreeView).FirstOrDefault()
+                                   If boton Is Nothing AndAlso arbol IsNot Nothing Then
+                                       ' The tree selects no path given in code, so the path goes to its dialog.
+                                       Dim carpetas = arbol.GetType().GetField("parentDialog", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(arbol)
+                                       carpetas.GetType().GetField("selectedPath", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(carpetas, respuesta)
+                                       boton = botones.First(Function(b) b.Text = "OK")
+                                   ElseIf boton Is Nothing Then
                                        dialogo.Controls.OfType(Of Windows.Forms.ComboBox).First(Function(c) c.DropDownStyle = Windows.Forms.ComboBoxStyle.DropDown).Text = respuesta
                                        boton = botones.First(Function(b) b.Text = "Open" OrElse b.Text = "Save")
                                    End If

@@ -204,11 +204,8 @@ Public Class MainFormTests
         Aislado(Sub(corrida)
                     Dim f = FormIniciado()
                     f.config.xPlanDir = XPlantillas
-                    Dim d As New ds
-                    Call New AdministradorArchivos(f).LeeDatosDesdeCarpeta(d, Muestras)
                     Dim carpeta = CarpetaTemp()
-                    Dim archivo = IO.Path.Combine(carpeta, "C2.VMdb21")
-                    Call New BaseR21(archivo, d).Guardar()
+                    Dim archivo = BaseSinResultados(f, carpeta)
                     Using Responder(archivo, "Yes", archivo, "OK")
                         f.BarAbrirVMdb21.PerformClick()
                     End Using

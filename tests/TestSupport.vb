@@ -190,15 +190,23 @@ Friend Module Prueba
     End Function
 
     ''' <summary>
-    ''' The sample case's inputs saved as a base without results (as "Guardar solo datos" leaves
-    ''' one), so not case 1, and opened with "Abrir VMdb21", No to saving it under another name.
+    ''' The sample case's inputs saved as C2.VMdb21 in carpeta, a base without results (as "Guardar
+    ''' solo datos" leaves one), so not case 1.
     ''' </summary>
-    Friend Sub AbrirBaseSinResultados(ByVal f As FormCyveNia)
-        Dim carpeta = CarpetaTemp()
+    Friend Function BaseSinResultados(ByVal f As FormCyveNia, ByVal carpeta As String) As String
         Dim d As New ds
         Call New AdministradorArchivos(f).LeeDatosDesdeCarpeta(d, Muestras)
         Dim archivo = IO.Path.Combine(carpeta, "C2.VMdb21")
         Call New BaseR21(archivo, d).Guardar()
+        Return archivo
+    End Function
+
+    ''' <summary>
+    ''' That base opened with "Abrir VMdb21", No to saving it under another name.
+    ''' </summary>
+    Friend Sub AbrirBaseSinResultados(ByVal f As FormCyveNia)
+        Dim carpeta = CarpetaTemp()
+        Dim archivo = BaseSinResultados(f, carpeta)
         Using Responder(archivo, "No")
             f.BarAbrirVMdb21.PerformClick()
         End Using
